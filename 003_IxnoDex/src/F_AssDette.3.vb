@@ -1,0 +1,4 @@
+Partial Public Class F_AssDette
+    Inherits System.Windows.Forms.Form
+
+End Class

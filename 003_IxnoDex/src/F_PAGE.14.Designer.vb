@@ -1,0 +1,56 @@
+Partial Class F_PAGE
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txt_Rap_MG_2_CompareMt As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_MAL_1_Prime_REG_T10 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_MAL_1_Prime_REG_T20 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_MAL_1_Prime_RPD_T20 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_MAL_1_Prime_RPD_T10 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_MAL_1_Prime_VIE_T20 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_MAL_1_Prime_VIE_T10 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_MAL_2_Prime_RPD_T20 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_MAL_2_Prime_RPD_T10 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_MAL_2_Prime_VIE_T20 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_MAL_2_Prime_VIE_T10 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_MAL_2_Prime_REG_T20 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_MAL_2_Prime_REG_T10 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_MG_Somme_Couv_ERR As Infragistics.Win.Misc.UltraLabel
+    Private WithEvents txt_Titulaire_Nom As System.Windows.Forms.TextBox
+    Friend WithEvents OleDbCnn_CL_PAGE As System.Data.OleDb.OleDbConnection
+    Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents DA_CL_Page As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents cmd_MG_Annuler As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents txt_SurpM_Inval_Mal_PC As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_SurpM_Inval_Mal As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents DSet_CL_Page_C1 As IxnoDex.DSet_CL_Page_C
+    Friend WithEvents txt_SurpM_HospRemb_PC As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_SurpM_HospRemb As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents C1R_Page As C1.C1Report.C1Report
+    Friend WithEvents SousAssVie As Infragistics.Win.Misc.UltraExpandableGroupBox
+    Friend WithEvents UltraExpandableGroupBoxPanel3 As Infragistics.Win.Misc.UltraExpandableGroupBoxPanel
+    Friend WithEvents txt_DMA_CapAss As BelneLin.MoneyTextBox
+    Friend WithEvents txt_CapAss3 As BelneLin.MoneyTextBox
+    Friend WithEvents txt_CapAss2 As BelneLin.MoneyTextBox
+    Friend WithEvents txt_CapAss1 As BelneLin.MoneyTextBox
+    Friend WithEvents lbl_Avenants_T10T20 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_DMA_CapAss As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents chk_DMA As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents chk_exo_primes As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents gbox_T10T20_Complete As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents txt_CapAssT20 As BelneLin.MoneyTextBox
+    Friend WithEvents txt_CapAssT10 As BelneLin.MoneyTextBox
+    Friend WithEvents lbl_CapAssT20 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_CapAssT10 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents chk_T10 As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents chk_T20 As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents chk_T10T20_Complete As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents lbl_CapAss As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents chk_T10T20_Abregee As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents C1R_T10T20 As C1.C1Report.C1Report
+    Friend WithEvents cmd_Print As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents cmdHlp_RET_RetPrime65 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents chk_RET_RetPrime65 As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+End Class

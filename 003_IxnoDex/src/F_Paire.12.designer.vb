@@ -1,0 +1,50 @@
+Partial Class F_Paire
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chk_B_Prt_SomaireTaux As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents chk_B_Prt_Couv As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents GBox_C_Print As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents cmd_Print_C As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents chk_C_Prt_SomaireTaux As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents chk_C_Prt_Couv As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents cbo_C_StrPrime As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cbo_C_FGE_Carence As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cbo_C_Inval_Partiel As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cbo_C_GarAssurabil As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents lbl_A_Carence_L3L4 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents tBar_Help As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmdHlp_A_AssVie As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents cmdHlp_A_StrPrime As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents cmdHlp_A_TravDomicil As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents lbl_C_Max_Classe As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents chk_B_Prt_DescComplete As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents chk_B_PrestationImposable As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents lbl_C_GA_Tranche As System.Windows.Forms.Label
+    Friend WithEvents chk_C_Prt_AltTableau As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents chk_C_Prt_DescComplet As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents chk_C_Prt_ResumeProtect As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents cmdHlp_RIG As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents chk_RIG As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents DSet_Cl_Paire_C1 As DSet_Cl_Paire_C
+    Friend WithEvents C1R_Paire As C1.C1Report.C1Report
+    Friend WithEvents ProgBar_A_Print As Infragistics.Win.UltraWinProgressBar.UltraProgressBar
+    Friend WithEvents SousAssVie_PairA As Infragistics.Win.Misc.UltraExpandableGroupBox
+    Friend WithEvents UltraExpandableGroupBoxPanel3 As Infragistics.Win.Misc.UltraExpandableGroupBoxPanel
+    Friend WithEvents txt_DMA_CapAss_PairA As LS_dotNetControls.MoneyTextBox
+    Friend WithEvents txt_CapAss3_PairA As LS_dotNetControls.MoneyTextBox
+    Friend WithEvents txt_CapAss2_PairA As LS_dotNetControls.MoneyTextBox
+    Friend WithEvents txt_CapAss1_PairA As LS_dotNetControls.MoneyTextBox
+    Friend WithEvents lbl_Avenants_T10T20_PairA As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_DMA_CapAss_PairA As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents chk_DMA_PairA As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents chk_exo_primes_PairA As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents gbox_T10T20_Complete_PairA As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents txt_CapAssT20_PairA As LS_dotNetControls.MoneyTextBox
+    Friend WithEvents txt_CapAssT10_PairA As LS_dotNetControls.MoneyTextBox
+    Friend WithEvents lbl_CapAssT20_PairA As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_CapAssT10_PairA As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents chk_T10_PairA As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents chk_T20_PairA As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+End Class

@@ -1,0 +1,54 @@
+Partial Class F_Paire
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lbl_Client_InfoBase As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents SplitCont_Paire As System.Windows.Forms.SplitContainer
+    Friend WithEvents tab_Paire As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents UltraTabSharedControlsPage1 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents UltraTabPageControl1 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents tab_A_Paire As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents UltraTabSharedControlsPage2 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents UltraTabPageControl3 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl4 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl5 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl6 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl7 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents rtb_CalcPrimes As System.Windows.Forms.RichTextBox
+    Friend WithEvents lbl_Titulaire As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_Classe As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Expand_GBox_Classe As Infragistics.Win.Misc.UltraExpandableGroupBox
+    Friend WithEvents UltraExpandableGroupBoxPanel1 As Infragistics.Win.Misc.UltraExpandableGroupBoxPanel
+    Friend WithEvents chk_TravDomicil As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents txt_Titulaire As System.Windows.Forms.TextBox
+    Friend WithEvents cmd_ClasseCancel As System.Windows.Forms.Button
+    Friend WithEvents cmd_ClasseOK As System.Windows.Forms.Button
+    Friend WithEvents lbl_cboProfession As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_ClasseChoisie As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txt_SalaireAnn As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_SalaireAnn As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Expand_GBox_Rabais As Infragistics.Win.Misc.UltraExpandableGroupBox
+    Friend WithEvents UltraExpandableGroupBoxPanel2 As Infragistics.Win.Misc.UltraExpandableGroupBoxPanel
+    Friend WithEvents tab_B_Acc As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents UltraTabSharedControlsPage3 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents UltraTabPageControl8 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl10 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents tab_C_Frais As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents UltraTabSharedControlsPage4 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents UltraTabPageControl11 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl13 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents lbl_PrimeStruct As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_A_MaxIndem As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents chk_A_PrestationImposable As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents gBox_A_Indemnite As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents lbl_A_AssVie_L1L2 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txt_A_L1_Inval As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_A_IntegreNon As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_A_IndemInval_NonIntegre As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_A_Carence_L1L2 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_A_Periode_L1L2 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents chk_A_Gar_InvalPart As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents cmdHlp_A_InvalPartielle As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents chk_A_Gar_InvalResid As Infragistics.Win.UltraWinEditors.UltraCheckEditor
+    Friend WithEvents cmdHlp_A_GA As Infragistics.Win.Misc.UltraButton
+End Class
