@@ -1392,7 +1392,7 @@ Public Class CTempMgRap
         Dim nAge_Assuree As Integer = 0
         Dim dCapAss_T As Decimal = 0D
 
-        sConnectString = GET_ConnectString_MDB(CtxShell.Config)
+        sConnectString = GET_ConnectString_MDB(MDB_Code.Taux)
         oConnect = New System.Data.OleDb.OleDbConnection(sConnectString)
         oCmd = oConnect.CreateCommand()
 

@@ -424,6 +424,15 @@ Public Class CT10T20Taux
         End Get
     End Property
 
+    ''' <summary>
+    ''' Membre par défaut : obj(True) est PrimeTotalAnnuel(True).
+    ''' </summary>
+    Default ReadOnly Property PrimeTotalAnnuelRdp(ByVal bIncludeRdp As Boolean) As Decimal
+        Get
+            Return PrimeTotalAnnuel(bIncludeRdp)
+        End Get
+    End Property
+
     ReadOnly Property PrimeTotalMens() As Decimal
         Get
             PrimeTotalMens = 0

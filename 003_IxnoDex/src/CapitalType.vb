@@ -1,7 +1,8 @@
 ''' <summary>
-''' Values start at 1, so a default 0 matches no member.
+''' Aucun (0) is the value of no capital chosen; the capitals start at 1.
 ''' </summary>
 Public Enum CapitalType
+    Aucun = 0
     Capital1 = 1
     Capital1Rdp = 2
     Capital2 = 3

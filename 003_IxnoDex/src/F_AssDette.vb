@@ -153,10 +153,6 @@ Partial Public Class F_AssDette
     Private m_b_Gar_Remb_Disp As Boolean
     Private m_b_Gar_GA_Disp As Boolean
 
-    Friend m_b_Sec_SomaireTaux As Boolean
-    Friend m_b_Sec_ResumeProtect As Boolean
-    Friend m_b_Sec_DescComplet As Boolean
-    Friend m_b_Sec_TableauComp As Boolean
 
     Dim m_s_errTitulaire As String
 

@@ -431,6 +431,14 @@ Partial Public Class F_AssDette
                     .Rows.Add(New Object() {s_Desc_Carence, FORMATER_Dollar_AvecCenne(d_Mt_Prime_Inval)})
                 End If
 
+                '---- Garantie de paiement à 100 % sur créance personnelle conjointe
+                With m_cProg_A
+                    d_Mt_Prime_Inval = .AD_GAR_CreanceConj_L1_Prime_An + .AD_GAR_CreanceConj_L2_Prime_An
+                End With
+                If m_cProg_A.AD_GAR_CreanceConj_ON And d_Mt_Prime_Inval > 0 Then
+                    .Rows.Add(New Object() {s_Garantie_Paiem_100pourCent, FORMATER_Dollar_AvecCenne(d_Mt_Prime_Inval)})
+                End If
+
                 '---- Frais administratifs ------------------------------------------------------------
                 .Rows.Add(New Object() {"", ""})
 

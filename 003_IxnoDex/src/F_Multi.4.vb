@@ -14,7 +14,7 @@ Partial Public Class F_Multi
     '++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
     'SUMMARY ASSURANCE DETTE
     '++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
-    Private Sub PrepareSummaryAssurDette(ByRef frmSummary As F_MultiSummary, ByVal client As Cls.c_Client, ByVal frmConfiguration As F_MultiConfig)
+    Private Sub PrepareSummaryAssurDette(ByRef frmSummary As F_MultiSummary, ByVal client As c_Client, ByVal frmConfiguration As F_MultiConfig)
 
         Dim erMsg As String
 
@@ -72,7 +72,7 @@ Partial Public Class F_Multi
         End Try
     End Sub
 
-    Private Sub LoadSummaryAssurDette(ByVal capital As String, ByVal primeStructure As String, ByVal client As Cls.c_Client, ByVal frmConfiguration As F_MultiConfig, _
+    Private Sub LoadSummaryAssurDette(ByVal capital As String, ByVal primeStructure As String, ByVal client As c_Client, ByVal frmConfiguration As F_MultiConfig, _
     ByRef AssurDetteInfo As c_AssDette, ByRef AssurDetteCalcul As cCALC_AssDette)
 
         ' Both objects are cleared first, so a capital with no disability amount keeps no values

@@ -10,6 +10,19 @@ Partial Public Class F_MultiConfig
         Dim ClientNumber2 As String
     End Structure
 
+    'Colonne choisie dans la grille Assur-Dette du sommaire (StructPrime C10 / A65)
+    Private Enum eBenefitOptionColumn
+        None = 0
+        Targeted = 1
+        Age65 = 2
+    End Enum
+
+    'Ligne choisie dans la grille Assur-Dette du sommaire (préfixe 1_ / 2_)
+    Private Enum eBenefitOptionRow
+        Primary = 0
+        Secondary = 1
+    End Enum
+
     ''' <summary>
     ''' Returns True at once when the cover is unchecked. Otherwise errors accumulate and are shown
     ''' in one message box titled with the client label. Returns False on any error.

@@ -43,8 +43,8 @@ Partial Public Class F_MultiConfig
     Private WithEvents lblFormatDate As System.Windows.Forms.Label
     Private WithEvents txtNoClient As System.Windows.Forms.TextBox
     Private WithEvents txtPos As System.Windows.Forms.TextBox
-    Private WithEvents lblClient As System.Windows.Forms.Label
-    Private WithEvents cbo_Client As System.Windows.Forms.ComboBox
+    Friend WithEvents lblClient As System.Windows.Forms.Label
+    Friend WithEvents cbo_Client As System.Windows.Forms.ComboBox
     Public WithEvents OleDbDAClient As System.Data.OleDb.OleDbDataAdapter
     Public WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
     Public WithEvents OleDbCntClient As System.Data.OleDb.OleDbConnection

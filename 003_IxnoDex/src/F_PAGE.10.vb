@@ -223,7 +223,12 @@ Partial Public Class F_PAGE
         Dim CursorSav As Windows.Forms.Cursor = Me.Cursor
 
         Try
-
+            Me.Cursor = Cursors.WaitCursor
+            m_b_Posting = True
+            CLEAR_CONTROLS_INIT_MG()
+            SET_GAR_MAL_GRAVE_Disp()
+            AFFICHER_RTB()
+            SET_SAVE_PRINT_SELON_ERR()
 
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & " Sub  cmd_MG_Annuler_Click ()" & vbCrLf & " Etape = " & " sEtape " & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, g_TitreMsgBox)

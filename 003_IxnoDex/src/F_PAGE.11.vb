@@ -91,7 +91,7 @@ Partial Public Class F_PAGE
         Dim sName As String
         Dim sPath As String
         Dim sNewFileNameAndPath As String = ""
-        sPath = IO.Path.GetTempPath
+        sPath = System.IO.Path.GetTempPath
         sName = psPriPathAndFileName
         Dim sName2 As String = psSecPathAndFileName
         ' Both sources are opened in Import mode because PDFsharp only lets AddPage copy pages

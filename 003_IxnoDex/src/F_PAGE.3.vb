@@ -91,6 +91,9 @@ Partial Public Class F_PAGE
 
             m_cPageRap.FlushData()
 
+            ' L'avenant T10/T20 accompagne les maladies graves
+            If (chk_MAL_4_Mal.Checked Or chk_MAL_25_Mal.Checked) AndAlso ManageT10T20() Then sFichTemp2 = RAP_T10T20_Main()
+
             If Trim(sFichTemp2) <> "" Then
                 '4 MERGE
                 sFichMerge = MergeRapports(sFichTemp1, sFichTemp2)
@@ -630,8 +633,20 @@ Partial Public Class F_PAGE
 
     End Sub
 
-    Public Sub cmd_Print_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
+    Public Sub cmd_Print_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Print_Cancel.Click
+        Try
+            ' Met fin à l'attente de l'impression : minuterie, barre de progression et navigation
+            m_cPageRap.Rap_Terminee = True
+            phTimer.Enabled = False
+            With tbarProgrBar
+                .Visible = False
+                .Value = 1
+            End With
+            Rap_LockNav(False)
+            Me.Cursor = Cursors.Default
+        Catch ex As Exception
+            MsgBox("Forme P.A.G.E" & vbNewLine & " Sub  cmd_Print_Cancel_Click()" & vbNewLine & ex.Message, MsgBoxStyle.Exclamation, g_TitreMsgBox)
+        End Try
     End Sub
 
 #End Region

@@ -7,7 +7,6 @@ Imports Infragistics.Win
 Imports CDev = Infragistics.Win
 Imports Infragistics.Win.UltraWinEditors
 Imports System.math
-Imports System.String
 Imports LSSessionUsers
 Imports C1.C1Excel
 Imports Bytescout.BarCode
@@ -131,6 +130,7 @@ Partial Public Class F_PAGE
 #Region "  Sub  chk_MAL_1_Mal_Grave_CheckedChanged"
     Public Sub chk_MAL_1_Mal_Grave_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_MAL_1_Mal_Grave.CheckedChanged
         Try
+            TRAITER_MG_GAR("1", g_c_MG_GAR_REG)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub  chk_MAL_1_Mal_Grave_CheckedChanged ()" & vbCrLf & _
@@ -142,6 +142,7 @@ Partial Public Class F_PAGE
 #Region "  Sub  chk_MAL_1_Mal_Grave_T10_CheckedChanged"
     Public Sub chk_MAL_1_Mal_Grave_T10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_MAL_1_Mal_Grave_T10.CheckedChanged
         Try
+            TRAITER_MG_T10_T20("1", g_c_MG_GAR_REG, g_c_MG_T10)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub  chk_MAL_1_Mal_Grave_T10_CheckedChanged ()" & vbCrLf & _
@@ -153,6 +154,7 @@ Partial Public Class F_PAGE
 #Region "  Sub  chk_MAL_1_Mal_Grave_T20_CheckedChanged"
     Public Sub chk_MAL_1_Mal_Grave_T20_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_MAL_1_Mal_Grave_T20.CheckedChanged
         Try
+            TRAITER_MG_T10_T20("1", g_c_MG_GAR_REG, g_c_MG_T20)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub  chk_MAL_1_Mal_Grave_T20_CheckedChanged ()" & vbCrLf & _
@@ -164,6 +166,7 @@ Partial Public Class F_PAGE
 #Region "  Sub  chk_MAL_1_MalGrave_Vie_CheckedChanged"
     Public Sub chk_MAL_1_MalGrave_Vie_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_MAL_1_MalGrave_Vie.CheckedChanged
         Try
+            TRAITER_MG_GAR("1", g_c_MG_GAR_VIE)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub  chk_MAL_1_MalGrave_Vie_CheckedChanged ()" & vbCrLf & _
@@ -175,6 +178,7 @@ Partial Public Class F_PAGE
 #Region "  Sub  chk_MAL_1_MalGrave_Vie_T10_CheckedChanged"
     Public Sub chk_MAL_1_MalGrave_Vie_T10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_MAL_1_MalGrave_Vie_T10.CheckedChanged
         Try
+            TRAITER_MG_T10_T20("1", g_c_MG_GAR_VIE, g_c_MG_T10)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub  chk_MAL_1_MalGrave_Vie_T10_CheckedChanged ()" & vbCrLf & _
@@ -186,6 +190,7 @@ Partial Public Class F_PAGE
 #Region "  Sub  chk_MAL_1_MalGrave_Vie_T20_CheckedChanged"
     Public Sub chk_MAL_1_MalGrave_Vie_T20_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_MAL_1_MalGrave_Vie_T20.CheckedChanged
         Try
+            TRAITER_MG_T10_T20("1", g_c_MG_GAR_VIE, g_c_MG_T20)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub  chk_MAL_1_MalGrave_Vie_T20_CheckedChanged ()" & vbCrLf & _
@@ -197,6 +202,7 @@ Partial Public Class F_PAGE
 #Region "  Sub  chk_MAL_1_MalGrave_RetP_CheckedChanged()"
     Public Sub chk_MAL_1_MalGrave_RetP_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_MAL_1_MalGrave_RetP.CheckedChanged
         Try
+            TRAITER_MG_GAR("1", g_c_MG_GAR_RPD)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub  chk_MAL_1_MalGrave_RetP_CheckedChanged() " & vbCrLf & _
@@ -209,6 +215,7 @@ Partial Public Class F_PAGE
 #Region "  Sub  chk_MAL_1_MalGrave_RetP_T10_CheckedChanged()"
     Public Sub chk_MAL_1_MalGrave_RetP_T10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_MAL_1_MalGrave_RetP_T10.CheckedChanged
         Try
+            TRAITER_MG_T10_T20("1", g_c_MG_GAR_RPD, g_c_MG_T10)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub  chk_MAL_1_MalGrave_RetP_T10_CheckedChanged() " & vbCrLf & _
@@ -221,6 +228,7 @@ Partial Public Class F_PAGE
 #Region "  Sub  chk_MAL_1_MalGrave_RetP_T20_CheckedChanged()"
     Public Sub chk_MAL_1_MalGrave_RetP_T20_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_MAL_1_MalGrave_RetP_T20.CheckedChanged
         Try
+            TRAITER_MG_T10_T20("1", g_c_MG_GAR_RPD, g_c_MG_T20)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub  chk_MAL_1_MalGrave_RetP_T20_CheckedChanged() " & vbCrLf & _
@@ -325,6 +333,7 @@ Partial Public Class F_PAGE
 #Region "Sub  txt_MAL_2_MalGrave_Mt_GotFocus()"
     Public Sub txt_MAL_2_MalGrave_Mt_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_MAL_2_MalGrave_Mt.GotFocus
         Try
+            AFFICHER_MG_Montant_Edition(txt_MAL_2_MalGrave_Mt, m_cpi.MG_Montant_2)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub  txt_MAL_2_MalGrave_Mt_GotFocus() " & vbCrLf & _
@@ -337,6 +346,7 @@ Partial Public Class F_PAGE
 #Region "Sub  txt_MAL_2_MalGrave_Mt_KeyDown()"
     Public Sub txt_MAL_2_MalGrave_Mt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_MAL_2_MalGrave_Mt.KeyDown
         Try
+            txt_MG_Montant_KeyDown(sender, e)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub  txt_MAL_2_MalGrave_Mt_KeyDown()" & vbCrLf & _
@@ -348,6 +358,7 @@ Partial Public Class F_PAGE
 #Region "Sub  txt_MAL_2_MalGrave_Mt_KeyPress ()"
     Public Sub txt_MAL_2_MalGrave_Mt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_MAL_2_MalGrave_Mt.KeyPress
         Try
+            txt_MG_Montant_KeyPress(sender, e)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub  txt_MAL_2_MalGrave_Mt_KeyPress ()" & vbCrLf & _
@@ -366,6 +377,7 @@ Partial Public Class F_PAGE
         Dim b_err_Taux As Boolean = False
         Le_Montant = Trim(txt_MAL_2_MalGrave_Mt.Text)
         Try
+            TRAITER_MG_Montant("2", txt_MAL_2_MalGrave_Mt)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub  txt_MAL_2_MalGrave_Mt_LostFocus ()" & vbCrLf & _
@@ -376,6 +388,7 @@ Partial Public Class F_PAGE
 #Region "  Sub  chk_MAL_2_Mal_Grave_CheckedChanged"
     Public Sub chk_MAL_2_Mal_Grave_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_MAL_2_Mal_Grave.CheckedChanged
         Try
+            TRAITER_MG_GAR("2", g_c_MG_GAR_REG)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub  chk_MAL_2_Mal_Grave_CheckedChanged ()" & vbCrLf & _
@@ -387,6 +400,7 @@ Partial Public Class F_PAGE
 #Region "  Sub  chk_MAL_2_Mal_Grave_T10_CheckedChanged"
     Public Sub chk_MAL_2_Mal_Grave_T10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_MAL_2_Mal_Grave_T10.CheckedChanged
         Try
+            TRAITER_MG_T10_T20("2", g_c_MG_GAR_REG, g_c_MG_T10)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub  chk_MAL_2_Mal_Grave_T10_CheckedChanged ()" & vbCrLf & _
@@ -398,6 +412,7 @@ Partial Public Class F_PAGE
 #Region "  Sub   chk_MAL_2_Mal_Grave_T20_CheckedChanged"
     Public Sub chk_MAL_2_Mal_Grave_T20_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_MAL_2_Mal_Grave_T20.CheckedChanged
         Try
+            TRAITER_MG_T10_T20("2", g_c_MG_GAR_REG, g_c_MG_T20)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub   chk_MAL_2_Mal_Grave_T20_CheckedChanged ()" & vbCrLf & _
@@ -409,6 +424,7 @@ Partial Public Class F_PAGE
 #Region "  Sub  chk_MAL_2_MalGrave_Vie_CheckedChanged"
     Public Sub chk_MAL_2_MalGrave_Vie_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_MAL_2_MalGrave_Vie.CheckedChanged
         Try
+            TRAITER_MG_GAR("2", g_c_MG_GAR_VIE)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub  chk_MAL_2_MalGrave_Vie_CheckedChanged ()" & vbCrLf & _
@@ -420,6 +436,7 @@ Partial Public Class F_PAGE
 #Region "  Sub  chk_MAL_2_MalGrave_Vie_T10_CheckedChanged"
     Public Sub chk_MAL_2_MalGrave_Vie_T10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_MAL_2_MalGrave_Vie_T10.CheckedChanged
         Try
+            TRAITER_MG_T10_T20("2", g_c_MG_GAR_VIE, g_c_MG_T10)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub  chk_MAL_2_MalGrave_Vie_T10_CheckedChanged ()" & vbCrLf & _
@@ -431,6 +448,7 @@ Partial Public Class F_PAGE
 #Region "  Sub   chk_MAL_2_MalGrave_Vie_T20_CheckedChanged"
     Public Sub chk_MAL_2_MalGrave_Vie_T20_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_MAL_2_MalGrave_Vie_T20.CheckedChanged
         Try
+            TRAITER_MG_T10_T20("2", g_c_MG_GAR_VIE, g_c_MG_T20)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub   chk_MAL_2_MalGrave_Vie_T20_CheckedChanged ()" & vbCrLf & _
@@ -442,6 +460,7 @@ Partial Public Class F_PAGE
 #Region "  Sub  chk_MAL_2_MalGrave_RetP_CheckedChanged()"
     Public Sub chk_MAL_2_MalGrave_RetP_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_MAL_2_MalGrave_RetP.CheckedChanged
         Try
+            TRAITER_MG_GAR("2", g_c_MG_GAR_RPD)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub  chk_MAL_2_MalGrave_RetP_CheckedChanged() " & vbCrLf & _
@@ -454,6 +473,7 @@ Partial Public Class F_PAGE
 #Region "  Sub   chk_MAL_2_MalGrave_RetP_T10_CheckedChanged()"
     Public Sub chk_MAL_2_MalGrave_RetP_T10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_MAL_2_MalGrave_RetP_T10.CheckedChanged
         Try
+            TRAITER_MG_T10_T20("2", g_c_MG_GAR_RPD, g_c_MG_T10)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub   chk_MAL_2_MalGrave_RetP_T10_CheckedChanged() " & vbCrLf & _
@@ -465,6 +485,7 @@ Partial Public Class F_PAGE
 #Region "  Sub  chk_MAL_2_MalGrave_RetP_T20_CheckedChanged()"
     Public Sub chk_MAL_2_MalGrave_RetP_T20_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_MAL_2_MalGrave_RetP_T20.CheckedChanged
         Try
+            TRAITER_MG_T10_T20("2", g_c_MG_GAR_RPD, g_c_MG_T20)
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                         " Sub  chk_MAL_2_MalGrave_RetP_T20_CheckedChanged() " & vbCrLf & _

@@ -66,6 +66,10 @@ Module TelreNix
 
 
     Friend Sub Main()
+        Application.EnableVisualStyles()
+        Application.SetCompatibleTextRenderingDefault(False)
+        ' Instance par défaut : F_PAGE rejoint la forme principale par fMain.ENABLE_Calculs.
+        Application.Run(fMain)
     End Sub
 
     Friend Function CALC_AGE_DA(ByVal DateNais As Date,

@@ -129,10 +129,10 @@ Public Class fMain
       mGoodConfigFile = False
       Try
         ' A corrupt user settings file surfaces as a ConfigurationException wrapped in
-        ' InnerException, and that exception carries the file name. Deleting the file and calling
-        ' Reload brings back the default settings. If the inner exception is missing or of another
-        ' type, this step throws, and the failure is only logged.
-        Dim eConfigEx As ConfigurationException = CType(ex.InnerException, ConfigurationException)
+        ' InnerException (raised directly, with no InnerException, under Mono), and that exception
+        ' carries the file name. Deleting the file and calling Reload brings back the default
+        ' settings. If it is of another type, this step throws, and the failure is only logged.
+        Dim eConfigEx As ConfigurationException = CType(If(ex.InnerException, ex), ConfigurationException)
         Dim fileName As String = eConfigEx.Filename
         File.Delete(fileName)
         My.MySettings.Default.Reload()

@@ -300,6 +300,94 @@ Partial Public Class f_Client
         End Try
         Return bAgeValide
     End Function
+    Private Sub Afficher_DtNais(ByVal dDateNais As Date)
+        Try
+            ' Le masque de txtDateNais (00-00-0000) place les tirets.
+            Select Case TelreNix.g_s_Lang
+                Case "F"
+                    txtDateNais.Text = Format(dDateNais, "ddMMyyyy")
+                    lblFormatDate.Text = Format(dDateNais, "d MMMM, yyyy")
+                Case "A"
+                    txtDateNais.Text = Format(dDateNais, "MMddyyyy")
+                    lblFormatDate.Text = StrConv(Format(dDateNais, "MMMM d, yyyy"), VbStrConv.ProperCase)
+            End Select
+        Catch ex As Exception
+            MsgBox("Forme Client" & vbNewLine & " Sub  Afficher_DtNais()" & vbNewLine & _
+                ex.Message, vbExclamation)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Ajoute l'âge au plus proche anniversaire (m_Age_PPA) à l'âge affiché, par exemple "45 (PPA = 46)".
+    ''' </summary>
+    Private Sub AFFICHER_AGE_PPA()
+        Dim sTextPPA As String = ""
+        Try
+            Select Case TelreNix.g_s_Lang
+                Case "F"
+                    sTextPPA = "PPA = "
+                Case "A"
+                    sTextPPA = "NB = "
+            End Select
+            If txtAge.Text.Trim.Length <> 0 Then
+                txtAge.Text = TelreNix.CALC_AGE_DA(m_DateNais, #1/1/1900#).ToString & " (" & sTextPPA & m_Age_PPA.ToString & ")"
+            End If
+        Catch ex As Exception
+            MsgBox("Forme Client" & vbNewLine & " Sub  AFFICHER_AGE_PPA()" & vbNewLine & _
+                ex.Message, vbExclamation)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' True (date refusée) à 110 ans et plus; de 101 à 109 ans un avertissement seulement. L'âge est la
+    ''' différence des années.
+    ''' </summary>
+    Private Function ValiderAge100(ByVal dDateNais As Date) As Boolean
+        Dim iAge As Integer
+        Dim sErreur As String = ""
+        ValiderAge100 = False
+        Try
+            iAge = Today.Year - dDateNais.Year
+            If iAge > 100 Then
+                Select Case TelreNix.g_s_Lang
+                    Case "F"
+                        sErreur = If(iAge < 110, "L'âge du client dépasse 100 ans.", "L'âge du client dépasse les limites permises.") & " (Âge = " & iAge.ToString & ")"
+                    Case "A"
+                        sErreur = If(iAge < 110, "The client's age exceeds 100 years.", "The client's age exceeds allowable limits.") & " (Age = " & iAge.ToString & ")"
+                End Select
+                ValiderAge100 = (iAge >= 110)
+                DateNaisErrorProvider.SetError(txtDateNais, sErreur)
+                DisplayErrMessage(sErreur)
+            End If
+        Catch ex As Exception
+            ValiderAge100 = True
+            MsgBox("Forme Client" & vbNewLine & " Function ValiderAge100()" & vbNewLine & _
+                ex.Message, vbExclamation)
+        End Try
+    End Function
+    ''' <summary>
+    ''' True (date refusée) pour une date de naissance après aujourd'hui.
+    ''' </summary>
+    Private Function ValiderAgeNegatif(ByVal dDateNais As Date) As Boolean
+        Dim sErreur As String = ""
+        ValiderAgeNegatif = False
+        Try
+            If dDateNais > Today Then
+                Select Case TelreNix.g_s_Lang
+                    Case "F"
+                        sErreur = "L'âge du client est inférieur à 0 ans."
+                    Case "A"
+                        sErreur = "The client is under age 0 "
+                End Select
+                DateNaisErrorProvider.SetError(txtDateNais, sErreur)
+                DisplayErrMessage(sErreur)
+                ValiderAgeNegatif = True
+            End If
+        Catch ex As Exception
+            ValiderAgeNegatif = True
+            MsgBox("Forme Client" & vbNewLine & " Function ValiderAgeNegatif()" & vbNewLine & _
+                ex.Message, vbExclamation)
+        End Try
+    End Function
+
     Private Sub ClearClient()
         Dim sFormatDate As String = ""
         Try

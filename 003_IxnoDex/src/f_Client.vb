@@ -113,7 +113,7 @@ Partial Public Class f_Client
     ''' Nothing converted to Date gives the default Date value (Date.MinValue), the same as leaving
     ''' the field uninitialized.
     ''' </summary>
-    Private m_dDateNaisActuel As Date = CDate(System.Nothing)
+    Private m_dDateNaisActuel As Date = CDate(Nothing)
     Private bGetNewClientNumber As Boolean = False
 
     ''' <summary>
