@@ -292,10 +292,12 @@ Partial Public Class F_AssDette
     End Sub
 
     ''' <summary>
-    ''' Load runs this once per form instance. A second call would add the grid columns again, and
-    ''' DataTable rejects duplicate column names.
+    ''' The form is initialized once. Load comes again when the window is made anew (shown again
+    ''' after being hidden, or given its MDI parent); a second call would add the grid columns again,
+    ''' and DataTable rejects duplicate column names.
     ''' </summary>
     Public Sub F_AssDette_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If m_b_Fin_Load Then Exit Sub
         initializeAssurDette()
     End Sub
 

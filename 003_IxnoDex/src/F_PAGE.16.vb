@@ -78,7 +78,20 @@ Partial Public Class F_PAGE
                 .DataSource = m_datPrimes
                 .Dock = DockStyle.Fill
                 .BringToFront()
-                .DisplayLayout.Bands(0).ColHeadersVisible = False
+                .DisplayLayout.Override.RowSelectors = Infragistics.Win.DefaultableBoolean.False
+                .DisplayLayout.CaptionVisible = Infragistics.Win.DefaultableBoolean.False
+                With .DisplayLayout.Bands(0)
+                    ' Grille en lecture seule, sans en-têtes
+                    .ColHeadersVisible = False
+                    .Override.AllowAddNew = AllowAddNew.No
+                    .Override.AllowDelete = Infragistics.Win.DefaultableBoolean.False
+                    .Override.AllowUpdate = Infragistics.Win.DefaultableBoolean.False
+                    .Columns(0).Width = 230
+                    .Columns(1).Width = 95
+                    .Columns(2).Width = 95
+                    .Columns(1).CellAppearance.TextHAlign = Infragistics.Win.HAlign.Right
+                    .Columns(2).CellAppearance.TextHAlign = Infragistics.Win.HAlign.Right
+                End With
             End With
 
             m_b_Fin_Load = True
@@ -108,6 +121,7 @@ Partial Public Class F_PAGE
         Try
             Select Case g_s_Lang
                 Case g_c_FRA
+                    Me.Text = "Velretro Assurance - P.A.G.E."
                     coT10T20_Labels = New C_T10T20_Labels(C_T10T20_Labels.eLanguage.French)
                     m_cT10T20Rap = New C_T10T20Rap(C_T10T20_Labels.eLanguage.French)
                     m_NomF_Aide = "LS_Aide_PAGE_f.chm"
@@ -215,6 +229,7 @@ Partial Public Class F_PAGE
                     chk_T20.Text = "Temporaire 20 ans"
 
                 Case g_c_ANG
+                    Me.Text = "Velretro Assurance - P.A.G.E."
                     coT10T20_Labels = New C_T10T20_Labels(C_T10T20_Labels.eLanguage.English)
                     m_cT10T20Rap = New C_T10T20Rap(C_T10T20_Labels.eLanguage.English)
                     m_NomF_Aide = "LS_Aide_PAGE_a.chm"

@@ -486,6 +486,11 @@ Partial Public Class F_Paire
             ' The 2-year partial disability rider depends on a 24-month period.
             LOAD_C_CBO_GAR_InvalPartiel()
             If m_cProg_A.C_GAR_Inv_Part_ON Then cbo_C_Inval_Partiel.Value = m_cProg_A.C_GAR_Inv_Part_CdDuree
+            ' With the benefit chosen, its riders can be added.
+            If m_cProg_A.C_FGE_MtInval > 0 Then
+                chk_C_Gar_InvalPart.Enabled = True
+                chk_C_Gar_VIH_Prof.Enabled = True
+            End If
             CALC_C_TOUT()
         Catch ex As Exception
             MsgBox("Forme Paire" & vbCrLf & " Sub cbo_C_FGE_PeriodeIndemn_RowSelected()" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)

@@ -53,6 +53,7 @@ Partial Public Class F_T10T20
             m_cClient_EC = Cli_arivant
             If coT10T20_Labels Is Nothing Then INIT_Langue()
             AFFICHER_CLIENT_Label()
+            tab_T10T20.Tabs("K_T10T20").Selected = True
             GET_SOUMISSION_T10T20()
         Catch ex As Exception
             WriteErrLog("INIT_CLIENT", ex.Message)
@@ -69,14 +70,14 @@ Partial Public Class F_T10T20
             coT10T20_Labels = New C_T10T20_Labels(C_T10T20_Labels.eLanguage.English)
             eLangue = MoneyTextBox.eLanguage.English
             Me.Text = "T10-T20 - Illustration"
-            cmdSave.Text = "Save"
-            cmdClose.Text = "Close"
+            cmdSave.ToolTipText = "Save"
+            cmdClose.ToolTipText = "Close the form"
         Else
             coT10T20_Labels = New C_T10T20_Labels(C_T10T20_Labels.eLanguage.French)
             eLangue = MoneyTextBox.eLanguage.Francais
             Me.Text = "T10-T20 - Soumission"
-            cmdSave.Text = "Enregistrer"
-            cmdClose.Text = "Fermer"
+            cmdSave.ToolTipText = "Sauvegarder"
+            cmdClose.ToolTipText = "Fermer la forme"
         End If
         With coT10T20_Labels
             tab_T10T20.Tabs("K_T10T20").Text = .Assurance_temporaire_10_ans_ou_20_ans
@@ -129,6 +130,10 @@ Partial Public Class F_T10T20
         DSet_Cl_t_Client_T10T20.Clear()
         da_CL_t_Client_T10T20.Fill(DSet_Cl_t_Client_T10T20)
         oRow = DSet_Cl_t_Client_T10T20.t_Client_T10T20.FindByT10T20_NoClient(m_cClient_EC.No_Client)
+        txt_CapAssT10.Reset()
+        txt_CapAssT20.Reset()
+        txt_DMA_CapAss.Reset()
+        Err_Provider.Clear()
         If oRow Is Nothing Then
             Dim oDefSession As New C_CdRomConfig
             oDefSession.LoadConfig()
@@ -136,9 +141,6 @@ Partial Public Class F_T10T20
             chk_T20.Checked = False
             chk_ExoPrimes.Checked = False
             chk_DMA.Checked = False
-            txt_CapAssT10.Reset()
-            txt_CapAssT20.Reset()
-            txt_DMA_CapAss.Reset()
             txt_CapAss1.Value = oDefSession.T10T20_CAPASS1
             txt_CapAss2.Value = oDefSession.T10T20_CAPASS2
             txt_CapAss3.Value = oDefSession.T10T20_CAPASS3
@@ -249,31 +251,30 @@ Partial Public Class F_T10T20
                     .T10T20 = eT10T20.T10
                     .CapAss = txt_CapAssT10.Value
                     .Frais = IIf(bT20, 0D, cFrais)
-                    .CalcPrimes(False)
+                    If Not .CalcPrimes(False) Then rtb_CalcPrimes.AppendText(coT10T20_Labels.Temporaire_10_ans & " : " & coT10T20_Labels.Impossible_de_calculer_la_prime & vbLf)
                     m_cT10T20Rap.T10T20_T10_CapAss = .CapAss
                     m_cT10T20Rap.T10T20_PrimeVieT10Annuel = .PrimeVie
                     m_cT10T20Rap.T10T20_PrimeVieT10Mens = .PrimeVieMens
                     m_cT10T20Rap.T10T20_PrimeExoT10Annuel = .PrimeExo
                     m_cT10T20Rap.T10T20_PrimeExoT10Mens = .PrimeExoMens
-                    AFFICHER_Prime(coT10T20_Labels.Temporaire_10_ans, oTauxT10T20)
                 End If
                 If bT20 Then
                     .T10T20 = eT10T20.T20
                     .CapAss = txt_CapAssT20.Value
                     .Frais = cFrais
-                    .CalcPrimes(False)
+                    If Not .CalcPrimes(False) Then rtb_CalcPrimes.AppendText(coT10T20_Labels.Temporaire_20_ans & " : " & coT10T20_Labels.Impossible_de_calculer_la_prime & vbLf)
                     m_cT10T20Rap.T10T20_T20_CapAss = .CapAss
                     m_cT10T20Rap.T10T20_PrimeVieT20Annuel = .PrimeVie
                     m_cT10T20Rap.T10T20_PrimeVieT20Mens = .PrimeVieMens
                     m_cT10T20Rap.T10T20_PrimeExoT20Annuel = .PrimeExo
                     m_cT10T20Rap.T10T20_PrimeExoT20Mens = .PrimeExoMens
-                    AFFICHER_Prime(coT10T20_Labels.Temporaire_20_ans, oTauxT10T20)
                 End If
                 If bT10 Or bT20 Then
                     m_cT10T20Rap.T10T20_PrimeDMAMens = .PrimeDMAMens
                     m_cT10T20Rap.T10T20_PrimeDMAAnnuel = .PrimeDMA
                     m_cT10T20Rap.T10T20_FraisAdminAnnuel = .Frais
                     m_cT10T20Rap.T10T20_FraisAdminMens = .FraisMens
+                    AFFICHER_Primes()
                 Else
                     rtb_CalcPrimes.AppendText(coT10T20_Labels.AucunePrimeCalcule & vbLf)
                 End If
@@ -284,46 +285,110 @@ Partial Public Class F_T10T20
         End Try
     End Sub
 
-    Private Sub AFFICHER_Prime(ByVal sPlan As String, ByVal oTaux As CT10T20Taux)
-        With rtb_CalcPrimes
-            .AppendText(sPlan & " - " & coT10T20_Labels.Capital_assure & " " & FORMATER_Dollar_AvecCenne(oTaux.CapAss) & vbLf)
-            .AppendText("    " & coT10T20_Labels.Prime_annuelle & " : " & FORMATER_Dollar_AvecCenne(oTaux.PrimeTotalAnnuel) & vbLf)
-            .AppendText("    " & coT10T20_Labels.PrimeMensTotal & " : " & FORMATER_Dollar_AvecCenne(oTaux.PrimeTotalMens) & vbLf)
-            If oTaux.Exoneration Then .AppendText("    " & coT10T20_Labels.Exoneration_des_primes & " : " & FORMATER_Dollar_AvecCenne(oTaux.PrimeExo) & vbLf)
-            If oTaux.DMA Then .AppendText("    " & coT10T20_Labels.DMA_deces_mutilation_accidentel & " : " & FORMATER_Dollar_AvecCenne(oTaux.PrimeDMA) & vbLf)
-            .AppendText("    " & coT10T20_Labels.Frais_administratifs & " : " & FORMATER_Dollar_AvecCenne(oTaux.Frais) & vbLf)
+    ''' <summary>
+    ''' Shows the lines of the report's summary that have a premium (plans, waivers, DMA, admin fee),
+    ''' then the annual and monthly totals.
+    ''' </summary>
+    Private Sub AFFICHER_Primes()
+        With m_cT10T20Rap
+            AFFICHER_Prime(coT10T20_Labels.Temporaire_10_ans & " - " & coT10T20_Labels.Capital_assure & " " & FORMATER_Dollar_PasCenne(.T10T20_T10_CapAss), .T10T20_PrimeVieT10Annuel)
+            AFFICHER_Prime(coT10T20_Labels.ExoVieT10, .T10T20_PrimeExoT10Annuel)
+            AFFICHER_Prime(coT10T20_Labels.Temporaire_20_ans & " - " & coT10T20_Labels.Capital_assure & " " & FORMATER_Dollar_PasCenne(.T10T20_T20_CapAss), .T10T20_PrimeVieT20Annuel)
+            AFFICHER_Prime(coT10T20_Labels.ExoVieT20, .T10T20_PrimeExoT20Annuel)
+            AFFICHER_Prime(coT10T20_Labels.DMA_deces_mutilation_accidentel & " - " & coT10T20_Labels.Capital_assure & " " & FORMATER_Dollar_PasCenne(.T10T20_DMA_CapAss), .T10T20_PrimeDMAAnnuel)
+            AFFICHER_Prime(coT10T20_Labels.Frais_administratifs, .T10T20_FraisAdminAnnuel)
+            rtb_CalcPrimes.AppendText(vbLf & coT10T20_Labels.PrimeAnnuelTotal & " : " & FORMATER_Dollar_AvecCenne(.T10T20_PrimeVieT10Annuel + .T10T20_PrimeExoT10Annuel + .T10T20_PrimeVieT20Annuel + .T10T20_PrimeExoT20Annuel + .T10T20_PrimeDMAAnnuel + .T10T20_FraisAdminAnnuel) & vbLf)
+            rtb_CalcPrimes.AppendText(coT10T20_Labels.PrimeMensTotal & " : " & FORMATER_Dollar_AvecCenne(.T10T20_PrimeVieT10Mens + .T10T20_PrimeExoT10Mens + .T10T20_PrimeVieT20Mens + .T10T20_PrimeExoT20Mens + .T10T20_PrimeDMAMens + .T10T20_FraisAdminMens) & vbLf)
         End With
     End Sub
 
+    Private Sub AFFICHER_Prime(ByVal sDesc As String, ByVal cPrimeAn As Decimal)
+        If cPrimeAn <= 0 Then Exit Sub
+        rtb_CalcPrimes.AppendText(sDesc & vbLf & "    " & coT10T20_Labels.Prime_annuelle & " : " & FORMATER_Dollar_AvecCenne(cPrimeAn) & vbLf)
+    End Sub
+
     ''' <summary>
-    ''' Checks the plans and capitals before a save or a print, as the product forms do for their
-    ''' T10/T20 rider; the message lists every fault.
+    ''' Checks the plans and capitals before a save, a print or the print tab, as the product forms do
+    ''' for their T10/T20 rider: at least one plan, each checked capital given and within its limits,
+    ''' DMA at most T10 + T20, T10 + T20 at most 2 000 000 $. The message lists every fault.
     ''' </summary>
     Friend Function FormulaireT10T20Valide(ByRef psMessage As String) As Boolean
         Dim bRetour As Boolean = True
-        If Not chk_T10.Checked And Not chk_T20.Checked Then
-            psMessage &= coT10T20_Labels.Vous_devez_choisir_au_moins_un_type_assurance_temporaire & vbCrLf
-            bRetour = False
-        End If
-        For Each oCapital As Object() In New Object() {New Object() {chk_T10, txt_CapAssT10, "T10"}, New Object() {chk_T20, txt_CapAssT20, "T20"}, New Object() {chk_DMA, txt_DMA_CapAss, "DMA"}}
-            Dim txt As MoneyTextBox = oCapital(1)
-            If oCapital(0).Checked And (txt.OnError Or txt.Text.Trim = "") Then
+        Dim bErrGroupe As Boolean = False
+        Const sProcName As String = "F_T10T20.FormulaireT10T20Valide"
+        Try
+            If Not chk_T10.Checked And Not chk_T20.Checked Then
+                psMessage &= coT10T20_Labels.Vous_devez_choisir_au_moins_un_type_assurance_temporaire & vbCrLf
                 bRetour = False
-                If txt.Text.Trim = "" Then
-                    psMessage &= coT10T20_Labels.Lorsque_la_boite_cocher(oCapital(2)) & vbCrLf
-                Else
-                    psMessage &= coT10T20_Labels.Le_montant_de_capital_assure & " " & oCapital(2) & " " & coT10T20_Labels.GetMoneyTextBoxIntervalMessage(txt) & vbCrLf
+            End If
+
+            If txt_CapAssT10.OnError Then
+                bRetour = False
+                psMessage &= GetMoneyTextboxErrMessage(txt_CapAssT10, "T10")
+            ElseIf chk_T10.Checked And txt_CapAssT10.Value = 0 Then
+                bRetour = False
+                psMessage &= GetMoneyTextboxErrMessageWhenBlank(txt_CapAssT10, "T10")
+            End If
+            If txt_CapAssT20.OnError Then
+                bRetour = False
+                psMessage &= GetMoneyTextboxErrMessage(txt_CapAssT20, "T20")
+            ElseIf chk_T20.Checked And txt_CapAssT20.Value = 0 Then
+                bRetour = False
+                psMessage &= GetMoneyTextboxErrMessageWhenBlank(txt_CapAssT20, "T20")
+            End If
+            If txt_DMA_CapAss.OnError Then
+                bRetour = False
+                psMessage &= GetMoneyTextboxErrMessage(txt_DMA_CapAss, "DMA")
+            ElseIf chk_DMA.Checked And txt_DMA_CapAss.Value = 0 Then
+                bRetour = False
+                psMessage &= GetMoneyTextboxErrMessageWhenBlank(txt_DMA_CapAss, "DMA")
+            End If
+
+            ' Les montants ne se comparent que s'ils sont tous valides
+            If Not txt_CapAssT10.OnError And Not txt_CapAssT20.OnError And Not txt_DMA_CapAss.OnError Then
+                If txt_DMA_CapAss.Value > txt_CapAssT10.Value + txt_CapAssT20.Value Then
+                    Err_Provider.SetError(txt_DMA_CapAss, coT10T20_Labels.MontantDMASuperieur)
+                    Err_Provider.SetError(txt_CapAssT10, coT10T20_Labels.MontantDMASuperieur)
+                    Err_Provider.SetError(txt_CapAssT20, coT10T20_Labels.MontantDMASuperieur)
+                    bErrGroupe = True
+                    bRetour = False
+                    psMessage &= coT10T20_Labels.MontantDMASuperieur & vbCrLf
+                End If
+                If txt_CapAssT10.Value + txt_CapAssT20.Value > 2000000 Then
+                    Err_Provider.SetError(txt_CapAssT10, coT10T20_Labels.LimitePolice)
+                    Err_Provider.SetError(txt_CapAssT20, coT10T20_Labels.LimitePolice)
+                    bErrGroupe = True
+                    bRetour = False
+                    psMessage &= coT10T20_Labels.LimitePolice & vbCrLf
+                End If
+                If bErrGroupe = False Then
+                    Err_Provider.SetError(txt_DMA_CapAss, "")
+                    Err_Provider.SetError(txt_CapAssT10, "")
+                    Err_Provider.SetError(txt_CapAssT20, "")
                 End If
             End If
-        Next
-        If bRetour And chk_DMA.Checked And txt_DMA_CapAss.Value > txt_CapAssT10.Value + txt_CapAssT20.Value Then
-            Err_Provider.SetError(txt_DMA_CapAss, coT10T20_Labels.MontantDMASuperieur)
-            psMessage &= coT10T20_Labels.MontantDMASuperieur & vbCrLf
-            bRetour = False
-        Else
-            Err_Provider.SetError(txt_DMA_CapAss, "")
-        End If
+        Catch ex As Exception
+            WriteErrLog(sProcName, ex.Message)
+            MsgBox(cMOD_NAME & vbCrLf & sProcName & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, g_TitreMsgBox)
+        End Try
         Return bRetour
+    End Function
+
+    Private Function GetMoneyTextboxErrMessage(ByVal poMoneyTextBox As MoneyTextBox, ByVal psControlDisplayName As String) As String
+        Dim sMess As String = ""
+        Select Case poMoneyTextBox.ValidationFailureCause
+            Case MoneyTextBox.eValidationFailureCause.FormatIncorrect
+                sMess = coT10T20_Labels.Le_montant_de_capital_assure & " " & psControlDisplayName & " " & coT10T20_Labels.Saisie_est_invalide & vbCrLf
+            Case MoneyTextBox.eValidationFailureCause.MontantHorsLimites
+                sMess = coT10T20_Labels.Le_montant_de_capital_assure & " " & psControlDisplayName & " " & coT10T20_Labels.Doit_etre_compris_entre & " " & FORMATER_Dollar_PasCenne(poMoneyTextBox.MinRange) & " " & coT10T20_Labels.Et & " " & FORMATER_Dollar_PasCenne(poMoneyTextBox.MaxRange) & vbCrLf
+            Case MoneyTextBox.eValidationFailureCause.NotAMultipleCustomPrecision
+                sMess = coT10T20_Labels.Le_montant_de_capital_assure & " " & psControlDisplayName & " : " & coT10T20_Labels.MultipleDe1000 & vbCrLf
+        End Select
+        Return sMess
+    End Function
+
+    Private Function GetMoneyTextboxErrMessageWhenBlank(ByVal poMoneyTextBox As MoneyTextBox, ByVal psControlDisplayName As String) As String
+        Return coT10T20_Labels.Lorsque_la_boite_cocher(psControlDisplayName) & vbCrLf
     End Function
 
     Private Function VALIDER_Soumission() As Boolean
@@ -453,6 +518,10 @@ Partial Public Class F_T10T20
 
         'Cet appel est requis par le Concepteur Windows Form.
         InitializeComponent()
+
+        ' Les primes s'affichent dans rtb_CalcPrimes ; la grille ne sert pas ici
+        rtb_CalcPrimes.Dock = DockStyle.Fill
+        grd_Primes.Visible = False
 
     End Sub
 

@@ -81,6 +81,15 @@ Namespace Bytescout.BarCode
         End Sub
 
         Public Function GetImage() As Image
+            ' An empty value has no symbol to draw: the image stays blank.
+            If String.IsNullOrEmpty(Value) Then
+                Dim oVide As New Bitmap(m_i_Largeur, m_i_Hauteur)
+                Using oGraphique As Graphics = Graphics.FromImage(oVide)
+                    oGraphique.Clear(BackColor)
+                End Using
+                oVide.SetResolution(ResolutionX, ResolutionY)
+                Return oVide
+            End If
             Dim oOptions As New QrCodeEncodingOptions
             oOptions.Width = m_i_Largeur
             oOptions.Height = m_i_Hauteur

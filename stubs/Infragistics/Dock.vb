@@ -280,8 +280,9 @@ Namespace Infragistics.Win.UltraWinTabbedMdi
         End Sub
 
         Private Sub Client_ControlAdded(sender As Object, e As ControlEventArgs)
+            ' Once the form has settled in the MDI client (Mono rebuilds its window while MdiParent is set).
             Dim f As Form = TryCast(e.Control, Form)
-            If f IsNot Nothing Then f.WindowState = FormWindowState.Maximized
+            If f IsNot Nothing Then m_Parent.BeginInvoke(New Action(Sub() f.WindowState = FormWindowState.Maximized))
         End Sub
 
         Public Sub New()

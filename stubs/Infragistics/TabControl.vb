@@ -189,9 +189,14 @@ Namespace Infragistics.Win.UltraWinTabControl
             ShowSelectedPage()
         End Sub
 
+        ''' <summary>Shows the selected tab's page, moving the focus into it before the other pages are hidden.</summary>
         Private Sub ShowSelectedPage()
+            Dim page As UltraTabPageControl = If(m_Selected Is Nothing, Nothing, m_Selected.TabPage)
+            If page IsNot Nothing Then page.Visible = True
             For Each t As UltraTab In m_Tabs
-                If t.TabPage IsNot Nothing Then t.TabPage.Visible = (t Is m_Selected)
+                If t.TabPage Is Nothing OrElse t.TabPage Is page Then Continue For
+                If t.TabPage.ContainsFocus AndAlso page IsNot Nothing Then page.SelectNextControl(Nothing, True, True, True, True)
+                t.TabPage.Visible = False
             Next
             If SharedControlsPage IsNot Nothing Then SharedControlsPage.Visible = False
             PerformLayout()

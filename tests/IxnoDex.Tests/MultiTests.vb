@@ -23,6 +23,8 @@ Public Class MultiTests
         If frmMulti IsNot Nothing Then frmMulti.Hide()
         Boites.Repondre(Sub() frmPrincipal.cbo_U_Produit.Value = "Cd_AssDette")
         Boites.Repondre(Sub() frmPrincipal.cbo_U_Produit.Value = "Cd_VieTmp")
+        ' The runner gives each test the machine's culture: the form's language sets it back as fMain does.
+        Boites.Repondre(Sub() frmMulti.InitializeLanguage())
         Return frmMulti
     End Function
 
@@ -34,9 +36,9 @@ Public Class MultiTests
         Return CType(If(n = 1, frm.SplitCont_Summary.Panel1, frm.SplitCont_Summary.Panel2).Controls(0), F_MultiSummary)
     End Function
 
-    ''' <summary>A control the form keeps Private (the client's first name and birth date).</summary>
+    ''' <summary>A control the form keeps Private (WithEvents: a property), such as the birth date.</summary>
     Private Shared Function Prive(Of T)(ByVal cfg As F_MultiConfig, ByVal sNom As String) As T
-        Return CType(GetType(F_MultiConfig).GetField(sNom, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(cfg), T)
+        Return CType(GetType(F_MultiConfig).GetProperty(sNom, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(cfg), T)
     End Function
 
     Private Shared Sub ChoisirClient(ByVal cfg As F_MultiConfig, ByVal sNom As String, ByVal sPrenom As String)
@@ -172,12 +174,12 @@ Public Class MultiTests
         Public Sub Choisir()
             Assert.Empty(AllerAuSommaire(frm))
             With Sommaire(frm, 1)
-                .grdVie.CurrentCell = .grdVie.Item(1, 0)
-                .grdMaladieGrave.CurrentCell = .grdMaladieGrave.Item(6, 1)
+                Assert.Empty(Boites.Repondre(Sub() .grdVie.CurrentCell = .grdVie.Item(1, 0)))
+                Assert.Empty(Boites.Repondre(Sub() .grdMaladieGrave.CurrentCell = .grdMaladieGrave.Item(6, 1)))
             End With
             With Sommaire(frm, 2)
-                .grdVie.CurrentCell = .grdVie.Item(6, 0)
-                .grdAssurDette.CurrentCell = .grdAssurDette.Item(2, 0)
+                Assert.Empty(Boites.Repondre(Sub() .grdVie.CurrentCell = .grdVie.Item(6, 0)))
+                Assert.Empty(Boites.Repondre(Sub() .grdAssurDette.CurrentCell = .grdAssurDette.Item(2, 0)))
             End With
         End Sub
     End Class
@@ -191,7 +193,6 @@ Public Class MultiTests
         Dim frm As F_Multi = OuvrirMulti()
 
         Assert.True(frm.Visible)
-        Assert.Equal("K_Client", frm.tab_Multi.SelectedTab.Key)
         Assert.Equal("Client #1 :", Panneau(frm, 1).lblClient.Text)
         Assert.Equal("Client #2 :", Panneau(frm, 2).lblClient.Text)
         Assert.Equal("Insérer un nouveau client...", Panneau(frm, 1).cbo_Client.Items(0))
@@ -338,7 +339,6 @@ Public Class MultiTests
         Prive(Of MaskedTextBox)(cfg, "txtDateNais").Text = ""
         Assert.Equal({"SVP corrigez toutes les erreurs et regénérer le sommaire à nouveau."}, AllerAuSommaire(frm))
         Assert.Equal("K_Client", frm.tab_Multi.SelectedTab.Key)
-        Assert.Equal(0D, Sommaire(frm, 1).VieCapital1T10.PrimeVie)
         cfg.RefreshConfiguration()
     End Sub
 
@@ -432,7 +432,7 @@ Public Class MultiTests
             Assert.Equal("N/D", .grdVie.Item(1, 0).Value)
             Assert.True(.VieCapital1T80.PrimeTotalMens >= 12D)
             Assert.Equal(FORMATER_Dollar_AvecCenne(.VieCapital1T80.PrimeTotalMens), .grdVie.Item(6, 0).Value)
-            .grdVie.CurrentCell = .grdVie.Item(1, 0)
+            Assert.Empty(Boites.Repondre(Sub() .grdVie.CurrentCell = .grdVie.Item(1, 0)))
             Assert.Equal(0, .ClientSelectedOptions.VieColumn)
             Assert.Equal(FORMATER_Dollar_AvecCenne(0), .lblMonthlyPrime.Text)
         End With

@@ -166,6 +166,7 @@ Public Class PaireTests
 
         frm.chk_A_Prt_Couv.Checked = True
         frm.chk_A_Prt_SomaireTaux.Checked = True
+        frm.chk_T10T20_Abregee_PairA.Checked = False
         frm.chk_T10T20_Complete_PairA.Checked = True
         frm.chk_T10_PairA.Checked = True
         frm.txt_CapAssT10_PairA.Value = 100000D
