@@ -550,6 +550,7 @@ Partial Public Class F_AssDette
             Verif_Medecin_Disp()
 
             tab_Prod_AssDet.Enabled = False
+            tab_AssDette.Tabs(0).Selected = True
             lbl_A_MaxIndem.Text = ""
             AFFICHER_RTB()
         Catch ex As Exception

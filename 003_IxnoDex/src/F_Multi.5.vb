@@ -512,6 +512,7 @@ Partial Public Class F_Multi
                 .m_cProg_A = IIf(options.AssurDetteColumn = 1, frmSummary.AssurDetteCapital2Info10, frmSummary.AssurDetteCapital2InfoNiv)
                 .m_cCALC = IIf(options.AssurDetteColumn = 1, frmSummary.AssurDetteCapital2Calcul10, frmSummary.AssurDetteCapital2CalculNiv)
             End If
+            .AFFICHER_Client_Label()
             .m_b_Sec_Couv = frmPrintOptions.chk_Prt_Couv.Checked
             .m_b_Sec_SomaireTaux = frmPrintOptions.chk_Prt_Sommaire.Checked
             .m_b_Sec_ResumeProtect = frmPrintOptions.chk_Prt_Sommaire.Checked

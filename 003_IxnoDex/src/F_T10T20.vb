@@ -84,6 +84,10 @@ Partial Public Class F_T10T20
             tab_T10T20.Tabs("K_Impression").Text = .Impression
             chk_T10.Text = .Temporaire_10_ans
             chk_T20.Text = .Temporaire_20_ans
+            chk_T15.Text = .Temporaire_15_ans
+            chk_T25.Text = .Temporaire_25_ans
+            chk_T30.Text = .Temporaire_30_ans
+            chk_T80.Text = .Temporaire_80_ans
             lbl_Avenants_T10T20.Text = .Avenants
             chk_ExoPrimes.Text = .Exoneration_des_primes
             chk_DMA.Text = .DMA_deces_mutilation_accidentel

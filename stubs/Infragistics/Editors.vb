@@ -78,7 +78,8 @@ Namespace Infragistics.Win.UltraWinEditors
         Private Sub BuildButtons()
             Controls.Clear()
             For Each it As ValueListItem In m_Items
-                Dim rb As New RadioButton With {.Text = it.DisplayText, .AutoSize = True, .Tag = it}
+                Dim sz As Size = TextRenderer.MeasureText(it.DisplayText, Font, Size.Empty, TextFormatFlags.NoPadding)
+                Dim rb As New RadioButton With {.Text = it.DisplayText, .Size = New Size(sz.Width + 20, sz.Height + 4), .Tag = it}
                 AddHandler rb.CheckedChanged, AddressOf Button_CheckedChanged
                 Controls.Add(rb)
             Next

@@ -184,18 +184,19 @@ Namespace Infragistics.Win.UltraWinTabControl
             End Set
         End Property
 
+        ''' <summary>Until one is chosen, the first visible tab is the selected one.</summary>
         Friend Sub TabsChanged()
-            If m_Selected Is Nothing AndAlso m_Tabs.Count > 0 Then m_Selected = m_Tabs(0)
+            If m_Selected Is Nothing OrElse Not m_Selected.Visible Then m_Selected = m_Tabs.FirstOrDefault(Function(t) t.Visible)
             ShowSelectedPage()
         End Sub
 
-        ''' <summary>Shows the selected tab's page, moving the focus into it before the other pages are hidden.</summary>
+        ''' <summary>Shows the selected tab's page; a page that loses the focus gives it to the tab control.</summary>
         Private Sub ShowSelectedPage()
             Dim page As UltraTabPageControl = If(m_Selected Is Nothing, Nothing, m_Selected.TabPage)
             If page IsNot Nothing Then page.Visible = True
             For Each t As UltraTab In m_Tabs
                 If t.TabPage Is Nothing OrElse t.TabPage Is page Then Continue For
-                If t.TabPage.ContainsFocus AndAlso page IsNot Nothing Then page.SelectNextControl(Nothing, True, True, True, True)
+                If t.TabPage.ContainsFocus Then Focus()
                 t.TabPage.Visible = False
             Next
             If SharedControlsPage IsNot Nothing Then SharedControlsPage.Visible = False
@@ -241,6 +242,7 @@ Namespace Infragistics.Win.UltraWinTabControl
 
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
             MyBase.OnMouseDown(e)
+            Focus()
             For Each kv As KeyValuePair(Of UltraTab, Rectangle) In m_Headers
                 If kv.Value.Contains(e.Location) AndAlso kv.Key.Enabled Then SelectedTab = kv.Key : Exit For
             Next
@@ -250,7 +252,7 @@ Namespace Infragistics.Win.UltraWinTabControl
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
-            ShowSelectedPage()
+            TabsChanged()
         End Sub
     End Class
 

@@ -8,14 +8,26 @@ Imports Xunit
 ''' </summary>
 Friend Module Principal
 
+    Private m_bLiberer As Boolean
+
     ''' <summary>fMain shown and loaded, in French, with the client form opened by its explorer item.</summary>
     Friend Function Demarrer() As fMain
         Dim frmPrincipal As fMain = Global.IxnoDex.My.MyProject.Forms.fMain
+        If Not m_bLiberer Then AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf Liberer
+        m_bLiberer = True
         If Not frmPrincipal.Visible Then Boites.Repondre(Sub() frmPrincipal.Show())
         If frmPrincipal.opt_Langue.CheckedIndex <> 0 Then Boites.Repondre(Sub() frmPrincipal.opt_Langue.CheckedIndex = 0)
         Cliquer(frmPrincipal, "k_grp_client", "k_i_client")
         Return frmPrincipal
     End Function
+
+    ' The forms are disposed before the test domain unloads: under Mono the finalizer of an undisposed
+    ' ToolStrip host (tbarCboClient ...) throws and the runner ends without its summary.
+    Private Sub Liberer(ByVal sender As Object, ByVal e As EventArgs)
+        For Each frm As Form In New Form() {Global.IxnoDex.My.MyProject.Forms.fMain, frmCli, frmRep, frmAide, frmMulti, frmMultiAssDette, frmAssDette, frmPage, frmPaire, frmT10T20}
+            If frm IsNot Nothing Then frm.Dispose()
+        Next
+    End Sub
 
     Friend Sub Cliquer(ByVal frmPrincipal As fMain, ByVal sGroupe As String, ByVal sItem As String)
         Dim oItem As UltraExplorerBarItem = frmPrincipal.U_ExplorerBar.Groups(sGroupe).Items(sItem)

@@ -91,7 +91,7 @@ Public Class T10T20Tests
         Ouvrir(frmPrincipal, NomUnique("Morin"), 45)
         Assert.False(frmT10T20.chk_T20.Checked)
         Boites.Repondre(Sub() frmCli.tbarCboClient.SelectedIndex = frmCli.tbarCboClient.Items.IndexOf(sNom & ", Test"))
-        Boites.Repondre(Sub() frmPrincipal.btn_CalcPrime_Click(frmPrincipal.btn_CalcPrime, EventArgs.Empty))
+        Assert.Empty(CalculerPrimes(frmPrincipal))
         Assert.True(frmT10T20.chk_T20.Checked)
         Assert.Equal(300000D, frmT10T20.txt_CapAssT20.Value)
         Assert.Equal(200000D, frmT10T20.txt_DMA_CapAss.Value)
@@ -108,9 +108,7 @@ Public Class T10T20Tests
             .chk_Prt_Couv.Checked = True
             .chk_Prt_SommaireTaux.Checked = True
         End With
-        Dim sPdf As String = NouveauPdf(Sub() Assert.Empty(Boites.Repondre(Sub() frmT10T20.cmd_Print.PerformClick())))
-        Dim sTexte As String = TextePdf(sPdf)
-        Assert.Contains(sNom, sTexte)
+        Dim sTexte As String = TextePdf(NouveauPdf(Sub() Assert.Empty(Boites.Repondre(Sub() frmT10T20.cmd_Print.PerformClick())), sNom))
         Assert.Contains(FORMATER_Dollar_AvecCenne(Arrondir(600 * TauxVie("TV10R", 33, "M", "N", "03")) + 75D), sTexte)
         ' Renewal at 43, 53 ...: the rate for 10 and 20 years since issue.
         For Each iDuree As Integer In {10, 20}
@@ -183,9 +181,11 @@ Public Class T10T20Tests
         Assert.Equal(75D, Rapport().T10T20_FraisAdminAnnuel)
         Assert.Equal(6.75D, Rapport().T10T20_FraisAdminMens)
 
+        ' Both plans: the fee is charged once in the total.
         Cocher(frmT10T20.chk_T20) : Saisir(frmT10T20.txt_CapAssT20, "100000")
         Cocher(frmT10T20.chk_ExoPrimes, False)
-        Assert.Equal(75D, Rapport().T10T20_FraisAdminAnnuel)
+        Dim dVie As Decimal = Arrondir(100 * TauxVie("TV10R", 28, "F", "N", "02")) + Arrondir(100 * TauxVie("TV20R", 28, "F", "N", "02"))
+        Assert.Contains("Prime annuelle totale : " & FORMATER_Dollar_AvecCenne(dVie + 75D), frmT10T20.rtb_CalcPrimes.Text)
 
         ' The total (the default member) holds the fee with the premiums.
         Dim oTaux As CT10T20Taux = Taux10T20(eT10T20.T20, 28, 100000D)
@@ -199,12 +199,23 @@ Public Class T10T20Tests
 
 #Region "Helpers"
 
-    ' fMain's btn_CalcPrime for the product code Cd_T10T20, with a new client made in f_Client.
+    ' A new client made in f_Client, then fMain's btn_CalcPrime with it.
     Private Shared Function Ouvrir(ByVal frmPrincipal As fMain, ByVal sNom As String, ByVal iAge As Integer, Optional ByVal sSexe As String = "H") As Integer
         Dim iNoClient As Integer = CreerClient(sNom, "Test", Today.AddYears(-iAge).AddDays(-30), sSexe)
-        GetType(fMain).GetField("m_cd_ProdChoisi", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(frmPrincipal, "Cd_T10T20")
-        Assert.Empty(Boites.Repondre(Sub() frmPrincipal.btn_CalcPrime_Click(frmPrincipal.btn_CalcPrime, EventArgs.Empty)))
+        Assert.Empty(CalculerPrimes(frmPrincipal))
         Return iNoClient
+    End Function
+
+    ' fMain's btn_CalcPrime for the product code Cd_T10T20 (the combo does not offer it); the product the combo chose is put back after.
+    Private Shared Function CalculerPrimes(ByVal frmPrincipal As fMain) As List(Of String)
+        Dim oChamp As FieldInfo = GetType(fMain).GetField("m_cd_ProdChoisi", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Dim sProduit As Object = oChamp.GetValue(frmPrincipal)
+        oChamp.SetValue(frmPrincipal, "Cd_T10T20")
+        Try
+            Return Boites.Repondre(Sub() frmPrincipal.btn_CalcPrime_Click(frmPrincipal.btn_CalcPrime, EventArgs.Empty))
+        Finally
+            oChamp.SetValue(frmPrincipal, sProduit)
+        End Try
     End Function
 
     Private Shared Sub Cocher(ByVal chk As CheckBox, Optional ByVal bCoche As Boolean = True)
@@ -256,12 +267,11 @@ Public Class T10T20Tests
         End Try
     End Function
 
-    ' The PDF the action writes in the temp folder.
-    Private Shared Function NouveauPdf(ByVal oAction As Action) As String
-        Threading.Thread.Sleep(1100)
+    ' The T10/T20 PDF the action writes in the temp folder (others may write there too): the new one with the client's name.
+    Private Shared Function NouveauPdf(ByVal oAction As Action, ByVal sNom As String) As String
         Dim dtDebut As Date = Date.Now.AddSeconds(-1)
         oAction()
-        Return Directory.GetFiles(Path.GetTempPath, "TempVie_*.pdf").Single(Function(s) File.GetLastWriteTime(s) >= dtDebut)
+        Return Directory.GetFiles(Path.GetTempPath, "TempVie_*.pdf").Single(Function(s) File.GetLastWriteTime(s) >= dtDebut AndAlso TextePdf(s).Contains(sNom))
     End Function
 
     ' The PDF's text by pdftotext (poppler-utils), through the framework's own Process (IxnoDex has a stand-in by that name).
