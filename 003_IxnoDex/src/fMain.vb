@@ -248,8 +248,8 @@ Public Class fMain
             frmPaire = New F_Paire
           End If
           EtapeNo = "frmPaire.Show"
-          frmPaire.Show()
           frmPaire.MdiParent = Me
+          frmPaire.Show()
           frmPaire.BringToFront()
 
           hideForms(ShowForms.Paire)
@@ -273,8 +273,8 @@ Public Class fMain
 
           EtapeNo = "frmPage.Show"
 
-          frmPage.Show()
           frmPage.MdiParent = Me
+          frmPage.Show()
 
           frmPage.BringToFront()
 
@@ -294,9 +294,9 @@ Public Class fMain
 
           EtapeNo = "frmAssDette.Show"
 
-          frmAssDette.Show()
-
           frmAssDette.MdiParent = Me
+
+          frmAssDette.Show()
           frmAssDette.BringToFront()
 
           hideForms(ShowForms.AssurDette)
@@ -324,8 +324,8 @@ Public Class fMain
           ' Show.
           frmT10T20.INIT_CLIENT(m_c_LeClient)
 
-          frmT10T20.Show()
           frmT10T20.MdiParent = Me
+          frmT10T20.Show()
           frmT10T20.BringToFront()
 
           hideForms(ShowForms.T10T20)
@@ -919,8 +919,8 @@ Public Class fMain
     Try
       SuspendLayout()
       Etape = "Show Soumission multiple "
-      frmMulti.Show()
       frmMulti.MdiParent = Me
+      frmMulti.Show()
       frmMulti.BringToFront()
       hideForms(ShowForms.Multi)
     Catch ex As Exception
