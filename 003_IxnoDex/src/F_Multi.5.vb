@@ -513,6 +513,11 @@ Partial Public Class F_Multi
                 .m_cCALC = IIf(options.AssurDetteColumn = 1, frmSummary.AssurDetteCapital2Calcul10, frmSummary.AssurDetteCapital2CalculNiv)
             End If
             .AFFICHER_Client_Label()
+            ' La structure et la grille des primes du rapport sont celles de l'option choisie.
+            .m_b_Loading = True
+            .LOAD_CBO_StructPrimes()
+            .m_b_Loading = False
+            .AFFICHER_RTB()
             .m_b_Sec_Couv = frmPrintOptions.chk_Prt_Couv.Checked
             .m_b_Sec_SomaireTaux = frmPrintOptions.chk_Prt_Sommaire.Checked
             .m_b_Sec_ResumeProtect = frmPrintOptions.chk_Prt_Sommaire.Checked

@@ -190,17 +190,20 @@ Namespace Infragistics.Win.UltraWinTabControl
             ShowSelectedPage()
         End Sub
 
-        ''' <summary>Shows the selected tab's page; a page that loses the focus gives it to the tab control.</summary>
+        ''' <summary>
+        ''' Shows the selected tab's page; the other pages stay made but out of view, as the real control
+        ''' keeps them, so that their controls exist before the page is first shown. A page that loses the
+        ''' focus gives it to the tab control.
+        ''' </summary>
         Private Sub ShowSelectedPage()
             Dim page As UltraTabPageControl = If(m_Selected Is Nothing, Nothing, m_Selected.TabPage)
-            If page IsNot Nothing Then page.Visible = True
             For Each t As UltraTab In m_Tabs
                 If t.TabPage Is Nothing OrElse t.TabPage Is page Then Continue For
                 If t.TabPage.ContainsFocus Then Focus()
-                t.TabPage.Visible = False
             Next
             If SharedControlsPage IsNot Nothing Then SharedControlsPage.Visible = False
             PerformLayout()
+            If page IsNot Nothing Then page.BringToFront()
             Invalidate()
         End Sub
 
@@ -221,7 +224,9 @@ Namespace Infragistics.Win.UltraWinTabControl
             Next
             Dim page As New Rectangle(2, c_HeaderHeight + 2, Math.Max(0, Width - 4), Math.Max(0, Height - c_HeaderHeight - 4))
             For Each t As UltraTab In m_Tabs
-                If t.TabPage IsNot Nothing Then t.TabPage.Bounds = page
+                If t.TabPage Is Nothing Then Continue For
+                t.TabPage.Visible = True
+                t.TabPage.Bounds = If(t Is m_Selected, page, New Rectangle(-10000, -10000, page.Width, page.Height))
             Next
         End Sub
 
