@@ -882,11 +882,11 @@ Public Class fMain
 
           iClientCnt += 1
 
+          ' The client form is attached to this window before it is first shown, and initialized only on the first click.
+          If iClientCnt = 1 Then TelreNix.frmCli.MdiParent = Me
           TelreNix.frmCli.Show()
 
-          ' The client form is attached to this window and initialized only on the first click.
           If iClientCnt = 1 Then
-            TelreNix.frmCli.MdiParent = Me
             TelreNix.frmCli.INIT_FORME_Client()
           End If
 
