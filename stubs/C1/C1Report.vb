@@ -6,6 +6,7 @@
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.IO
+Imports System.Text.RegularExpressions
 
 Namespace C1.C1Report
 
@@ -90,13 +91,13 @@ Namespace C1.C1Report
         Friend Sub Composer(ByVal poMise As MiseEnPage, ByVal pbAvecEntete As Boolean)
             If pbAvecEntete AndAlso Sections.Header.Visible Then
                 For Each oChamp As Field In Sections.Header.Fields.m_lst_Champs
-                    oChamp.Composer(poMise)
+                    oChamp.Composer(poMise, Nothing)
                 Next
             End If
-            For Each oChamp As Field In Fields.m_lst_Champs
-                oChamp.Composer(poMise)
-            Next
             Dim dtLignes As DataTable = TryCast(DataSource.Recordset, DataTable)
+            For Each oChamp As Field In Fields.m_lst_Champs
+                oChamp.Composer(poMise, If(dtLignes Is Nothing OrElse dtLignes.Rows.Count = 0, Nothing, dtLignes.Rows(0)))
+            Next
             If dtLignes IsNot Nothing AndAlso dtLignes.Columns.Count > 0 Then
                 Dim sEntete(dtLignes.Columns.Count - 1) As String
                 For i As Integer = 0 To dtLignes.Columns.Count - 1
@@ -145,7 +146,7 @@ Namespace C1.C1Report
             End Set
         End Property
 
-        Friend Sub Composer(ByVal poMise As MiseEnPage)
+        Friend Sub Composer(ByVal poMise As MiseEnPage, ByVal poLigne As DataRow)
             If Not Visible Then Return
             If m_o_Sousrapport IsNot Nothing Then
                 If ForcePageBreak = ForcePageBreakEnum.Before Then poMise.SautDePage()
@@ -154,9 +155,27 @@ Namespace C1.C1Report
             ElseIf TypeOf Picture Is Image Then
                 poMise.AjouterImage(DirectCast(Picture, Image))
             ElseIf Text <> "" Then
-                poMise.AjouterTexte(Text)
+                poMise.AjouterTexte(Evaluer(Text, poLigne))
             End If
         End Sub
+
+        ' A text made only of quoted literals and [column] names joined by & is a report expression:
+        ' it is read with the values of the bound row.
+        Private Shared Function Evaluer(ByVal psTexte As String, ByVal poLigne As DataRow) As String
+            Const cJETON As String = "\s*(""(?:[^""]|"""")*""|\[[^\]]+\])\s*"
+            If poLigne Is Nothing OrElse Not psTexte.Contains("[") OrElse Not Regex.IsMatch(psTexte, "^" & cJETON & "(&" & cJETON & ")*$") Then Return psTexte
+            Dim sResultat As String = ""
+            For Each oJeton As Match In Regex.Matches(psTexte, cJETON)
+                Dim sJeton As String = oJeton.Groups(1).Value
+                If sJeton.StartsWith("[") Then
+                    Dim sColonne As String = sJeton.Substring(1, sJeton.Length - 2)
+                    If poLigne.Table.Columns.Contains(sColonne) Then sResultat &= Convert.ToString(poLigne(sColonne))
+                Else
+                    sResultat &= sJeton.Substring(1, sJeton.Length - 2).Replace("""""", """")
+                End If
+            Next
+            Return sResultat
+        End Function
     End Class
 
     Public Class Fields
