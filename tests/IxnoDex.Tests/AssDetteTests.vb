@@ -422,56 +422,6 @@ Public Class AssDetteTests
                           sPref & "_Periode_stb1 = ?", sPlan, iAge, sSexe, sFumeur, sClasse, sCarence, iPeriode)
     End Function
 
-    ' One value of LS_Taux_2_0 read through the program's own database access.
-    Private Shared Function LireValeur(ByVal sSql As String, ByVal ParamArray oValeurs() As Object) As Decimal
-        Dim tCnn As Type = GetType(F_AssDette).Assembly.GetType("System.Data.OleDb.OleDbConnection")
-        Dim oCnn As Object = Activator.CreateInstance(tCnn, New Object() {GET_ConnectString_MDB(1)})
-        oCnn.Open()
-        Try
-            Dim oCmd As Object = oCnn.CreateCommand()
-            oCmd.CommandText = sSql
-            For Each oValeur As Object In oValeurs
-                oCmd.Parameters.AddWithValue("?", oValeur)
-            Next
-            Return CDec(oCmd.ExecuteScalar())
-        Finally
-            oCnn.Close()
-        End Try
-    End Function
-
-    ' The PDF files the action writes in the temp folder.
-    Private Shared Function NouveauxPdf(ByVal oAction As Action) As List(Of String)
-        Threading.Thread.Sleep(1100)
-        Dim dtDebut As Date = Date.Now.AddSeconds(-1)
-        oAction()
-        Return Directory.GetFiles(Path.GetTempPath, "*.pdf").Where(Function(s) File.GetLastWriteTime(s) >= dtDebut).ToList
-    End Function
-
-    Private Shared Function Pages(ByVal sFichier As String) As Integer
-        Return PdfReader.Open(sFichier, PdfDocumentOpenMode.Import).PageCount
-    End Function
-
-    Private Shared Function TextePdf(ByVal sFichier As String) As String
-        Dim oDoc As PdfDocument = PdfReader.Open(sFichier, PdfDocumentOpenMode.Import)
-        Dim sb As New Text.StringBuilder
-        For i As Integer = 0 To oDoc.PageCount - 1
-            LireTexte(ContentReader.ReadContent(oDoc.Pages(i)), sb)
-        Next
-        Return sb.ToString
-    End Function
-
-    Private Shared Sub LireTexte(ByVal poSequence As CSequence, ByVal sb As Text.StringBuilder)
-        For Each oObjet As CObject In poSequence
-            If TypeOf oObjet Is CString Then
-                sb.Append(DirectCast(oObjet, CString).Value).Append(" ")
-            ElseIf TypeOf oObjet Is COperator Then
-                LireTexte(DirectCast(oObjet, COperator).Operands, sb)
-            ElseIf TypeOf oObjet Is CSequence Then
-                LireTexte(DirectCast(oObjet, CSequence), sb)
-            End If
-        Next
-    End Sub
-
 #End Region
 
 End Class

@@ -27,4 +27,22 @@ Public Module Boites
         Return lstTextes
     End Function
 
+    ''' <summary>Runs the action, closing each modal window it opens; their names and texts go to the list given.</summary>
+    Public Sub FermerModales(ByVal oAction As Action, Optional ByVal lstFermees As List(Of String) = Nothing)
+        Using t As New Timer With {.Interval = 300}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                       If f.Modal Then
+                                           Dim oTexte As FieldInfo = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                           If lstFermees IsNot Nothing Then lstFermees.Add(f.GetType.Name & If(oTexte Is Nothing, "", ": " & CStr(oTexte.GetValue(f))))
+                                           f.Close()
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            oAction()
+            Application.DoEvents()
+        End Using
+    End Sub
+
 End Module

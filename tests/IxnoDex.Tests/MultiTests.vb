@@ -106,27 +106,6 @@ Public Class MultiTests
         Return ArrondirMtDecimal_2decimalesT10T20(dPrimeAn * 0.09D) + ArrondirMtDecimal_2decimalesT10T20(oConfig.FraisAdminStandAlone * 0.09D)
     End Function
 
-    Private Shared Function TextePdf(ByVal sFichier As String) As String
-        Dim oDocument As PdfDocument = PdfReader.Open(sFichier, PdfDocumentOpenMode.Import)
-        Dim sb As New Text.StringBuilder
-        For i As Integer = 0 To oDocument.PageCount - 1
-            LireTexte(ContentReader.ReadContent(oDocument.Pages(i)), sb)
-        Next
-        Return sb.ToString
-    End Function
-
-    Private Shared Sub LireTexte(ByVal poSequence As CSequence, ByVal sb As Text.StringBuilder)
-        For Each oObjet As CObject In poSequence
-            If TypeOf oObjet Is CString Then
-                sb.Append(DirectCast(oObjet, CString).Value).Append(" ")
-            ElseIf TypeOf oObjet Is COperator Then
-                LireTexte(DirectCast(oObjet, COperator).Operands, sb)
-            ElseIf TypeOf oObjet Is CSequence Then
-                LireTexte(DirectCast(oObjet, CSequence), sb)
-            End If
-        Next
-    End Sub
-
     ''' <summary>The newest file of the temp folder with this prefix, written since dDepuis.</summary>
     Private Shared Function FichierTemp(ByVal sPrefixe As String, ByVal dDepuis As Date) As String
         Return New DirectoryInfo(Path.GetTempPath).GetFiles(sPrefixe & "*.pdf").Where(Function(f) f.LastWriteTime >= dDepuis) _

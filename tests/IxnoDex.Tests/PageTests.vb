@@ -564,60 +564,12 @@ Public Class PageTests
         Return LireValeur("SELECT PageN_TauxAu1erDec2010 FROM t_Page_RET_N_RetPrime WHERE PageN_NbOption = ?", iOption)
     End Function
 
-    ' One value of LS_Taux_2_0 read through the program's own database access.
-    Private Shared Function LireValeur(ByVal sSql As String, ByVal ParamArray oValeurs() As Object) As Decimal
-        Dim tCnn As Type = GetType(F_PAGE).Assembly.GetType("System.Data.OleDb.OleDbConnection")
-        Dim oCnn As Object = Activator.CreateInstance(tCnn, New Object() {GET_ConnectString_MDB(1)})
-        oCnn.Open()
-        Try
-            Dim oCmd As Object = oCnn.CreateCommand()
-            oCmd.CommandText = sSql
-            For Each oValeur As Object In oValeurs
-                oCmd.Parameters.AddWithValue("?", oValeur)
-            Next
-            Return CDec(oCmd.ExecuteScalar())
-        Finally
-            oCnn.Close()
-        End Try
-    End Function
-
     ' The saved quote of a client, read back through the form's adapter.
     Private Shared Function LireSoumission(ByVal frm As F_PAGE, ByVal iNoClient As Integer) As DSet_CL_Page_C.t_Client_PageDataTable
         Dim dt As New DSet_CL_Page_C.t_Client_PageDataTable
         frm.DA_CL_Page.SelectCommand.Parameters(0).Value = iNoClient
         frm.DA_CL_Page.Fill(dt)
         Return dt
-    End Function
-
-    ' Runs the action, closing what it opens modally (message boxes, the abridged T10/T20 summary)
-    ' and keeping the type name of each.
-    Private Shared Sub FermerModales(ByVal oAction As Action, ByVal lstFermees As List(Of String))
-        Using t As New Timer With {.Interval = 300}
-            AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                       If f.Modal Then
-                                           Dim oTexte As Reflection.FieldInfo = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                           If lstFermees IsNot Nothing Then lstFermees.Add(f.GetType.Name & If(oTexte Is Nothing, "", ": " & CStr(oTexte.GetValue(f))))
-                                           f.Close()
-                                       End If
-                                   Next
-                               End Sub
-            t.Start()
-            oAction()
-            Application.DoEvents()
-        End Using
-    End Sub
-
-    ' The PDF files the action writes in the temp folder.
-    Private Shared Function NouveauxPdf(ByVal oAction As Action) As List(Of String)
-        Threading.Thread.Sleep(1100)
-        Dim dtDebut As Date = Date.Now.AddSeconds(-1)
-        oAction()
-        Return Directory.GetFiles(Path.GetTempPath, "*.pdf").Where(Function(s) File.GetLastWriteTime(s) >= dtDebut).ToList
-    End Function
-
-    Private Shared Function Pages(ByVal sFichier As String) As Integer
-        Return PdfReader.Open(sFichier, PdfDocumentOpenMode.Import).PageCount
     End Function
 
     ' The images drawn in a PDF (XObjects of subtype Image on its pages).
@@ -633,27 +585,6 @@ Public Class PageTests
         Next
         Return iNb
     End Function
-
-    Private Shared Function TextePdf(ByVal sFichier As String) As String
-        Dim oDoc As PdfDocument = PdfReader.Open(sFichier, PdfDocumentOpenMode.Import)
-        Dim sb As New Text.StringBuilder
-        For i As Integer = 0 To oDoc.PageCount - 1
-            LireTexte(ContentReader.ReadContent(oDoc.Pages(i)), sb)
-        Next
-        Return sb.ToString
-    End Function
-
-    Private Shared Sub LireTexte(ByVal poSequence As CSequence, ByVal sb As Text.StringBuilder)
-        For Each oObjet As CObject In poSequence
-            If TypeOf oObjet Is CString Then
-                sb.Append(DirectCast(oObjet, CString).Value).Append(" ")
-            ElseIf TypeOf oObjet Is COperator Then
-                LireTexte(DirectCast(oObjet, COperator).Operands, sb)
-            ElseIf TypeOf oObjet Is CSequence Then
-                LireTexte(DirectCast(oObjet, CSequence), sb)
-            End If
-        Next
-    End Sub
 
 #End Region
 

@@ -51,28 +51,4 @@ Public Class ReportTests
         Assert.Equal(lstPage.Concat(lstT10T20), TextesPages(sFichFusion))
     End Sub
 
-    ' The text drawn on each page of a PDF, page after page.
-    Private Shared Function TextesPages(ByVal psFichier As String) As List(Of String)
-        Dim oDocument As PdfDocument = PdfReader.Open(psFichier, PdfDocumentOpenMode.Import)
-        Dim lstTextes As New List(Of String)
-        For i As Integer = 0 To oDocument.PageCount - 1
-            Dim sb As New Text.StringBuilder
-            LireTexte(ContentReader.ReadContent(oDocument.Pages(i)), sb)
-            lstTextes.Add(sb.ToString)
-        Next
-        Return lstTextes
-    End Function
-
-    Private Shared Sub LireTexte(ByVal poSequence As CSequence, ByVal sb As Text.StringBuilder)
-        For Each oObjet As CObject In poSequence
-            If TypeOf oObjet Is CString Then
-                sb.Append(DirectCast(oObjet, CString).Value).Append(" ")
-            ElseIf TypeOf oObjet Is COperator Then
-                LireTexte(DirectCast(oObjet, COperator).Operands, sb)
-            ElseIf TypeOf oObjet Is CSequence Then
-                LireTexte(DirectCast(oObjet, CSequence), sb)
-            End If
-        Next
-    End Sub
-
 End Class

@@ -248,25 +248,6 @@ Public Class T10T20Tests
         Return LireValeur("SELECT TAUX FROM " & sTable & " WHERE CD_PLAN = ? AND AGE = ? AND SEXE = ? AND FUMEUR = ?", sPlan, iAge, sSexe, sFumeur)
     End Function
 
-    ' One value of LS_Taux_2_0 read through the program's own database access.
-    Private Shared Function LireValeur(ByVal sSql As String, ByVal ParamArray oValeurs() As Object) As Decimal
-        Dim tCnn As Type = GetType(F_T10T20).Assembly.GetType("System.Data.OleDb.OleDbConnection")
-        Dim oCnn As Object = Activator.CreateInstance(tCnn, New Object() {GET_ConnectString_MDB(1)})
-        oCnn.Open()
-        Try
-            Dim oCmd As Object = oCnn.CreateCommand()
-            oCmd.CommandText = sSql
-            For Each oParam As Object In oValeurs
-                oCmd.Parameters.AddWithValue("?", oParam)
-            Next
-            Dim oValeur As Object = oCmd.ExecuteScalar()
-            Assert.NotNull(oValeur)
-            Return CDec(oValeur)
-        Finally
-            oCnn.Close()
-        End Try
-    End Function
-
     ' The T10/T20 PDF the action writes in the temp folder (others may write there too): the new one with the client's name.
     Private Shared Function NouveauPdf(ByVal oAction As Action, ByVal sNom As String) As String
         Dim dtDebut As Date = Date.Now.AddSeconds(-1)
