@@ -53,19 +53,6 @@ Partial Public Class F_AssDette
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Montre la description française ou anglaise d'une liste Desc_Fra / Code / Desc_Ang.
-    ''' </summary>
-    Private Sub AFFICHER_CBO_Langue(ByVal cbo As Infragistics.Win.UltraWinGrid.UltraCombo)
-        Dim bAng As Boolean = (g_s_Lang = g_c_ANG)
-        If cbo.DataSource Is Nothing Then Exit Sub
-        With cbo
-            .DisplayMember = IIf(bAng, "Desc_Ang", "Desc_Fra")
-            .DisplayLayout.Bands(0).Columns("Desc_Ang").Hidden = Not bAng
-            .DisplayLayout.Bands(0).Columns("Desc_Fra").Hidden = bAng
-        End With
-    End Sub
-
     '==============================================================
     ' Délais de carence des lignes 1 et 2 : la classe C (sans réassurance) commence à 60 jours.
     ' Les choix déjà faits sont remis, ou effacés s'ils ne sont plus offerts.

@@ -346,7 +346,7 @@ Partial Public Class F_PAGE
                                                                cbo_HOS_Hos_IndemJr, cbo_HOS_Remb_F_Protec, cbo_HOS_Deces_Indem, _
                                                                cbo_HOS_Mutil_Indem, cbo_HOS_Ass_Vie_Indem, cbo_HOS_Fracture_Indem, _
                                                                cbo_HOS_Fracture_Protec}
-                SET_CBO_Langue(oCbo)
+                AFFICHER_CBO_Langue(oCbo)
             Next
 
             If m_cClient_EC.No_Client > 0 Then AFFICHER_CLIENT_Label()
@@ -362,22 +362,6 @@ Partial Public Class F_PAGE
             m_b_Posting = bOldPosting
         End Try
 
-    End Sub
-
-    Private Sub SET_CBO_Langue(ByVal oCbo As UltraCombo)
-        With oCbo
-            If .DataSource Is Nothing Then Exit Sub
-            Select Case g_s_Lang
-                Case g_c_FRA
-                    .DisplayMember = "Desc_Fra"
-                    .DisplayLayout.Bands(0).Columns("Desc_Ang").Hidden = True
-                    .DisplayLayout.Bands(0).Columns("Desc_Fra").Hidden = False
-                Case g_c_ANG
-                    .DisplayMember = "Desc_Ang"
-                    .DisplayLayout.Bands(0).Columns("Desc_Ang").Hidden = False
-                    .DisplayLayout.Bands(0).Columns("Desc_Fra").Hidden = True
-            End Select
-        End With
     End Sub
 
 #End Region

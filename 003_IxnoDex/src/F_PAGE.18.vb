@@ -82,7 +82,7 @@ Partial Public Class F_PAGE
         With oCbo
             .DataSource = dt
             .ValueMember = "Code"
-            SET_CBO_Langue(oCbo)
+            AFFICHER_CBO_Langue(oCbo)
             .DisplayLayout.Bands(0).Columns("Desc_Fra").Width = .Width
             .DisplayLayout.Bands(0).Columns("Desc_Ang").Width = .Width
             .DisplayLayout.Bands(0).ColHeadersVisible = False

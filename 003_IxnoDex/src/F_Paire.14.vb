@@ -20,16 +20,7 @@ Partial Public Class F_Paire
             End With
             With Me.cbo_A_StrPrime
                 .DataSource = dt
-                Select Case g_s_Lang
-                    Case ("F")
-                        .DisplayMember = "Desc_Fra"
-                        .DisplayLayout.Bands(0).Columns("Desc_Ang").Hidden = True
-                        .DisplayLayout.Bands(0).Columns("Desc_Fra").Hidden = False
-                    Case ("A")
-                        .DisplayMember = "Desc_Ang"
-                        .DisplayLayout.Bands(0).Columns("Desc_Ang").Hidden = False
-                        .DisplayLayout.Bands(0).Columns("Desc_Fra").Hidden = True
-                End Select
+                AFFICHER_CBO_Langue(Me.cbo_A_StrPrime)
                 .ValueMember = "Code"
                 .DisplayLayout.Bands(0).Columns("Desc_Fra").Width = .Width
                 .DisplayLayout.Bands(0).Columns("Desc_Ang").Width = .Width
@@ -82,16 +73,7 @@ Partial Public Class F_Paire
                 End With
                 With A_Cbo_Periode(i)
                     .DataSource = dtPer.Copy
-                    Select Case g_s_Lang
-                        Case "F"
-                            .DisplayMember = "Desc_Fra"
-                            .DisplayLayout.Bands(0).Columns("Desc_Ang").Hidden = True
-                            .DisplayLayout.Bands(0).Columns("Desc_Fra").Hidden = False
-                        Case "A"
-                            .DisplayMember = "Desc_Ang"
-                            .DisplayLayout.Bands(0).Columns("Desc_Ang").Hidden = False
-                            .DisplayLayout.Bands(0).Columns("Desc_Fra").Hidden = True
-                    End Select
+                    AFFICHER_CBO_Langue(A_Cbo_Periode(i))
                     .ValueMember = "Code"
                     .DisplayLayout.Bands(0).Columns("Desc_Fra").Width = .Width
                     .DisplayLayout.Bands(0).Columns("Desc_Ang").Width = .Width
@@ -293,16 +275,7 @@ Partial Public Class F_Paire
     Private Sub CHARGER_A_CBO_Fra_Ang(ByVal cbo As UltraCombo, ByVal dt As DataTable, ByVal sValeur As String)
         With cbo
             .DataSource = dt
-            Select Case g_s_Lang
-                Case "F"
-                    .DisplayMember = "Desc_Fra"
-                    .DisplayLayout.Bands(0).Columns("Desc_Ang").Hidden = True
-                    .DisplayLayout.Bands(0).Columns("Desc_Fra").Hidden = False
-                Case "A"
-                    .DisplayMember = "Desc_Ang"
-                    .DisplayLayout.Bands(0).Columns("Desc_Ang").Hidden = False
-                    .DisplayLayout.Bands(0).Columns("Desc_Fra").Hidden = True
-            End Select
+            AFFICHER_CBO_Langue(cbo)
             .ValueMember = sValeur
             .DisplayLayout.Bands(0).Columns("Desc_Fra").Width = .Width
             .DisplayLayout.Bands(0).Columns("Desc_Ang").Width = .Width

@@ -447,6 +447,25 @@ ExitHere:
 
     End Function
 
+    ''' <summary>
+    ''' Shows a list with Desc_Fra and Desc_Ang columns in the current language.
+    ''' </summary>
+    Friend Sub AFFICHER_CBO_Langue(ByVal oCbo As Infragistics.Win.UltraWinGrid.UltraCombo)
+        With oCbo
+            If .DataSource Is Nothing Then Exit Sub
+            Select Case g_s_Lang
+                Case g_c_FRA
+                    .DisplayMember = "Desc_Fra"
+                    .DisplayLayout.Bands(0).Columns("Desc_Ang").Hidden = True
+                    .DisplayLayout.Bands(0).Columns("Desc_Fra").Hidden = False
+                Case g_c_ANG
+                    .DisplayMember = "Desc_Ang"
+                    .DisplayLayout.Bands(0).Columns("Desc_Ang").Hidden = False
+                    .DisplayLayout.Bands(0).Columns("Desc_Fra").Hidden = True
+            End Select
+        End With
+    End Sub
+
     Friend Function FORMATER_Dollar_PasCenne(ByVal Montant As Decimal) As String
 
 
