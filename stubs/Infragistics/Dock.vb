@@ -75,13 +75,7 @@ Namespace Infragistics.Win.UltraWinDock
     End Class
 
     Public Class DockablePanesCollection
-        Inherits System.Collections.ObjectModel.Collection(Of DockablePaneBase)
-
-        Public Sub AddRange(panes As DockablePaneBase())
-            For Each p As DockablePaneBase In panes
-                Add(p)
-            Next
-        End Sub
+        Inherits CollectionIG(Of DockablePaneBase)
     End Class
 
     Public Class DockAreaPane
@@ -94,15 +88,9 @@ Namespace Infragistics.Win.UltraWinDock
     End Class
 
     Public Class DockAreasCollection
-        Inherits System.Collections.ObjectModel.Collection(Of DockAreaPane)
+        Inherits CollectionIG(Of DockAreaPane)
 
         Friend Manager As UltraDockManager
-
-        Public Sub AddRange(areas As DockAreaPane())
-            For Each a As DockAreaPane In areas
-                Add(a)
-            Next
-        End Sub
 
         Protected Overrides Sub InsertItem(index As Integer, item As DockAreaPane)
             item.Manager = Manager

@@ -146,24 +146,13 @@ Namespace Infragistics.Win.UltraWinExplorerBar
     End Class
 
     Public Class ItemsCollection
-        Inherits System.Collections.ObjectModel.Collection(Of UltraExplorerBarItem)
+        Inherits CollectionParCle(Of UltraExplorerBarItem)
 
         Friend Group As UltraExplorerBarGroup
 
-        Default Public Overloads ReadOnly Property Item(key As String) As UltraExplorerBarItem
-            Get
-                For Each it As UltraExplorerBarItem In Me
-                    If String.Equals(it.Key, key, StringComparison.OrdinalIgnoreCase) Then Return it
-                Next
-                Throw New ArgumentException("Key not found: " & key, NameOf(key))
-            End Get
-        End Property
-
-        Public Sub AddRange(items As UltraExplorerBarItem())
-            For Each it As UltraExplorerBarItem In items
-                Add(it)
-            Next
-        End Sub
+        Protected Overrides Function Cle(item As UltraExplorerBarItem) As String
+            Return item.Key
+        End Function
 
         Protected Overrides Sub InsertItem(index As Integer, item As UltraExplorerBarItem)
             item.Group = Group
@@ -208,24 +197,13 @@ Namespace Infragistics.Win.UltraWinExplorerBar
     End Class
 
     Public Class GroupsCollection
-        Inherits System.Collections.ObjectModel.Collection(Of UltraExplorerBarGroup)
+        Inherits CollectionParCle(Of UltraExplorerBarGroup)
 
         Friend Bar As UltraExplorerBar
 
-        Default Public Overloads ReadOnly Property Item(key As String) As UltraExplorerBarGroup
-            Get
-                For Each g As UltraExplorerBarGroup In Me
-                    If String.Equals(g.Key, key, StringComparison.OrdinalIgnoreCase) Then Return g
-                Next
-                Throw New ArgumentException("Key not found: " & key, NameOf(key))
-            End Get
-        End Property
-
-        Public Sub AddRange(groups As UltraExplorerBarGroup())
-            For Each g As UltraExplorerBarGroup In groups
-                Add(g)
-            Next
-        End Sub
+        Protected Overrides Function Cle(item As UltraExplorerBarGroup) As String
+            Return item.Key
+        End Function
 
         Protected Overrides Sub InsertItem(index As Integer, item As UltraExplorerBarGroup)
             item.Bar = Bar

@@ -177,27 +177,15 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     Public Class ColumnsCollection
-        Inherits System.Collections.ObjectModel.Collection(Of UltraGridColumn)
+        Inherits CollectionParCle(Of UltraGridColumn)
 
         Friend Band As UltraGridBand
 
-        Default Public Overloads ReadOnly Property Item(key As String) As UltraGridColumn
-            Get
-                For Each c As UltraGridColumn In Me
-                    If String.Equals(c.Key, key, StringComparison.OrdinalIgnoreCase) Then Return c
-                Next
-                Throw New ArgumentException("Key not found: " & key, NameOf(key))
-            End Get
-        End Property
-
-        Friend Function Find(key As String) As UltraGridColumn
-            For Each c As UltraGridColumn In Me
-                If String.Equals(c.Key, key, StringComparison.OrdinalIgnoreCase) Then Return c
-            Next
-            Return Nothing
+        Protected Overrides Function Cle(item As UltraGridColumn) As String
+            Return item.Key
         End Function
 
-        Public Sub AddRange(columns As Object())
+        Public Overloads Sub AddRange(columns As Object())
             For Each c As UltraGridColumn In columns
                 Add(c)
             Next

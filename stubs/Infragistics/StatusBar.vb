@@ -52,15 +52,9 @@ Namespace Infragistics.Win.UltraWinStatusBar
     End Class
 
     Public Class UltraStatusPanelsCollection
-        Inherits System.Collections.ObjectModel.Collection(Of UltraStatusPanel)
+        Inherits CollectionIG(Of UltraStatusPanel)
 
         Friend Owner As UltraStatusBar
-
-        Public Sub AddRange(panels As UltraStatusPanel())
-            For Each p As UltraStatusPanel In panels
-                Add(p)
-            Next
-        End Sub
 
         Protected Overrides Sub InsertItem(index As Integer, item As UltraStatusPanel)
             item.Owner = Owner

@@ -110,24 +110,13 @@ Namespace Infragistics.Win.UltraWinTabControl
     End Class
 
     Public Class UltraTabsCollection
-        Inherits System.Collections.ObjectModel.Collection(Of UltraTab)
+        Inherits CollectionParCle(Of UltraTab)
 
         Friend Owner As UltraTabControl
 
-        Default Public Overloads ReadOnly Property Item(key As String) As UltraTab
-            Get
-                For Each t As UltraTab In Me
-                    If String.Equals(t.Key, key, StringComparison.OrdinalIgnoreCase) Then Return t
-                Next
-                Throw New ArgumentException("Key not found: " & key, NameOf(key))
-            End Get
-        End Property
-
-        Public Sub AddRange(tabs As UltraTab())
-            For Each t As UltraTab In tabs
-                Add(t)
-            Next
-        End Sub
+        Protected Overrides Function Cle(item As UltraTab) As String
+            Return item.Key
+        End Function
 
         Protected Overrides Sub InsertItem(index As Integer, item As UltraTab)
             item.Owner = Owner

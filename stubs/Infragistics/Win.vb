@@ -139,4 +139,37 @@ Namespace Infragistics.Win
         End Sub
     End Class
 
+    ''' <summary>The controls' collections: the designer adds their items as a range.</summary>
+    Public Class CollectionIG(Of T)
+        Inherits System.Collections.ObjectModel.Collection(Of T)
+
+        Public Sub AddRange(items As T())
+            For Each o As T In items
+                Add(o)
+            Next
+        End Sub
+    End Class
+
+    ''' <summary>A collection whose items are also found by their key, whatever its case.</summary>
+    Public MustInherit Class CollectionParCle(Of T As Class)
+        Inherits CollectionIG(Of T)
+
+        Protected MustOverride Function Cle(item As T) As String
+
+        Friend Function Find(key As String) As T
+            For Each o As T In Me
+                If String.Equals(Cle(o), key, StringComparison.OrdinalIgnoreCase) Then Return o
+            Next
+            Return Nothing
+        End Function
+
+        Default Public Overloads ReadOnly Property Item(key As String) As T
+            Get
+                Dim o As T = Find(key)
+                If o Is Nothing Then Throw New ArgumentException("Key not found: " & key, NameOf(key))
+                Return o
+            End Get
+        End Property
+    End Class
+
 End Namespace
