@@ -87,15 +87,9 @@ Partial Public Class F_Multi
 
     Private Sub SaveSelectedADClient(ByVal cnx As OleDbConnection, ByVal transaction As OleDbTransaction, _
                                      ByVal frmConfiguration As F_MultiConfig, ByVal frmSummary As F_MultiSummary)
-        Dim options As SelectedOptions = frmSummary.ClientSelectedOptions
-        Dim structPrime As String = ""
-
         If Not frmConfiguration.chk_AssurDette.Checked OrElse frmSummary.Client Is Nothing Then Exit Sub
         If frmSummary.Client.No_Client = 0 Then Exit Sub
-
-        If options.AssurDetteColumn = 1 Then structPrime = "C10"
-        If options.AssurDetteColumn = 2 Then structPrime = "A65"
-        If structPrime.Length > 0 Then structPrime = (options.AssurDetteRow + 1).ToString & "_" & structPrime
+        Dim structPrime As String = F_MultiConfig.StructPrimeChoisie(frmSummary.ClientSelectedOptions)
 
         Using command As OleDbCommand = cnx.CreateCommand()
             command.Transaction = transaction

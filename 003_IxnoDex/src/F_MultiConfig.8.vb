@@ -135,9 +135,29 @@ Partial Public Class F_MultiConfig
 
     End Function
 
-    Private Sub SaveAssurDetteRow(ByRef row As DataRow, ByVal ajout As Boolean)
+    ''' <summary>
+    ''' StructPrime combines column and row. For example, Age65 on the Secondary row gives
+    ''' "2_A65" and Targeted on Primary gives "1_C10". Column None gives "", and the row is
+    ''' then ignored.
+    ''' </summary>
+    Friend Shared Function StructPrimeChoisie(ByVal options As SelectedOptions) As String
         Dim vStruct As String = ""
+        If options.AssurDetteColumn = eBenefitOptionColumn.Targeted Then
+            vStruct = "C10"
+        ElseIf options.AssurDetteColumn = eBenefitOptionColumn.Age65 Then
+            vStruct = "A65"
+        End If
+        If vStruct.Length > 0 Then
+            If options.AssurDetteRow = eBenefitOptionRow.Primary Then
+                vStruct = "1_" & vStruct
+            ElseIf options.AssurDetteRow = eBenefitOptionRow.Secondary Then
+                vStruct = "2_" & vStruct
+            End If
+        End If
+        Return vStruct
+    End Function
 
+    Private Sub SaveAssurDetteRow(ByRef row As DataRow, ByVal ajout As Boolean)
         With row
             ' CInt throws if the client number is empty or not numeric.
             .Item("NoClient") = CInt(txtNoClient.Text)
@@ -151,22 +171,7 @@ Partial Public Class F_MultiConfig
             .Item("Classe") = UltraComboGetString(cbo_Classe, "Code")
             .Item("MtSalaireAnn") = txt_SalaireAnn.Value
 
-            ' StructPrime combines column and row. For example, Age65 on the Secondary row gives
-            ' "2_A65" and Targeted on Primary gives "1_C10". Column None gives "", and the row is
-            ' then ignored.
-            If mClientSelectedOptions.AssurDetteColumn = eBenefitOptionColumn.Targeted Then
-                vStruct = "C10"
-            ElseIf mClientSelectedOptions.AssurDetteColumn = eBenefitOptionColumn.Age65 Then
-                vStruct = "A65"
-            End If
-            If vStruct.Length > 0 Then
-                If mClientSelectedOptions.AssurDetteRow = eBenefitOptionRow.Primary Then
-                    vStruct = "1_" & vStruct
-                ElseIf mClientSelectedOptions.AssurDetteRow = eBenefitOptionRow.Secondary Then
-                    vStruct = "2_" & vStruct
-                End If
-            End If
-            .Item("StructPrime") = vStruct
+            .Item("StructPrime") = StructPrimeChoisie(mClientSelectedOptions)
             .Item("L1_MtInval") = txt_L1_Inval.Value
             .Item("L1_Carence") = UltraComboGetString(cbo_L1_Carence, "Code")
             .Item("L1_Car_Rang") = UltraComboGetInteger(cbo_L1_Carence, "Rang")
