@@ -36,16 +36,8 @@ Partial Public Class F_AssDette
                     .Rows.Add(New Object() {"  5 ans", g_c_Periode_05d, 2, "  5 years"})
                     .Rows.Add(New Object() {" Jusqu'à 65 ans", g_c_Periode_65d, 3, " To age 65"})
                 End With
-                With cbo
-                    .DataSource = dt
-                    .ValueMember = "Code"
-                    .DisplayLayout.Bands(0).Columns("Desc_Fra").Width = .Width
-                    .DisplayLayout.Bands(0).Columns("Desc_Ang").Width = .Width
-                    .DisplayLayout.Bands(0).ColHeadersVisible = False
-                    .DisplayLayout.Bands(0).Columns("Code").Hidden = True
-                    .DisplayLayout.Bands(0).Columns("Rang").Hidden = True
-                End With
-                AFFICHER_CBO_Langue(cbo)
+                CHARGER_CBO_Fra_Ang(cbo, dt, "Code")
+                cbo.DisplayLayout.Bands(0).Columns("Rang").Hidden = True
             Next
         Catch ex As Exception
             WriteErrLog(" Sub LOAD_CBO()", ex.Message)
@@ -115,15 +107,7 @@ Partial Public Class F_AssDette
                 If m_cClient_EC.Age_DA <= 50 Then .Rows.Add(New Object() {"10 ans", g_c_StructPrime_C10d, "10-year"})
                 .Rows.Add(New Object() {"Nivelée", g_c_StructPrime_A65d, "Level"})
             End With
-            With cbo_StrPrime
-                .DataSource = dt
-                .ValueMember = "Code"
-                .DisplayLayout.Bands(0).Columns("Desc_Fra").Width = .Width
-                .DisplayLayout.Bands(0).Columns("Desc_Ang").Width = .Width
-                .DisplayLayout.Bands(0).ColHeadersVisible = False
-                .DisplayLayout.Bands(0).Columns("Code").Hidden = True
-            End With
-            AFFICHER_CBO_Langue(cbo_StrPrime)
+            CHARGER_CBO_Fra_Ang(cbo_StrPrime, dt, "Code")
 
             ' La structure choisie est remise; si elle n'est plus offerte, la première la remplace
             cbo_StrPrime.Value = m_cProg_A.AD_StructPrime & ""
@@ -151,15 +135,7 @@ Partial Public Class F_AssDette
                     .Rows.Add(New Object() {" Jusqu'à 65 ans", g_c_Prof_Hab_65d, " To age 65"})
                 End If
             End With
-            With cbo_Prof_Hab
-                .DataSource = dt
-                .ValueMember = "Code"
-                .DisplayLayout.Bands(0).Columns("Desc_Fra").Width = .Width
-                .DisplayLayout.Bands(0).Columns("Desc_Ang").Width = .Width
-                .DisplayLayout.Bands(0).ColHeadersVisible = False
-                .DisplayLayout.Bands(0).Columns("Code").Hidden = True
-            End With
-            AFFICHER_CBO_Langue(cbo_Prof_Hab)
+            CHARGER_CBO_Fra_Ang(cbo_Prof_Hab, dt, "Code")
 
             cbo_Prof_Hab.Value = m_cProg_A.AD_GAR_Prof_Hab_CdDuree & ""
             If cbo_Prof_Hab.ActiveRow Is Nothing Then m_cProg_A.AD_GAR_Prof_Hab_CdDuree = ""

@@ -79,16 +79,8 @@ Partial Public Class F_PAGE
     ''' Lie une liste à sa table : description dans la langue en cours, code caché, sans en-tête.
     ''' </summary>
     Private Sub INIT_CBO_Page(ByVal oCbo As UltraCombo, ByVal dt As DataTable)
-        With oCbo
-            .DataSource = dt
-            .ValueMember = "Code"
-            AFFICHER_CBO_Langue(oCbo)
-            .DisplayLayout.Bands(0).Columns("Desc_Fra").Width = .Width
-            .DisplayLayout.Bands(0).Columns("Desc_Ang").Width = .Width
-            .DisplayLayout.Bands(0).ColHeadersVisible = False
-            .DisplayLayout.Bands(0).Columns("Code").Hidden = True
-            .Enabled = False
-        End With
+        CHARGER_CBO_Fra_Ang(oCbo, dt, "Code")
+        oCbo.Enabled = False
     End Sub
 
     Private Sub OUVRIR_CBO_Si_Vide(ByVal oCbo As UltraCombo, ByVal bGar_ON As Boolean)

@@ -104,7 +104,7 @@ Partial Public Class F_Paire
                 .Rows.Add({"  5 ans", g_c_A_Prof_Hab_05, "  5 years"})
                 .Rows.Add({" Jusqu'à 65 ans", g_c_A_Prof_Hab_65, " To age 65"})
             End With
-            CHARGER_A_CBO_Fra_Ang(cbo_A_Prof_Hab, dt, "Code")
+            CHARGER_CBO_Fra_Ang(cbo_A_Prof_Hab, dt, "Code")
         Catch ex As Exception
             MsgBox("Forme Paire" & vbCrLf & " Sub LOAD_A_CBO_Prof_Hab()" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
         End Try
@@ -122,7 +122,7 @@ Partial Public Class F_Paire
                     .Rows.Add({FORMATER_Dollar_PasCenne(iMt), CDec(iMt), FORMATER_Dollar_PasCenne(iMt)})
                 Next
             End With
-            CHARGER_A_CBO_Fra_Ang(cbo_A_DMA, dt, "Montant")
+            CHARGER_CBO_Fra_Ang(cbo_A_DMA, dt, "Montant")
         Catch ex As Exception
             MsgBox("Forme Paire" & vbCrLf & " Sub LOAD_A_CBO_DMA()" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
         End Try
@@ -141,7 +141,7 @@ Partial Public Class F_Paire
                     .Rows.Add({" 2 ans", g_c_A_InvalPartiel_2an, " 2 years"})
                 End If
             End With
-            CHARGER_A_CBO_Fra_Ang(cbo_A_Inval_Partiel, dt, "Code")
+            CHARGER_CBO_Fra_Ang(cbo_A_Inval_Partiel, dt, "Code")
             Application.DoEvents()
         Catch ex As Exception
             MsgBox("Forme Paire" & vbCrLf & " Sub LOAD_A_CBO_GAR_InvalPartiel()" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
@@ -163,7 +163,7 @@ Partial Public Class F_Paire
                     .Rows.Add(New Object() {c_s_cbo_Rdp65_fr, g_c_Rdp_65, c_s_cbo_Rdp65_en})
                 End If
             End With
-            CHARGER_A_CBO_Fra_Ang(cbo_A_Paire_Rdp, dt, "Code")
+            CHARGER_CBO_Fra_Ang(cbo_A_Paire_Rdp, dt, "Code")
             Application.DoEvents()
 
             m_b_A_Gar_REMB_10_Disp = (dt.Rows.Count <> 0)
@@ -263,26 +263,12 @@ Partial Public Class F_Paire
                 .Rows.Add({" 12 mois", g_c_C_FraisGeneraux_12m, " 12 months"})
                 .Rows.Add({" 24 mois", g_c_C_FraisGeneraux_24m, " 24 months"})
             End With
-            CHARGER_A_CBO_Fra_Ang(cbo_C_FGE_PeriodeIndemn, dt, "Code")
+            CHARGER_CBO_Fra_Ang(cbo_C_FGE_PeriodeIndemn, dt, "Code")
         Catch ex As Exception
             MsgBox("Forme Paire" & vbCrLf & " Sub LOAD_C_CBO_PeriodeIndemn()" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Binds a list with Desc_Fra and Desc_Ang columns, showing the column of the current language.
-    ''' </summary>
-    Private Sub CHARGER_A_CBO_Fra_Ang(ByVal cbo As UltraCombo, ByVal dt As DataTable, ByVal sValeur As String)
-        With cbo
-            .DataSource = dt
-            AFFICHER_CBO_Langue(cbo)
-            .ValueMember = sValeur
-            .DisplayLayout.Bands(0).Columns("Desc_Fra").Width = .Width
-            .DisplayLayout.Bands(0).Columns("Desc_Ang").Width = .Width
-            .DisplayLayout.Bands(0).ColHeadersVisible = False
-            .DisplayLayout.Bands(0).Columns(sValeur).Hidden = True
-        End With
-    End Sub
 #End Region
 
 #Region "Lignes du programme A"

@@ -466,6 +466,22 @@ ExitHere:
         End With
     End Sub
 
+    ''' <summary>
+    ''' Binds a list with Desc_Fra and Desc_Ang columns, showing the column of the current language,
+    ''' its value column hidden and no column headers.
+    ''' </summary>
+    Friend Sub CHARGER_CBO_Fra_Ang(ByVal oCbo As Infragistics.Win.UltraWinGrid.UltraCombo, ByVal dt As DataTable, ByVal sValeur As String)
+        With oCbo
+            .DataSource = dt
+            AFFICHER_CBO_Langue(oCbo)
+            .ValueMember = sValeur
+            .DisplayLayout.Bands(0).Columns("Desc_Fra").Width = .Width
+            .DisplayLayout.Bands(0).Columns("Desc_Ang").Width = .Width
+            .DisplayLayout.Bands(0).ColHeadersVisible = False
+            .DisplayLayout.Bands(0).Columns(sValeur).Hidden = True
+        End With
+    End Sub
+
     Friend Function FORMATER_Dollar_PasCenne(ByVal Montant As Decimal) As String
 
 
