@@ -255,15 +255,6 @@ Public Class T10T20Tests
         Return Directory.GetFiles(Path.GetTempPath, "TempVie_*.pdf").Single(Function(s) File.GetLastWriteTime(s) >= dtDebut AndAlso TextePdf(s).Contains(sNom))
     End Function
 
-    ' The PDF's text by pdftotext (poppler-utils), through the framework's own Process (IxnoDex has a stand-in by that name).
-    Private Shared Function TextePdf(ByVal sFichier As String) As String
-        Dim oInfo As New ProcessStartInfo("pdftotext", "-layout """ & sFichier & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Dim oProcessus As Object = GetType(ProcessStartInfo).Assembly.GetType("System.Diagnostics.Process").GetMethod("Start", {GetType(ProcessStartInfo)}).Invoke(Nothing, {oInfo})
-        Dim sTexte As String = oProcessus.StandardOutput.ReadToEnd
-        oProcessus.WaitForExit()
-        Return sTexte
-    End Function
-
 #End Region
 
 End Class
