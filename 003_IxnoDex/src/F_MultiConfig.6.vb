@@ -441,6 +441,7 @@ Partial Public Class F_MultiConfig
                     txt_VieCapAss2.Value = CDec(.Item("CapAss2"))
                     chk_DMA_Vie.Checked = CBool(.Item("DMA"))
                     chk_ExoPrimes_Vie.Checked = CBool(.Item("ExoPrimes"))
+                    cboRdpVie.Value = .Item("RetourPrimesOption").ToString
 
                     mClientSelectedOptions.VieRow = CInt(.Item("SelectLigne"))
                     mClientSelectedOptions.VieColumn = CInt(.Item("SelectColonne"))

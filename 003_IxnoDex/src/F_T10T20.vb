@@ -472,7 +472,8 @@ Partial Public Class F_T10T20
         Return sPdf
     End Function
 
-    Private Sub chk_T10_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chk_T10.CheckedChanged, chk_T20.CheckedChanged, chk_DMA.CheckedChanged, chk_ExoPrimes.CheckedChanged
+    Private Sub chk_T10_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chk_T10.CheckedChanged, chk_T20.CheckedChanged, chk_DMA.CheckedChanged, chk_ExoPrimes.CheckedChanged, _
+            chk_Comparatifs.CheckedChanged, txt_CapAssT10.LostFocus, txt_CapAssT20.LostFocus, txt_DMA_CapAss.LostFocus
         If m_b_Loading Then Exit Sub
         If Not chk_T10.Checked Then txt_CapAssT10.Reset()
         If Not chk_T20.Checked Then txt_CapAssT20.Reset()

@@ -47,6 +47,17 @@ Public Class MultiTests
         Assert.Empty(Boites.Repondre(Sub() cfg.cbo_Client.SelectedIndex = iIndex))
     End Sub
 
+    ''' <summary>A client made in f_Client and chosen in panel 1 of the multiple quote, term life checked.</summary>
+    Private Shared Function MultiVie(ByVal sNom As String, ByVal sPrenom As String, ByVal dNais As Date, Optional ByVal sSexe As String = "H") As F_Multi
+        Demarrer()
+        CreerClient(sNom, sPrenom, dNais, sSexe)
+        Dim frm As F_Multi = OuvrirMulti()
+        RetourConfiguration(frm)
+        ChoisirClient(Panneau(frm, 1), sNom, sPrenom)
+        Panneau(frm, 1).chk_Vie.Checked = True
+        Return frm
+    End Function
+
     Private Shared Function AllerAuSommaire(ByVal frm As F_Multi) As List(Of String)
         Return Boites.Repondre(Sub() frm.tab_Multi.SelectedTab = frm.tab_Multi.Tabs(1))
     End Function
@@ -256,6 +267,27 @@ Public Class MultiTests
     End Sub
 
     <Fact>
+    Public Sub Sauvegarde_RemboursementDePrimesVie_RevientAuRetour()
+        Dim sNom As String = NomUnique("Multrdp")
+        Dim frm As F_Multi = MultiVie(sNom, "Anne", Today.AddYears(-30).AddDays(-30), "F")
+        Dim cfg As F_MultiConfig = Panneau(frm, 1)
+        cfg.cboRdpVie.Value = "15"
+        Assert.Empty(AllerAuSommaire(frm))
+        Assert.Empty(Boites.Repondre(Sub() Sommaire(frm, 1).grdVie.CurrentCell = Sommaire(frm, 1).grdVie.Item(2, 1)))
+        Dim sTotal As String = Sommaire(frm, 1).lblMonthlyPrime.Text
+        Assert.Equal({"Mise à jour complétée avec succès."}, Boites.Repondre(Sub() frm.tbarBtnSave.PerformClick()))
+
+        ' Clear, the client chosen again: the refund row and its choice come back in the summary.
+        RetourConfiguration(frm)
+        cfg.btnClearClient.PerformClick()
+        ChoisirClient(cfg, sNom, "Anne")
+        Assert.Empty(AllerAuSommaire(frm))
+        Assert.Equal(sTotal, Sommaire(frm, 1).lblMonthlyPrime.Text)
+        RetourConfiguration(frm)
+        cfg.RefreshConfiguration()
+    End Sub
+
+    <Fact>
     Public Sub Impression_SommaireMultiSum_EtSoumissionsDetaillees()
         Dim o As New DeuxClients
         o.Choisir()
@@ -296,14 +328,8 @@ Public Class MultiTests
 
     <Fact>
     Public Sub Refus_CapitalHorsLimites_ClientSansDateDeNaissance()
-        Demarrer()
-        Dim sNom As String = NomUnique("Multrefus")
-        CreerClient(sNom, "Marc", #2/20/1975#)
-        Dim frm As F_Multi = OuvrirMulti()
-        RetourConfiguration(frm)
+        Dim frm As F_Multi = MultiVie(NomUnique("Multrefus"), "Marc", #2/20/1975#)
         Dim cfg As F_MultiConfig = Panneau(frm, 1)
-        ChoisirClient(cfg, sNom, "Marc")
-        cfg.chk_Vie.Checked = True
 
         cfg.txt_VieCapAss1.Text = "3 000 000"
         Quitter(cfg.txt_VieCapAss1)
@@ -394,14 +420,8 @@ Public Class MultiTests
     ''' </summary>
     <Fact>
     Public Sub Sommaire_PrimeSousLeMinimum_ND_NonChoisie()
-        Demarrer()
-        Dim sNom As String = NomUnique("Multenfant")
-        CreerClient(sNom, "Leo", Today.AddYears(-1).AddDays(-10))
-        Dim frm As F_Multi = OuvrirMulti()
-        RetourConfiguration(frm)
+        Dim frm As F_Multi = MultiVie(NomUnique("Multenfant"), "Leo", Today.AddYears(-1).AddDays(-10))
         Dim cfg As F_MultiConfig = Panneau(frm, 1)
-        ChoisirClient(cfg, sNom, "Leo")
-        cfg.chk_Vie.Checked = True
         cfg.txt_VieCapAss1.Text = "50000"
         Quitter(cfg.txt_VieCapAss1)
         Assert.Empty(AllerAuSommaire(frm))

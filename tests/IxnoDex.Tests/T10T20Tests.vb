@@ -142,6 +142,23 @@ Public Class T10T20Tests
         Assert.Null(ds.t_Client_T10T20.FindByT10T20_NoClient(iNoClient))
     End Sub
 
+    <Fact>
+    Public Sub Capital_SaisiEtQuitte_RecalculeLaPrime()
+        Ouvrir(Demarrer(), NomUnique("Bouchard"), 40)
+        Cocher(frmT10T20.chk_T10)
+        Saisir(frmT10T20.txt_CapAssT10, "250000")
+        Assert.Equal(Arrondir(250 * TauxVie("TV10R", 40, "M", "N", "02")), Rapport().T10T20_PrimeVieT10Annuel)
+    End Sub
+
+    <Fact>
+    Public Sub Comparatifs_Coche_MontreLesCapitaux()
+        Ouvrir(Demarrer(), NomUnique("Caron"), 40)
+        Cocher(frmT10T20.chk_T10) : Saisir(frmT10T20.txt_CapAssT10, "100000")
+        frmT10T20.tab_T10T20.Tabs("K_Impression").Selected = True
+        Cocher(frmT10T20.chk_Comparatifs)
+        Assert.True(frmT10T20.txt_CapAss1.Visible And frmT10T20.txt_CapAss3.Visible)
+    End Sub
+
 #End Region
 
 #Region "Rules"
@@ -222,10 +239,11 @@ Public Class T10T20Tests
         Assert.Empty(Boites.Repondre(Sub() chk.Checked = bCoche))
     End Sub
 
-    ' Typed in, then the box is left (its check on leaving runs).
+    ' Typed in, then the box is left (its check on leaving runs, then it loses the focus).
     Private Shared Sub Saisir(ByVal txt As LS_dotNetControls.MoneyTextBox, ByVal sMontant As String)
         txt.Text = sMontant
         GetType(Control).GetMethod("OnValidating", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(txt, {New CancelEventArgs})
+        GetType(Control).GetMethod("OnLostFocus", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(txt, {EventArgs.Empty})
     End Sub
 
     Private Shared Function Rapport() As C_T10T20Rap
