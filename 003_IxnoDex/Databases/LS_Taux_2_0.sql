@@ -306,10 +306,28 @@ CREATE TABLE t_CdRomConfig (ID INTEGER PRIMARY KEY, SommaireT10T20 BIT NOT NULL 
   CapAss2T10T20 INTEGER, CapAss3T10T20 INTEGER, FraisAdminStandAlone CURRENCY, FraisAdminComplementaire CURRENCY);
 INSERT INTO t_CdRomConfig VALUES (1, 0, 100000, 250000, 500000, 75, 40);
 
--- Barcode definitions (LS_Barcode): none, so the code is the bare header.
+-- Barcode definitions (LS_Barcode.EncodeBarcode) of the reports that draw one: P.A.G.E. (3), T10-T20 (10) and
+-- MG temporaire (11), encoding 1, application version 1.0.0. Each code holds the header, the client and the advisor
+-- (sub-definitions 1 to 3, dictionaries 1 to 3), then main fields of the product's info class.
 CREATE TABLE t_Enc_Definition (Enc_Sequence INTEGER, Enc_NomCtrlVar TEXT(50) COLLATE NOCASE,
   Enc_TypeCtrlVar TEXT(50) COLLATE NOCASE, Enc_SubDefinitionId INTEGER, Enc_Actif BIT NOT NULL DEFAULT 0,
   Enc_IdProduit INTEGER, Enc_VersionProduit TEXT(20) COLLATE NOCASE, Enc_VersionEnc INTEGER);
 CREATE TABLE t_Enc_SubDefinition (Enc_Sequence INTEGER, Enc_NomCtrlVar TEXT(50) COLLATE NOCASE,
   Enc_TypeCtrlVar TEXT(50) COLLATE NOCASE, Enc_SubDefinitionId INTEGER, Enc_Actif BIT NOT NULL DEFAULT 0,
   Enc_SubDescDictId INTEGER);
+INSERT INTO t_Enc_SubDefinition VALUES (1, 'Produit', 'string', 1, 1, 1), (2, 'VersionProduit', 'string', 1, 1, 1),
+  (3, 'VersionEnc', 'string', 1, 1, 1), (1, 'No_Client', 'integer', 2, 1, 2), (2, 'Nom', 'string', 2, 1, 2),
+  (3, 'Prenom', 'string', 2, 1, 2), (1, 'Code', 'string', 3, 1, 3);
+WITH p(id) AS (VALUES (3), (10), (11)),
+  d(seq, nom, typ, sub, prod) AS (VALUES (1, 'Entete', NULL, 1, NULL), (2, 'Client', NULL, 2, NULL),
+  (3, 'Representant', NULL, 3, NULL), (4, 'MG_Montant_1', 'decimal', NULL, 3),
+  (5, 'INV_B_MtInval_Acc_N_Integ', 'decimal', NULL, 3), (6, 'INV_E_MtInval_Mal_N_Integ', 'decimal', NULL, 3),
+  (7, 'HOS_J_Hosp_Indem_Jour', 'integer', NULL, 3), (8, 'HOS_L_Ass_Vie_Indem', 'integer', NULL, 3),
+  (9, 'Tot_Primes_An', 'decimal', NULL, 3), (4, 'T10T20_T10_CapAss', 'decimal', NULL, 10),
+  (5, 'T10T20_T15_CapAss', 'decimal', NULL, 10), (6, 'T10T20_T20_CapAss', 'decimal', NULL, 10),
+  (7, 'T10T20_T25_CapAss', 'decimal', NULL, 10), (8, 'T10T20_T30_CapAss', 'decimal', NULL, 10),
+  (9, 'T10T20_T80_CapAss', 'decimal', NULL, 10), (10, 'TotalSoumissionAnnuel', 'decimal', NULL, 10),
+  (4, 'T10_CapAss', 'decimal', NULL, 11), (5, 'T15_CapAss', 'decimal', NULL, 11), (6, 'T20_CapAss', 'decimal', NULL, 11),
+  (7, 'T25_CapAss', 'decimal', NULL, 11), (8, 'T30_CapAss', 'decimal', NULL, 11), (9, 'T75_CapAss', 'decimal', NULL, 11),
+  (10, 'TotalSoumissionAnnuel', 'decimal', NULL, 11))
+INSERT INTO t_Enc_Definition SELECT seq, nom, typ, sub, 1, id, '1.0.0', 1 FROM d, p WHERE prod IS NULL OR prod = id;

@@ -256,16 +256,23 @@ Public Class PageTests
     <Fact>
     Public Sub Imprimer_EcritPRI_AvecLeClientEtLesCodesQR()
         Dim frm As F_PAGE = NouvelleForme()
-        Assert.Empty(Ouvrir(frm, NouveauClient("Morin", "H", "Non", 38)))
+        Dim oClient As c_Client = NouveauClient("Morin", "H", "Non", 38)
+        Assert.Empty(Ouvrir(frm, oClient))
         SaisirSalaire(frm, "55000")
         SaisirLigneB(frm, "1000", 30, 60)
         Boites.Repondre(Sub() frm.chk_Prt_Couv.Checked = True)
+        ' As in the program, the version that EncodeBarcode looks up is IxnoDex's (1.0.0), not the test runner's.
+        GetType(ApplicationServices.ApplicationBase).GetField("m_AssemblyInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .SetValue(Global.IxnoDex.My.MyProject.Application, New ApplicationServices.AssemblyInfo(GetType(F_PAGE).Assembly))
 
         Dim lstBoites As New List(Of String)
         Dim lstPdf As List(Of String) = NouveauxPdf(Sub() FermerModales(Sub() frm.cmd_Print_Click(frm.cmd_Print, EventArgs.Empty), lstBoites))
         Dim sPrimes As String = lstPdf.Single(Function(s) Path.GetFileName(s).StartsWith("PRI_"))
         Assert.Contains("Morin", TextePdf(sPrimes))
-        Assert.True(Images(sPrimes) > 0)                      ' the summary's QR codes
+        ' The summary's QR codes, read back one after the other: the client and the total premium.
+        Dim sCodes As String = String.Concat(CodesQR(sPrimes))
+        Assert.Contains("|" & oClient.No_Client & "|Morin|Test|", sCodes)
+        Assert.Contains("|" & frm.m_cpc.Tot_Primes_An.ToString & "|", sCodes)
         Assert.False(frm.cmd_Print_Cancel.Visible)
         Assert.True(frm.tab_PAGE.Tabs("k_Inval").Enabled)
         frm.Dispose()
@@ -572,18 +579,22 @@ Public Class PageTests
         Return dt
     End Function
 
-    ' The images drawn in a PDF (XObjects of subtype Image on its pages).
-    Private Shared Function Images(ByVal sFichier As String) As Integer
-        Dim iNb As Integer = 0
+    ' The texts of the QR codes drawn in a PDF (XObjects of subtype Image, RGB as the report writes them), in order.
+    Private Shared Function CodesQR(ByVal sFichier As String) As List(Of String)
+        Dim lstCodes As New List(Of String)
         For Each oPage As PdfPage In PdfReader.Open(sFichier, PdfDocumentOpenMode.Import).Pages
             Dim oXObjets As PdfDictionary = oPage.Resources.Elements.GetDictionary("/XObject")
             If oXObjets Is Nothing Then Continue For
             For Each sCle As String In oXObjets.Elements.Keys
                 Dim oObjet As PdfDictionary = TryCast(oXObjets.Elements.GetObject(sCle), PdfDictionary)
-                If oObjet IsNot Nothing AndAlso oObjet.Elements.GetName("/Subtype") = "/Image" Then iNb += 1
+                If oObjet Is Nothing OrElse oObjet.Elements.GetName("/Subtype") <> "/Image" Then Continue For
+                Dim oSource As New ZXing.RGBLuminanceSource(oObjet.Stream.UnfilteredValue, oObjet.Elements.GetInteger("/Width"),
+                                                            oObjet.Elements.GetInteger("/Height"), ZXing.RGBLuminanceSource.BitmapFormat.RGB24)
+                Dim oCode As ZXing.Result = New ZXing.QrCode.QRCodeReader().decode(New ZXing.BinaryBitmap(New ZXing.Common.HybridBinarizer(oSource)))
+                lstCodes.Add(If(oCode Is Nothing, "", oCode.Text))
             Next
         Next
-        Return iNb
+        Return lstCodes
     End Function
 
 #End Region
