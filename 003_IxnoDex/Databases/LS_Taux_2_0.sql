@@ -134,15 +134,16 @@ CREATE VIEW t_Pair_C_VIH_Prof AS SELECT plan AS CVP_CdPlan, age AS CVP_Age, sexe
 CREATE VIEW t_Pair_C_GarAssurabil AS SELECT plan AS CGA_CdPlan, age AS CGA_Age, sexe AS CGA_CdSexe,
   fumeur AS CGA_CdFumeur, classe AS CGA_Classe_stb3, carence AS CGA_Carence_stb2, taux AS CGA_PrimeBase,
   periode AS CGA_Periode_stb1 FROM k_taux WHERE t = 'CGA';
--- Highest monthly benefit per class and age band (A and C alike), and per annual salary band of 10 000
+-- Highest monthly benefit per class and age band (program A), and per annual salary band of 10 000
 -- (the last one from 290 000 to 10 000 000): 5 % of the band's top, 3 % when taxable, less for classes B to 4A.
 CREATE TABLE t_Pair_Prest_Max_Classe (APM_CdClasse TEXT(2) COLLATE NOCASE, APM_NbAgeMin INTEGER, APM_NbAgeMax INTEGER,
   APM_MtPrestMaxClasse CURRENCY);
 WITH g(amin, amax, f) AS (VALUES (0, 44, 1.0), (45, 54, 0.8), (55, 120, 0.6))
 INSERT INTO t_Pair_Prest_Max_Classe SELECT c, amin, amax, round((6000 - 800 * k) * f) FROM k_classe, g;
+-- Program C's highest overhead amount per class and age band: 100 times A's, from 120 000 to 600 000.
 CREATE TABLE t_Pair_C_Max_Classe (CPM_CdClasse TEXT(2) COLLATE NOCASE, CPM_NbAgeMin INTEGER, CPM_NbAgeMax INTEGER,
   CPM_MtPrestMaxClasse CURRENCY);
-INSERT INTO t_Pair_C_Max_Classe SELECT * FROM t_Pair_Prest_Max_Classe;
+INSERT INTO t_Pair_C_Max_Classe SELECT APM_CdClasse, APM_NbAgeMin, APM_NbAgeMax, APM_MtPrestMaxClasse * 100 FROM t_Pair_Prest_Max_Classe;
 CREATE TABLE t_Pair_Prest_MAX_Salaire (PMS_NoRec INTEGER PRIMARY KEY, PMS_SalMin CURRENCY, PMS_SalMax CURRENCY,
   PMS_B_MtMax_Imp_N CURRENCY, PMS_B_MtMax_Imp_O CURRENCY, PMS_1A_MtMax_Imp_N CURRENCY, PMS_1A_MtMax_Imp_O CURRENCY,
   PMS_2A_MtMax_Imp_N CURRENCY, PMS_2A_MtMax_Imp_O CURRENCY, PMS_3A_MtMax_Imp_N CURRENCY, PMS_3A_MtMax_Imp_O CURRENCY,

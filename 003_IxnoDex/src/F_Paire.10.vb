@@ -276,8 +276,8 @@ Partial Public Class F_Paire
     Public Sub Rap_Lock_Nav(ByVal bLock As Boolean)
 
         Dim bEnabled As Boolean
-        ' Pass True to disable every listed tab and False to enable them again. Only these tab
-        ' headers are changed; other controls keep their state.
+        ' Pass True to disable every listed tab and False to enable them again. Besides these tab
+        ' headers, only the cancel button of program A changes: it is shown while printing.
         bEnabled = Not bLock
 
         Me.tab_Paire.Tabs("k_client").Enabled = bEnabled
@@ -294,6 +294,8 @@ Partial Public Class F_Paire
 
         Me.tab_C_Frais.Tabs("k_p_c_protection").Enabled = bEnabled
         Me.tab_C_Frais.Tabs("k_p_c_impression").Enabled = bEnabled
+
+        Me.cmd_Print_Cancel_A.Visible = bLock
 
     End Sub
 

@@ -488,6 +488,7 @@ Partial Public Class F_Paire
 
     Public Sub cmd_Surclasse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Surclasse.Click
         ' Opens the class panel; its OK and Cancel buttons close it.
+        Expand_GBox_Classe.Visible = True
         Expand_GBox_Classe.Expanded = Not Expand_GBox_Classe.Expanded
     End Sub
 

@@ -180,6 +180,7 @@ Partial Public Class F_Paire
 
             ' GET THE SOUMISSION
             GET_SOUMISSION_Paire()
+            initT10T20_PairA()
 
             rtb_CalcPrimes.Clear()
 

@@ -138,8 +138,8 @@ Public Class F_SOM_T10T20
         End If
     End Sub
     ''' <summary>
-    ''' Disposing the form closes it and releases its controls, so this instance cannot be shown
-    ''' again.
+    ''' Closing the form ends its ShowDialog and enables again the windows that the dialog had
+    ''' disabled.
     ''' </summary>
     Private Sub cmd_Continue_Click(ByVal sender As System.Object, _
                                    ByVal e As System.EventArgs) _
@@ -147,7 +147,7 @@ Public Class F_SOM_T10T20
         ' ====================================================================================================
         ' BUT: Ferme l'écran
         ' ====================================================================================================
-        Me.Dispose()
+        Me.Close()
     End Sub
 #End Region
 

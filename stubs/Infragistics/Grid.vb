@@ -592,7 +592,7 @@ Namespace Infragistics.Win.UltraWinGrid
                 Case UltraComboAction.FirstRow
                     If Items.Count > 0 Then SelectRow(CType(Items(0), UltraGridRow))
                 Case UltraComboAction.NextRow, UltraComboAction.NextItem
-                    Dim i As Integer = Items.IndexOf(m_ActiveRow) + 1
+                    Dim i As Integer = If(m_ActiveRow Is Nothing, 0, Items.IndexOf(m_ActiveRow) + 1)
                     If i < Items.Count Then SelectRow(CType(Items(i), UltraGridRow))
                 Case UltraComboAction.SelectAll
                     SelectAll()

@@ -223,6 +223,88 @@ Public Class PaireTests
         frm.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub GarantieAssurabiliteA_LaCocheOffreLaPremiereTranche()
+        Dim frm As F_Paire = OuvrirSoumissionA(NouveauClient("Lemieux", "H", "Non", 40))
+        frm.tab_Paire.Tabs("k_prog_a").Selected = True
+        frm.tab_A_Paire.Tabs("k_p_a_avenants").Selected = True
+
+        ' The tick focuses the list, which moves to its first row: 500 $.
+        Assert.Empty(Boites.Repondre(Sub() frm.chk_A_GarAssurabilite.Checked = True))
+        Assert.Equal(500D, ProgA(frm).A_GAR_GA_Mt)
+        frm.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ImprimerA_SommaireT10T20Continuer_LaFenetreResteUtilisable()
+        Dim frm As F_Paire = OuvrirSoumissionA(NouveauClient("Paquette", "F", "Non", 40))
+        frm.chk_T10T20_Abregee_PairA.Checked = True
+        Assert.Equal(2, ImprimerA_Sommaire(frm).Count)
+
+        ' The person goes on typing the holder's name.
+        frm.tab_Paire.Tabs("k_client").Selected = True
+        Assert.True(frm.txt_Titulaire.Focus())
+        frm.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub SommaireT10T20_CapitauxDuCdRomConfigPuisDeLaSoumission()
+        Dim oClient As c_Client = NouveauClient("Dubois", "H", "Non", 40)
+        Dim frm As F_Paire = OuvrirSoumissionA(oClient)
+        frm.chk_T10T20_Abregee_PairA.Checked = True
+        Dim lstSommaire As List(Of String) = ImprimerA_Sommaire(frm)
+        Assert.Equal(FORMATER_Dollar_PasCenne(LireValeur("SELECT CapAss1T10T20 FROM t_CdRomConfig")), lstSommaire(0))
+        Assert.NotEqual(FORMATER_Dollar_AvecCenne(0), lstSommaire(1))
+
+        ' A capital saved with the quote comes back with it.
+        frm.txt_CapAss1_PairA.Value = 300000D
+        Assert.Empty(Boites.Repondre(Sub() frm.tbarBtnSave_Click(frm.tbarBtnSave, EventArgs.Empty)))
+        Assert.Empty(Ouvrir(frm, NouveauClient("Roy", "F", "Oui", 42)))
+        Assert.Empty(Ouvrir(frm, oClient))
+        Assert.Equal(300000D, frm.txt_CapAss1_PairA.Value)
+        frm.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ImprimerA_AnnulerLImpressionMontrePendantLImpression()
+        Dim frm As F_Paire = OuvrirSoumissionA(NouveauClient("Nadeau", "H", "Non", 40))
+        Dim lstVisible As New List(Of Boolean)
+        AddHandler frm.cmd_Print_Cancel_A.VisibleChanged, Sub() lstVisible.Add(frm.cmd_Print_Cancel_A.Visible)
+        frm.tab_Paire.Tabs("k_prog_a").Selected = True
+        frm.tab_A_Paire.Tabs("k_p_a_impression").Selected = True
+
+        frm.chk_T10T20_Abregee_PairA.Checked = False
+        frm.cmd_Print_A_Click(frm.cmd_Print_A, EventArgs.Empty)
+        Assert.Equal({True, False}, lstVisible)
+        frm.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Reclassification_MontreLePanneauDesClasses()
+        Dim frm As F_Paire = OuvrirSoumissionA(NouveauClient("Girard", "F", "Non", 30))
+        frm.cmd_Surclasse_Click(frm.cmd_Surclasse, EventArgs.Empty)
+        Assert.True(frm.Expand_GBox_Classe.Visible And frm.Expand_GBox_Classe.Expanded)
+        frm.cmd_ClasseOK_Click(frm.cmd_ClasseOK, EventArgs.Empty)
+        Assert.False(frm.Expand_GBox_Classe.Expanded)
+        frm.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub GarantieAssurabiliteC_OfferteSelonLesFraisGeneraux()
+        Dim frm As F_Paire = OuvrirSoumissionA(NouveauClient("Leblanc", "H", "Non", 40))
+        frm.cbo_C_StrPrime.Value = "A65"
+
+        ' 2.5 times a small amount stays under 100 000 $: refused.
+        SaisirMontant(frm, frm.txt_C_FGE, AddressOf frm.txt_C_FGE_LostFocus, "2000")
+        Assert.Contains(Boites.Repondre(Sub() frm.chk_C_GarAssurabilite.Checked = True), Function(s) s.Contains("Garantie Assurabilité non disponible"))
+
+        ' 2.5 times 50 000 $ gives one tranche of 100 000 $.
+        SaisirMontant(frm, frm.txt_C_FGE, AddressOf frm.txt_C_FGE_LostFocus, "50000")
+        Assert.Empty(Boites.Repondre(Sub() frm.chk_C_GarAssurabilite.Checked = True))
+        Assert.Equal(1S, ProgA(frm).C_GAR_GA_Nb_Tranches)
+        frm.Dispose()
+    End Sub
+
 #End Region
 
 #Region "Rules"
@@ -355,6 +437,34 @@ Public Class PaireTests
                             cboPer.Value = sPeriode
                         End Sub)
     End Sub
+
+    ' A new form opened for the client with a quote: class 2A, salary 60 000, structure A65, line 1 of
+    ' 2 000 $ (30 days, to 65), its coverage to print.
+    Private Shared Function OuvrirSoumissionA(ByVal oClient As c_Client) As F_Paire
+        Dim frm As F_Paire = NouvelleForme()
+        Assert.Empty(Ouvrir(frm, oClient))
+        SaisirClient(frm, "2A", "60000")
+        SaisirStructureA(frm, "A65")
+        SaisirLigneA(frm, 1, "2000", "030", "65")
+        frm.chk_A_Prt_Couv.Checked = True
+        Return frm
+    End Function
+
+    ' Prints A; the T10-T20 summary it shows is answered by Continuer. Returns its first capital and T10 premium.
+    Private Shared Function ImprimerA_Sommaire(ByVal frm As F_Paire) As List(Of String)
+        Dim lstSommaire As New List(Of String)
+        Using t As New Timer With {.Interval = 300}
+            AddHandler t.Tick, Sub()
+                                   For Each f As F_SOM_T10T20 In Application.OpenForms.OfType(Of F_SOM_T10T20).ToList
+                                       lstSommaire.AddRange({f.lbl_Capital1.Text, f.lbl_T10_Cap1.Text})
+                                       f.cmd_Continue.PerformClick()
+                                   Next
+                               End Sub
+            t.Start()
+            Assert.Empty(Boites.Repondre(Sub() frm.cmd_Print_A_Click(frm.cmd_Print_A, EventArgs.Empty)))
+        End Using
+        Return lstSommaire
+    End Function
 
     Private Shared Function ProgA(ByVal frm As F_Paire) As cPaire_A
         Return CType(GetType(F_Paire).GetField("m_cProg_A", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frm), cPaire_A)
