@@ -414,13 +414,24 @@ Partial Public Class F_AssDette
     End Sub
 
     '==============================================================
-    ' Rapport T10T20 de la soumission d'assurance vie, quand elle est choisie. Retourne le PDF,
+    ' Rapport T10T20 de la soumission d'assurance vie, quand elle est choisie : l'abrégé montre le
+    ' sommaire des trois capitaux, le complet est validé et ses primes calculées. Retourne le PDF,
     ' ou "" sans rapport.
     '==============================================================
     Private Function RAP_T10T20_Main() As String
         Dim sFichier As String = ""
+        Dim sMsg As String = ""
         Dim resources As New System.ComponentModel.ComponentResourceManager(GetType(F_AssDette))
         Try
+            If chk_T10T20_Abregee.Checked Then MONTRER_T10T20_Abregee(m_cClient_EC, txt_CapAss1.Value, txt_CapAss2.Value, txt_CapAss3.Value)
+            If chk_T10T20_Complete.Checked Then
+                If Not FormulaireT10T20Valide(sMsg) Then
+                    MsgBox(coT10T20_Labels.SoumissionIncomplete & vbCrLf & vbCrLf & sMsg, MsgBoxStyle.Critical, coT10T20_Labels.ErreurUCASE)
+                    Return ""
+                End If
+                If Not CALC_T10T20_Complete(m_cT10T20Rap, m_cClient_EC, chk_T10.Checked, txt_CapAssT10.Value, chk_T20.Checked, txt_CapAssT20.Value, _
+                                            chk_exo_primes.Checked, chk_DMA.Checked, txt_DMA_CapAss.Value) Then Return ""
+            End If
             If Not (chk_T10T20_Complete.Checked Or (chk_T10T20_Abregee.Checked And m_b_Sec_Couv)) Then Return ""
             With m_cT10T20Rap
                 .Rap_Terminee = False

@@ -494,7 +494,8 @@ Partial Public Class F_AssDette
     End Sub
 
     '==============================================================
-    ' Indemnité d'une ligne : gardée, validée, puis la ligne est ouverte ou vidée et recalculée.
+    ' Indemnité d'une ligne : gardée, validée, puis la ligne est ouverte ou vidée; le total change,
+    ' donc toutes les lignes sont revalidées et recalculées.
     ' Le bloc 65 ans (lignes 1 et 2) et le bloc 100 ans (ligne 3) s'excluent.
     '==============================================================
     Sub txt_Lx_Inval_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_L1_Inval.LostFocus, txt_L2_Inval.LostFocus, _
@@ -547,11 +548,10 @@ Partial Public Class F_AssDette
                 If m_cProg_A.AD_L3_MtInval = 0 Then SET_GAR_Disp()
             End If
 
-            CALC_Solde_Disponible_Tot()
-            AFFICHER_MT_Max()
+            TRAITER_MAX_Tot()
             VERIF_LIGNE_Inval_Incomplete(iLigne)
             SET_SAVE_PRINT_SELON_ERR()
-            CALC_PRIME_INVALIDITE(iLigne)
+            CALC_TOUT()
         Catch ex As Exception
             WriteErrLog(" Sub txt_Lx_Inval_LostFocus()", ex.Message)
             MsgBox("Forme AssDette" & vbCrLf & " Sub txt_Lx_Inval_LostFocus()" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)

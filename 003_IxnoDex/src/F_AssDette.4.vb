@@ -159,6 +159,8 @@ Partial Public Class F_AssDette
             LOAD_CBO_StructPrimes()
 
             GET_SOUMISSION_AssDette()
+            CHARGER_T10T20_Connexe(C_T10T20Connexe.eConnexeParentType.AssurDette, m_cClient_EC.No_Client, chk_T10T20_Abregee, chk_T10T20_Complete, chk_T10, chk_T20, _
+                                   chk_exo_primes, chk_DMA, txt_CapAssT10, txt_CapAssT20, txt_DMA_CapAss, txt_CapAss1, txt_CapAss2, txt_CapAss3)
 
             rtb_CalcPrimes.Clear()
 

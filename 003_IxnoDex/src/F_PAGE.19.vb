@@ -448,83 +448,17 @@ Partial Public Class F_PAGE
 #Region "T10T20 - soumission complète et rapport"
 
     ''' <summary>
-    ''' Calcule les primes T10/T20 de la soumission complète dans m_cT10T20Rap. Faux quand la
-    ''' configuration ne se lit pas, que le formulaire est invalide ou qu'un calcul échoue.
+    ''' Calcule les primes T10/T20 de la soumission complète dans m_cT10T20Rap. Faux quand le
+    ''' formulaire est invalide, que la configuration ne se lit pas ou qu'un calcul échoue.
     ''' </summary>
     Private Function FaireT10T20Complete() As Boolean
-        Const sProcName As String = "FaireT10T20Complete"
-        Dim oTaux As New CT10T20Taux
-        Dim oDefSession As New C_CdRomConfig
-        Dim dFrais As Decimal
         Dim sMsg As String = ""
-        Dim bRetour As Boolean = True
-        Try
-            oDefSession.LoadConfig()
-            dFrais = oDefSession.FraisAdminStandAlone
-
-            If Not FormulaireT10T20Valide(sMsg) Then
-                MsgBox(coT10T20_Labels.SoumissionIncomplete & vbCrLf & vbCrLf & sMsg, MsgBoxStyle.Critical, coT10T20_Labels.ErreurUCASE)
-                Return False
-            End If
-            If txt_CapAssT10.Value = 0 And txt_CapAssT20.Value = 0 Then Return True
-
-            With oTaux
-                .DateNaiss = m_cClient_EC.DtNais
-                .AgeDA = m_cClient_EC.Age_DA
-                If m_cClient_EC.Sexe = "F" Then .Sexe = eSexe.Femme Else .Sexe = eSexe.Homme
-                .Fumeur = (UCase(m_cClient_EC.Fumeur) = "Oui")
-                .HasT10 = chk_T10.Checked
-                .HasT20 = chk_T20.Checked
-                m_cT10T20Rap.T10T20_Sexe = m_cClient_EC.Sexe
-                m_cT10T20Rap.T10T20_Age = .AgeDA
-                m_cT10T20Rap.T10T20_Fumeur = m_cClient_EC.Fumeur
-                m_cT10T20Rap.T10T20_T10 = chk_T10.Checked
-                m_cT10T20Rap.T10T20_T20 = chk_T20.Checked
-
-                ' Le frais administratif est porté une seule fois, par T20 quand les deux durées sont calculées
-                If chk_T10.Checked And txt_CapAssT10.Value <> 0 Then
-                    .T10T20 = eT10T20.T10
-                    .CapAss = txt_CapAssT10.Value
-                    .Exoneration = chk_exo_primes.Checked
-                    .DMA = chk_DMA.Checked
-                    .CapAssDMA = txt_DMA_CapAss.Value
-                    .Frais = IIf(chk_T20.Checked And txt_CapAssT20.Value <> 0, 0D, dFrais)
-                    .CalcPrimes(False)
-                    m_cT10T20Rap.T10T20_T10_CapAss = txt_CapAssT10.Value
-                    m_cT10T20Rap.T10T20_PrimeVieT10Annuel = .PrimeVie
-                    m_cT10T20Rap.T10T20_PrimeVieT10Mens = .PrimeVieMens
-                    m_cT10T20Rap.T10T20_PrimeExoT10Annuel = .PrimeExo
-                    m_cT10T20Rap.T10T20_PrimeExoT10Mens = .PrimeExoMens
-                End If
-                If chk_T20.Checked And txt_CapAssT20.Value <> 0 Then
-                    .T10T20 = eT10T20.T20
-                    .CapAss = txt_CapAssT20.Value
-                    .Exoneration = chk_exo_primes.Checked
-                    .DMA = chk_DMA.Checked
-                    .CapAssDMA = txt_DMA_CapAss.Value
-                    .Frais = dFrais
-                    .CalcPrimes(False)
-                    m_cT10T20Rap.T10T20_T20_CapAss = txt_CapAssT20.Value
-                    m_cT10T20Rap.T10T20_PrimeVieT20Annuel = .PrimeVie
-                    m_cT10T20Rap.T10T20_PrimeVieT20Mens = .PrimeVieMens
-                    m_cT10T20Rap.T10T20_PrimeExoT20Annuel = .PrimeExo
-                    m_cT10T20Rap.T10T20_PrimeExoT20Mens = .PrimeExoMens
-                End If
-                m_cT10T20Rap.T10T20_ExoPrimes = chk_exo_primes.Checked
-                m_cT10T20Rap.T10T20_DMA = chk_DMA.Checked
-                m_cT10T20Rap.T10T20_DMA_CapAss = txt_DMA_CapAss.Value
-                m_cT10T20Rap.T10T20_PrimeDMAMens = .PrimeDMAMens
-                m_cT10T20Rap.T10T20_PrimeDMAAnnuel = .PrimeDMA
-                m_cT10T20Rap.T10T20_FraisAdminAnnuel = .Frais
-                m_cT10T20Rap.T10T20_FraisAdminMens = .FraisMens
-            End With
-
-        Catch ex As Exception
-            bRetour = False
-            WriteErrLog(sProcName, ex.Message)
-            MsgBox("Forme P.A.G.E" & vbCrLf & sProcName & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
-        End Try
-        Return bRetour
+        If Not FormulaireT10T20Valide(sMsg) Then
+            MsgBox(coT10T20_Labels.SoumissionIncomplete & vbCrLf & vbCrLf & sMsg, MsgBoxStyle.Critical, coT10T20_Labels.ErreurUCASE)
+            Return False
+        End If
+        Return CALC_T10T20_Complete(m_cT10T20Rap, m_cClient_EC, chk_T10.Checked, txt_CapAssT10.Value, chk_T20.Checked, txt_CapAssT20.Value, _
+                                    chk_exo_primes.Checked, chk_DMA.Checked, txt_DMA_CapAss.Value)
     End Function
 
     ''' <summary>

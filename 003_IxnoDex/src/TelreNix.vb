@@ -983,5 +983,160 @@ ExitHere:
 
     End Function
 
+#Region "Avenant T10-T20 des soumissions ASSUR-DETTE et P.A.G.E."
+    ''' <summary>
+    ''' Remplit l'avenant T10-T20 d'une soumission à l'arrivée du client : la ligne que SaveT10T20 a
+    ''' écrite pour ce produit, sinon le sommaire abrégé selon la configuration et ses trois capitaux.
+    ''' Sans ligne, les autres cases sont décochées et les autres montants vidés.
+    ''' </summary>
+    Friend Sub CHARGER_T10T20_Connexe(ByVal eParent As C_T10T20Connexe.eConnexeParentType, ByVal iNoClient As Integer, _
+            ByVal chk_T10T20_Abregee As CheckBox, ByVal chk_T10T20_Complete As CheckBox, ByVal chk_T10 As CheckBox, ByVal chk_T20 As CheckBox, _
+            ByVal chk_exo_primes As CheckBox, ByVal chk_DMA As CheckBox, ByVal txt_CapAssT10 As BelneLin.MoneyTextBox, ByVal txt_CapAssT20 As BelneLin.MoneyTextBox, _
+            ByVal txt_DMA_CapAss As BelneLin.MoneyTextBox, ByVal txt_CapAss1 As BelneLin.MoneyTextBox, ByVal txt_CapAss2 As BelneLin.MoneyTextBox, _
+            ByVal txt_CapAss3 As BelneLin.MoneyTextBox)
+        Dim oT10T20 As New C_T10T20Connexe
+        Dim oDefSession As New C_CdRomConfig
+
+        oT10T20.T10T20_ConnexeParentType = eParent
+        oT10T20.T10T20_NoClient = iNoClient
+        If Not oT10T20.Load() Then
+            'on initialise les montants des tranches a partir du cdromconfig
+            oDefSession.LoadConfig()
+            If oDefSession.ForceSommaireT10T20 Then oT10T20.T10T20_TypeSoumission = C_T10T20Connexe.eTypeSoumission.Sommaire
+            oT10T20.T10T20_CapAss1 = oDefSession.T10T20_CAPASS1
+            oT10T20.T10T20_CapAss2 = oDefSession.T10T20_CAPASS2
+            oT10T20.T10T20_CapAss3 = oDefSession.T10T20_CAPASS3
+        End If
+        chk_T10T20_Abregee.Checked = (oT10T20.T10T20_TypeSoumission = C_T10T20Connexe.eTypeSoumission.Sommaire)
+        chk_T10T20_Complete.Checked = (oT10T20.T10T20_TypeSoumission = C_T10T20Connexe.eTypeSoumission.Complete)
+        chk_T10.Checked = oT10T20.T10T20_T10
+        txt_CapAssT10.Value = oT10T20.T10T20_T10_CapAss
+        chk_T20.Checked = oT10T20.T10T20_T20
+        txt_CapAssT20.Value = oT10T20.T10T20_T20_CapAss
+        chk_exo_primes.Checked = oT10T20.T10T20_ExoPrimes
+        chk_DMA.Checked = oT10T20.T10T20_DMA
+        txt_DMA_CapAss.Value = oT10T20.T10T20_DMA_CapAss
+        txt_CapAss1.Value = oT10T20.T10T20_CapAss1
+        txt_CapAss2.Value = oT10T20.T10T20_CapAss2
+        txt_CapAss3.Value = oT10T20.T10T20_CapAss3
+    End Sub
+
+    ''' <summary>
+    ''' Le sommaire T10-T20 abrégé (F_SOM_T10T20, modal) des trois capitaux pour le client.
+    ''' </summary>
+    Friend Sub MONTRER_T10T20_Abregee(ByVal oClient As c_Client, ByVal dCapAss1 As Decimal, ByVal dCapAss2 As Decimal, ByVal dCapAss3 As Decimal)
+        Const sProcName As String = "MONTRER_T10T20_Abregee"
+        Dim oSoumT10_20_A As F_SOM_T10T20
+        Try
+            oSoumT10_20_A = New F_SOM_T10T20
+            With oSoumT10_20_A
+                ' The short summary always goes out without premium waiver or DMA coverage,
+                ' whatever is checked on the calling form.
+                .Exoneration = False
+                .DMA = False
+                .CapAssDMA = 0
+                .CapAss1 = dCapAss1
+                .CapAss2 = dCapAss2
+                .CapAss3 = dCapAss3
+                .Prenom = oClient.Prenom.Trim
+                .Nom = oClient.Nom.Trim
+                .DateNaiss = oClient.DtNais
+                .AgeDA = oClient.Age_DA
+                If oClient.Sexe = "F" Then
+                    .Sexe = eSexe.Femme
+                Else
+                    .Sexe = eSexe.Homme
+                End If
+                ' Under Option Compare Text this test ignores case, so "OUI" matches "Oui"; any
+                ' other value means non-smoker.
+                If UCase(oClient.Fumeur) = "Oui" Then
+                    .Fumeur = True
+                Else
+                    .Fumeur = False
+                End If
+                .INIT_SCREEN()
+                .ShowDialog()
+            End With
+        Catch ex As Exception
+            WriteErrLog(sProcName, ex.Message)
+            MsgBox(cMOD_NAME & vbCrLf & sProcName & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Calcule dans oRap les primes T10/T20 de la soumission complète pour le client, avec le frais
+    ''' administratif du T10-T20 seul. Faux quand la configuration ne se lit pas ou qu'un calcul échoue.
+    ''' </summary>
+    Friend Function CALC_T10T20_Complete(ByVal oRap As C_T10T20Rap, ByVal oClient As c_Client, ByVal bT10 As Boolean, ByVal dCapAssT10 As Decimal, _
+            ByVal bT20 As Boolean, ByVal dCapAssT20 As Decimal, ByVal bExo As Boolean, ByVal bDMA As Boolean, ByVal dCapAssDMA As Decimal) As Boolean
+        Const sProcName As String = "CALC_T10T20_Complete"
+        Dim oTaux As New CT10T20Taux
+        Dim oDefSession As New C_CdRomConfig
+        Dim dFrais As Decimal
+        Dim bRetour As Boolean = True
+        Try
+            oDefSession.LoadConfig()
+            dFrais = oDefSession.FraisAdminStandAlone
+            If dCapAssT10 = 0 And dCapAssT20 = 0 Then Return True
+
+            With oTaux
+                .DateNaiss = oClient.DtNais
+                .AgeDA = oClient.Age_DA
+                If oClient.Sexe = "F" Then .Sexe = eSexe.Femme Else .Sexe = eSexe.Homme
+                .Fumeur = (UCase(oClient.Fumeur) = "Oui")
+                .HasT10 = bT10
+                .HasT20 = bT20
+                oRap.T10T20_Sexe = oClient.Sexe
+                oRap.T10T20_Age = .AgeDA
+                oRap.T10T20_Fumeur = oClient.Fumeur
+                oRap.T10T20_T10 = bT10
+                oRap.T10T20_T20 = bT20
+
+                ' Le frais administratif est porté une seule fois, par T20 quand les deux durées sont calculées
+                If bT10 And dCapAssT10 <> 0 Then
+                    .T10T20 = eT10T20.T10
+                    .CapAss = dCapAssT10
+                    .Exoneration = bExo
+                    .DMA = bDMA
+                    .CapAssDMA = dCapAssDMA
+                    .Frais = IIf(bT20 And dCapAssT20 <> 0, 0D, dFrais)
+                    .CalcPrimes(False)
+                    oRap.T10T20_T10_CapAss = dCapAssT10
+                    oRap.T10T20_PrimeVieT10Annuel = .PrimeVie
+                    oRap.T10T20_PrimeVieT10Mens = .PrimeVieMens
+                    oRap.T10T20_PrimeExoT10Annuel = .PrimeExo
+                    oRap.T10T20_PrimeExoT10Mens = .PrimeExoMens
+                End If
+                If bT20 And dCapAssT20 <> 0 Then
+                    .T10T20 = eT10T20.T20
+                    .CapAss = dCapAssT20
+                    .Exoneration = bExo
+                    .DMA = bDMA
+                    .CapAssDMA = dCapAssDMA
+                    .Frais = dFrais
+                    .CalcPrimes(False)
+                    oRap.T10T20_T20_CapAss = dCapAssT20
+                    oRap.T10T20_PrimeVieT20Annuel = .PrimeVie
+                    oRap.T10T20_PrimeVieT20Mens = .PrimeVieMens
+                    oRap.T10T20_PrimeExoT20Annuel = .PrimeExo
+                    oRap.T10T20_PrimeExoT20Mens = .PrimeExoMens
+                End If
+                oRap.T10T20_ExoPrimes = bExo
+                oRap.T10T20_DMA = bDMA
+                oRap.T10T20_DMA_CapAss = dCapAssDMA
+                oRap.T10T20_PrimeDMAMens = .PrimeDMAMens
+                oRap.T10T20_PrimeDMAAnnuel = .PrimeDMA
+                oRap.T10T20_FraisAdminAnnuel = .Frais
+                oRap.T10T20_FraisAdminMens = .FraisMens
+            End With
+
+        Catch ex As Exception
+            bRetour = False
+            WriteErrLog(sProcName, ex.Message)
+            MsgBox(cMOD_NAME & vbCrLf & sProcName & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
+        End Try
+        Return bRetour
+    End Function
+#End Region
 
 End Module

@@ -103,7 +103,7 @@ Public Class AssDetteTests
     End Sub
 
     <Fact>
-    Public Sub Sauvegarder_SoumissionEtAvenantT10T20Relus()
+    Public Sub Sauvegarder_SoumissionRelue()
         Dim frm As F_AssDette = NouvelleForme()
         Dim oClient As c_Client = NouveauClient("Lavoie", "F", "Non", 58)
         Assert.Empty(Ouvrir(frm, oClient))
@@ -114,9 +114,6 @@ Public Class AssDetteTests
         Assert.True(frm.gBox_Inval_100ans.Enabled)
         SaisirStructure(frm, "A65")
         SaisirMontant(frm.txt_L3_Inval, AddressOf frm.txt_Lx_Inval_LostFocus, "900")
-        frm.chk_T10T20_Complete.Checked = True
-        frm.chk_T10.Checked = True
-        frm.txt_CapAssT10.Value = 150000D
         Assert.Empty(Boites.Repondre(Sub() frm.tbarBtnSave_Click(frm.tbarBtnSave, EventArgs.Empty)))
 
         Dim dt As New DSet_Cl_AssDette_C.t_Client_AssDetteDataTable
@@ -137,17 +134,11 @@ Public Class AssDetteTests
             Assert.True(.ASDET_bProtPerso)
             Assert.True(.ASDET_bGar_CreanceConj)
         End With
-
-        Dim oT10T20 As New C_T10T20Connexe With {.T10T20_NoClient = oClient.No_Client, .T10T20_ConnexeParentType = C_T10T20Connexe.eConnexeParentType.AssurDette}
-        Assert.True(oT10T20.Load())
-        Assert.Equal(C_T10T20Connexe.eTypeSoumission.Sommaire, oT10T20.T10T20_TypeSoumission)
-        Assert.Equal(150000D, oT10T20.T10T20_T10_CapAss)
-        Assert.Equal("Lavoie inc.", oT10T20.T10T20_TitulaireNom)
         frm.Dispose()
     End Sub
 
     <Fact>
-    Public Sub Imprimer_SectionsChoisies_PdfFusionneAvecLeT10T20()
+    Public Sub Imprimer_SectionsChoisies_PdfDuClient()
         Dim frm As F_AssDette = NouvelleForme()
         Assert.Empty(Ouvrir(frm, NouveauClient("Fortin", "F", "Non", 33)))
         SaisirClient(frm, "1A", "70000")
@@ -157,8 +148,7 @@ Public Class AssDetteTests
         frm.chk_Prt_AltTableau.Checked = True
         Assert.True(frm.m_b_Sec_SomaireTaux)
 
-        ' The report alone.
-        frm.chk_T10T20_Abregee.Checked = False
+        ' No T10-T20 quote asked for: the report alone.
         Dim lstPdf As List(Of String) = NouveauxPdf(Sub() Boites.Repondre(Sub() frm.cmd_Print_A_Click(frm.cmd_Print_A, EventArgs.Empty)))
         Dim sPrimes As String = lstPdf.Single(Function(s) Path.GetFileName(s).StartsWith("PRI_"))
         Assert.DoesNotContain(lstPdf, Function(s) Path.GetFileName(s).StartsWith("SOU_"))
@@ -167,16 +157,71 @@ Public Class AssDetteTests
         Assert.Contains("Fortin", sTexte)
         Assert.Contains("Sommaire de la soumission", sTexte)
         Assert.Contains(FORMATER_Dollar_AvecCenne(frm.m_cCALC.AD__Tot_Primes_An), sTexte)
+        frm.Dispose()
+    End Sub
 
-        ' With the term life quote chosen, both reports are merged, in order.
-        frm.chk_T10T20_Complete.Checked = True
-        frm.chk_T10.Checked = True
-        frm.txt_CapAssT10.Value = 100000D
-        lstPdf = NouveauxPdf(Sub() Boites.Repondre(Sub() frm.cmd_Print_A_Click(frm.cmd_Print_A, EventArgs.Empty)))
+    <Fact>
+    Public Sub AvenantT10T20_AbregeSelonLaConfigOuLaSoumissionSauvee_MontreLeSommaire()
+        Dim frm As F_AssDette = NouvelleForme()
+        Dim oClient As c_Client = NouveauClient("Gauthier", "F", "Non", 40)
+        ' A new client: the abridged summary and its capitals as the configuration has them (seeded: not forced).
+        OuvrirSoumission(frm, oClient)
+        Assert.False(frm.chk_T10T20_Abregee.Checked)
+        Assert.Equal(100000D, frm.txt_CapAss1.Value)
+
+        ' Ticked as fMain's Parameters push does, saved: it comes back with the quote and printing shows the summary.
+        frm.chk_T10T20_Abregee.Checked = True
+        frm.txt_CapAss1.Value = 150000D
+        Assert.Empty(Boites.Repondre(Sub() frm.tbarBtnSave_Click(frm.tbarBtnSave, EventArgs.Empty)))
+        Assert.Empty(Ouvrir(frm, NouveauClient("Poirier", "H", "Non", 30)))
+        Assert.False(frm.chk_T10T20_Abregee.Checked)
+        Assert.Empty(Ouvrir(frm, oClient))
+        Assert.True(frm.chk_T10T20_Abregee.Checked)
+        Assert.Equal(150000D, frm.txt_CapAss1.Value)
+        Dim lstModales As New List(Of String)
+        FermerModales(Sub() frm.cmd_Print_A_Click(frm.cmd_Print_A, EventArgs.Empty), lstModales)
+        Assert.Equal({"F_SOM_T10T20"}, lstModales)
+        frm.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub AvenantT10T20_CompletSauve_PrimesCalculeesEtFusionnees()
+        Dim frm As F_AssDette = NouvelleForme()
+        Dim oClient As c_Client = NouveauClient("Fournier", "H", "Non", 40)
+        ' The client's saved complete T10-T20 quote: T10 150 000 $ and T20 100 000 $.
+        Call New C_T10T20Connexe With {.T10T20_NoClient = oClient.No_Client, .T10T20_ConnexeParentType = C_T10T20Connexe.eConnexeParentType.AssurDette,
+                                       .T10T20_TypeSoumission = C_T10T20Connexe.eTypeSoumission.Complete,
+                                       .T10T20_T10 = True, .T10T20_T10_CapAss = 150000D, .T10T20_T20 = True, .T10T20_T20_CapAss = 100000D}.Save()
+        OuvrirSoumission(frm, oClient)
+        Dim lstPdf As List(Of String) = NouveauxPdf(Sub() Assert.Empty(Boites.Repondre(Sub() frm.cmd_Print_A_Click(frm.cmd_Print_A, EventArgs.Empty))))
         Dim sFusion As String = lstPdf.Single(Function(s) Path.GetFileName(s).StartsWith("SOU_"))
-        sPrimes = lstPdf.Single(Function(s) Path.GetFileName(s).StartsWith("PRI_"))
+        Dim sPrimes As String = lstPdf.Single(Function(s) Path.GetFileName(s).StartsWith("PRI_"))
         Dim sT10T20 As String = lstPdf.Single(Function(s) Path.GetFileName(s).StartsWith("TempVie_"))
         Assert.Equal(Pages(sPrimes) + Pages(sT10T20), Pages(sFusion))
+        Dim sTexte As String = TextePdf(sT10T20)
+        ' Each term's annual premium: capital / 1000 x the seeded rate of its band (100 000 $ to 250 000 $).
+        Dim fnPrime As Func(Of String, Decimal, String) = Function(sPlan, dMilliers) FORMATER_Dollar_AvecCenne(ArrondirMtDecimal_2decimalesT10T20(dMilliers *
+            LireValeur("SELECT TAUX FROM t_t10t20vie WHERE CD_PLAN = ? AND AGE = 40 AND DUREE = 0 AND SEXE = 'M' AND FUMEUR = 'N' AND STB1 = '02'", sPlan)))
+        Assert.Contains(fnPrime("TV10R", 150), sTexte)
+        Assert.Contains(fnPrime("TV20R", 100), sTexte)
+        Assert.Contains(FORMATER_Dollar_AvecCenne(6.75D) & " " & FORMATER_Dollar_AvecCenne(75D), sTexte)     ' the administration fee
+        frm.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Indemnites_LigneCorrigee_LesAutresRevalideesEtRecalculees()
+        Dim frm As F_AssDette = NouvelleForme()
+        OuvrirSoumission(frm, NouveauClient("Gagne", "H", "Non", 40))
+        ' 2 600 $ on line 2, then line 1 is left again: the total is over the 3 000 $ maximum.
+        SaisirMontant(frm.txt_L2_Inval, AddressOf frm.txt_Lx_Inval_LostFocus, "2600")
+        SaisirMontant(frm.txt_L1_Inval, AddressOf frm.txt_Lx_Inval_LostFocus, "1500")
+        Assert.Equal(" Le total des indemnités dépasse le maximum de " & FORMATER_Dollar_PasCenne(3000D), frm.ErrProvider.GetError(frm.txt_L1_Inval))
+
+        ' Line 2 corrected to 800 $: line 1 is right again and priced.
+        SaisirLigne(frm, 2, "800", "030", "65")
+        Assert.Equal("", frm.ErrProvider.GetError(frm.txt_L1_Inval))
+        Assert.Equal(Regle(1500, Taux("t_AssDet_InvTotRen", "ITR", "DIA65", 40, "M", "N", "2A", "030", 65)), frm.m_cProg_A.AD_L1_MtPrimeInval_An)
+        Assert.True(frm.tbarBtnSave.Enabled)
         frm.Dispose()
     End Sub
 
@@ -366,6 +411,14 @@ Public Class AssDetteTests
                                    frm.INIT_CLIENT(oClient, False)
                                End Sub)
     End Function
+
+    ' The issue's quote: class 2A, 60 000 $ (3 000 $ maximum), level structure, line 1 of 1 500 $ 30/30 to 65.
+    Private Shared Sub OuvrirSoumission(ByVal frm As F_AssDette, ByVal oClient As c_Client)
+        Assert.Empty(Ouvrir(frm, oClient))
+        SaisirClient(frm, "2A", "60000")
+        SaisirStructure(frm, "A65")
+        SaisirLigne(frm, 1, "1500", "030", "65")
+    End Sub
 
     Private Shared Sub SaisirMontant(ByVal txt As TextBox, ByVal oSortie As EventHandler, ByVal sValeur As String)
         txt.Text = sValeur
