@@ -830,24 +830,5 @@ Exit_Sub:
 
     End Sub
 
-    Private Sub initT10T20_PairA()
-        Dim oT10T20Connexe As New C_T10T20Connexe
-        Dim oDefSession As New C_CdRomConfig
-
-        'Les montants des tranches de la soumission sauvegardée, sinon ceux du cdromconfig
-        oDefSession.LoadConfig()
-        oT10T20Connexe.T10T20_ConnexeParentType = C_T10T20Connexe.eConnexeParentType.PairA
-        oT10T20Connexe.T10T20_NoClient = m_cClient_EC.No_Client
-        If Not oT10T20Connexe.Load() Then
-            chk_T10T20_Abregee_PairA.Checked = oDefSession.ForceSommaireT10T20
-            oT10T20Connexe.T10T20_CapAss1 = oDefSession.T10T20_CAPASS1
-            oT10T20Connexe.T10T20_CapAss2 = oDefSession.T10T20_CAPASS2
-            oT10T20Connexe.T10T20_CapAss3 = oDefSession.T10T20_CAPASS3
-        End If
-        txt_CapAss1_PairA.Value = oT10T20Connexe.T10T20_CapAss1
-        txt_CapAss2_PairA.Value = oT10T20Connexe.T10T20_CapAss2
-        txt_CapAss3_PairA.Value = oT10T20Connexe.T10T20_CapAss3
-    End Sub
-
 
 End Class

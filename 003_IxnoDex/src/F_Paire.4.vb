@@ -180,7 +180,8 @@ Partial Public Class F_Paire
 
             ' GET THE SOUMISSION
             GET_SOUMISSION_Paire()
-            initT10T20_PairA()
+            CHARGER_T10T20_Connexe(C_T10T20Connexe.eConnexeParentType.PairA, m_cClient_EC.No_Client, chk_T10T20_Abregee_PairA, chk_T10T20_Complete_PairA, chk_T10_PairA, chk_T20_PairA, _
+                                   chk_exo_primes_PairA, chk_DMA_PairA, txt_CapAssT10_PairA, txt_CapAssT20_PairA, txt_DMA_CapAss_PairA, txt_CapAss1_PairA, txt_CapAss2_PairA, txt_CapAss3_PairA)
 
             rtb_CalcPrimes.Clear()
 

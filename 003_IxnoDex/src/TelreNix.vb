@@ -983,7 +983,7 @@ ExitHere:
 
     End Function
 
-#Region "Avenant T10-T20 des soumissions ASSUR-DETTE et P.A.G.E."
+#Region "Avenant T10-T20 des soumissions ASSUR-DETTE, P.A.G.E. et PAIRE A"
     ''' <summary>
     ''' Remplit l'avenant T10-T20 d'une soumission à l'arrivée du client : la ligne que SaveT10T20 a
     ''' écrite pour ce produit, sinon le sommaire abrégé selon la configuration et ses trois capitaux.
