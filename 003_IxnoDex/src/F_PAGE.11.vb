@@ -15,11 +15,47 @@ Partial Public Class F_PAGE
 #End Region
 
     Private Sub FaireT10T20Abregee()
-        ' The Tab moves focus off the control being edited and DoEvents lets its leave and
-        ' validation events run, so the amounts read below hold the latest entry.
-        SendKeys.Send("{TAB}")
-        Application.DoEvents()
-        MONTRER_T10T20_Abregee(m_cClient_EC, txt_CapAss1.Value, txt_CapAss2.Value, txt_CapAss3.Value)
+        Const sProcName As String = "FaireT10T20Abregee"
+        Dim oSoumT10_20_A As F_SOM_T10T20
+        Try
+            oSoumT10_20_A = New F_SOM_T10T20
+            ' The Tab moves focus off the control being edited and DoEvents lets its leave and
+            ' validation events run, so the amounts read below hold the latest entry.
+            SendKeys.Send("{TAB}")
+            Application.DoEvents()
+            With oSoumT10_20_A
+                ' The short summary always goes out without premium waiver or DMA coverage,
+                ' whatever is checked on this form.
+                .Exoneration = False
+                .DMA = False
+                .CapAssDMA = 0
+                .CapAss1 = txt_CapAss1.Value
+                .CapAss2 = txt_CapAss2.Value
+                .CapAss3 = txt_CapAss3.Value
+                .Prenom = m_cClient_EC.Prenom.Trim
+                .Nom = m_cClient_EC.Nom.Trim
+                .DateNaiss = m_cClient_EC.DtNais
+                .AgeDA = m_cClient_EC.Age_DA
+                If m_cClient_EC.Sexe = "F" Then
+                    .Sexe = eSexe.Femme
+                Else
+                    .Sexe = eSexe.Homme
+                End If
+                ' Under Option Compare Text this test ignores case, so "OUI" matches "Oui"; any
+                ' other value means non-smoker.
+                If UCase(m_cClient_EC.Fumeur) = "Oui" Then
+                    .Fumeur = True
+                Else
+                    .Fumeur = False
+                End If
+                .INIT_SCREEN()
+                .ShowDialog()
+            End With
+        Catch ex As Exception
+            WriteErrLog(sProcName, ex.Message)
+            MsgBox("Forme P.A.G.E" & vbCrLf & _
+                    sProcName & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
     Private Function ManageT10T20() As Boolean
@@ -238,6 +274,70 @@ Partial Public Class F_PAGE
         oT10T20.T10T20_CapAss2 = txt_CapAss2.Value
         oT10T20.T10T20_CapAss3 = txt_CapAss3.Value
         oT10T20.Save()
+    End Sub
+
+    Private Sub initT10T20()
+        Dim bExisteT10T20 As Boolean = False
+        Dim oT10T20 As C_T10T20Connexe
+
+        oT10T20 = New C_T10T20Connexe
+
+        'Init des controles de T10T20
+        emptyT10T20()
+
+        'Configuration du type de formule de T10T20 pour la page
+        oT10T20.T10T20_ConnexeParentType = C_T10T20Connexe.eConnexeParentType.Page
+        oT10T20.T10T20_NoClient = m_cpi.Cli_NoClient
+        bExisteT10T20 = oT10T20.Load()
+        If bExisteT10T20 Then
+
+            'Remplissage des informations de T10T20
+            Select Case oT10T20.T10T20_TypeSoumission
+                Case C_T10T20Connexe.eTypeSoumission.Complete : chk_T10T20_Complete.Checked = True
+                Case C_T10T20Connexe.eTypeSoumission.Sommaire : chk_T10T20_Abregee.Checked = True
+            End Select
+            chk_T10.Checked = oT10T20.T10T20_T10
+            txt_CapAssT10.Value = oT10T20.T10T20_T10_CapAss
+            chk_T20.Checked = oT10T20.T10T20_T20
+            txt_CapAssT20.Value = oT10T20.T10T20_T20_CapAss
+            chk_exo_primes.Checked = oT10T20.T10T20_ExoPrimes
+            chk_DMA.Checked = oT10T20.T10T20_DMA
+            txt_DMA_CapAss.Value = oT10T20.T10T20_DMA_CapAss
+            txt_CapAss1.Value = oT10T20.T10T20_CapAss1
+            txt_CapAss2.Value = oT10T20.T10T20_CapAss2
+            txt_CapAss3.Value = oT10T20.T10T20_CapAss3
+
+        Else
+            'on initialise les montants des tranches a partir du cdromconfig
+            Dim oDefSession As New C_CdRomConfig
+            oDefSession.LoadConfig()
+            chk_T10T20_Abregee.Checked = oDefSession.ForceSommaireT10T20
+            txt_CapAss1.Value = oDefSession.T10T20_CAPASS1
+            txt_CapAss2.Value = oDefSession.T10T20_CAPASS2
+            txt_CapAss3.Value = oDefSession.T10T20_CAPASS3
+        End If
+    End Sub
+
+    Private Sub emptyT10T20()
+        chk_T10T20_Abregee.Checked = False
+        chk_T10T20_Complete.Checked = False
+        txt_CapAss1.Value = 0
+        txt_CapAss1.Text = ""
+        txt_CapAss2.Value = 0
+        txt_CapAss2.Text = ""
+        txt_CapAss3.Value = 0
+        txt_CapAss3.Text = ""
+        chk_T10.Checked = False
+        txt_CapAssT10.Text = ""
+        txt_CapAssT10.Value = 0
+        chk_T20.Checked = False
+        txt_CapAssT20.Text = ""
+        txt_CapAssT20.Value = 0
+        chk_exo_primes.Checked = False
+        chk_DMA.Checked = False
+        txt_DMA_CapAss.Value = 0
+        txt_DMA_CapAss.Text = ""
+
     End Sub
 
     ''' <summary>

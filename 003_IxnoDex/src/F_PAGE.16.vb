@@ -464,8 +464,7 @@ Partial Public Class F_PAGE
             End If
 
             m_cpi.Cli_NoClient = m_cClient_EC.No_Client
-            CHARGER_T10T20_Connexe(C_T10T20Connexe.eConnexeParentType.Page, m_cpi.Cli_NoClient, chk_T10T20_Abregee, chk_T10T20_Complete, chk_T10, chk_T20, _
-                                   chk_exo_primes, chk_DMA, txt_CapAssT10, txt_CapAssT20, txt_DMA_CapAss, txt_CapAss1, txt_CapAss2, txt_CapAss3)
+            initT10T20()
 
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbNewLine & " Sub GET_SOUMISSION_Page()" & vbNewLine & ex.Message, MsgBoxStyle.Exclamation, g_TitreMsgBox)

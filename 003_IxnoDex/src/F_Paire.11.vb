@@ -411,11 +411,61 @@ Exit_Sub:
     ''' not touched.
     ''' </summary>
     Private Sub FaireT10T20Abregee_PairA()
-        ' Tab moves focus off the current control, and DoEvents lets that be processed before
-        ' the amounts are read below.
-        SendKeys.Send("{TAB}")
-        Application.DoEvents()
-        MONTRER_T10T20_Abregee(m_cClient_EC, txt_CapAss1_PairA.Value, txt_CapAss2_PairA.Value, txt_CapAss3_PairA.Value)
+        Const cSubName As String = "FaireT10T20Abregee_PairA"
+
+        Try
+
+            Dim oSOM_T10T20 As F_SOM_T10T20
+
+
+            oSOM_T10T20 = New F_SOM_T10T20
+            ' Tab moves focus off the current control, and DoEvents lets that be processed before
+            ' the amounts are read below.
+            SendKeys.Send("{TAB}")
+            Application.DoEvents()
+
+            'On doit prendre tous les paramètres par default pour les frais et les primes
+            'ainsi soit 3 alternatives seront calculées.
+
+
+            oSOM_T10T20.Exoneration = False
+            oSOM_T10T20.DMA = False
+            oSOM_T10T20.CapAssDMA = 0
+
+            oSOM_T10T20.CapAss1 = txt_CapAss1_PairA.Value
+            oSOM_T10T20.CapAss2 = txt_CapAss2_PairA.Value
+            oSOM_T10T20.CapAss3 = txt_CapAss3_PairA.Value
+
+            oSOM_T10T20.Prenom = m_cClient_EC.Prenom.Trim
+            oSOM_T10T20.Nom = m_cClient_EC.Nom.Trim
+
+            oSOM_T10T20.DateNaiss = m_cClient_EC.DtNais
+            oSOM_T10T20.AgeDA = m_cClient_EC.Age_DA
+            If m_cClient_EC.Sexe = "F" Then
+                oSOM_T10T20.Sexe = eSexe.Femme
+            Else
+                oSOM_T10T20.Sexe = eSexe.Homme
+            End If
+            ' Under Option Compare Text this equality ignores case, so any casing of "oui" in
+            ' Fumeur matches even though the left side is upper-cased.
+            If UCase(m_cClient_EC.Fumeur) = "Oui" Then
+                oSOM_T10T20.Fumeur = True
+            Else
+                oSOM_T10T20.Fumeur = False
+            End If
+            ' INIT_SCREEN runs only after every property is set; ShowDialog then blocks until the
+            ' summary is closed.
+            oSOM_T10T20.INIT_SCREEN()
+
+            oSOM_T10T20.ShowDialog()
+
+        Catch ex As Exception
+            WriteErrLog(cSubName, ex.Message)
+            MsgBox("Forme Paire" & vbCrLf _
+                   & cSubName & vbCrLf _
+                   & ex.Message, MsgBoxStyle.Exclamation)
+        End Try
+
     End Sub
 #End Region
 

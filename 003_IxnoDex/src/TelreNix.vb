@@ -983,9 +983,9 @@ ExitHere:
 
     End Function
 
-#Region "Avenant T10-T20 des soumissions ASSUR-DETTE, P.A.G.E. et PAIRE A"
+#Region "Avenant T10-T20 des soumissions ASSUR-DETTE, PAIRE A et P.A.G.E. (complète)"
     ''' <summary>
-    ''' Remplit l'avenant T10-T20 d'une soumission à l'arrivée du client : la ligne que SaveT10T20 a
+    ''' Remplit l'avenant T10-T20 d'ASSUR-DETTE ou de PAIRE A à l'arrivée du client : la ligne que SaveT10T20 a
     ''' écrite pour ce produit, sinon le sommaire abrégé selon la configuration et ses trois capitaux.
     ''' Sans ligne, les autres cases sont décochées et les autres montants vidés.
     ''' </summary>
@@ -1022,7 +1022,7 @@ ExitHere:
     End Sub
 
     ''' <summary>
-    ''' Le sommaire T10-T20 abrégé (F_SOM_T10T20, modal) des trois capitaux pour le client.
+    ''' Le sommaire T10-T20 abrégé (F_SOM_T10T20, modal) des trois capitaux pour le client d'ASSUR-DETTE.
     ''' </summary>
     Friend Sub MONTRER_T10T20_Abregee(ByVal oClient As c_Client, ByVal dCapAss1 As Decimal, ByVal dCapAss2 As Decimal, ByVal dCapAss3 As Decimal)
         Const sProcName As String = "MONTRER_T10T20_Abregee"
@@ -1064,7 +1064,7 @@ ExitHere:
     End Sub
 
     ''' <summary>
-    ''' Calcule dans oRap les primes T10/T20 de la soumission complète pour le client, avec le frais
+    ''' Calcule dans oRap les primes T10/T20 de la soumission complète d'ASSUR-DETTE ou de P.A.G.E., avec le frais
     ''' administratif du T10-T20 seul. Faux quand la configuration ne se lit pas ou qu'un calcul échoue.
     ''' </summary>
     Friend Function CALC_T10T20_Complete(ByVal oRap As C_T10T20Rap, ByVal oClient As c_Client, ByVal bT10 As Boolean, ByVal dCapAssT10 As Decimal, _
