@@ -23,15 +23,16 @@ Module Module1
         ' MsgBoxResult and DialogResult share numeric values, so Yes survives the cast.
         If result = DialogResult.Yes Then System.Diagnostics.Process.Start("http://get.adobe.com/reader/")
 
-        myProcess.StartInfo.UseShellExecute = False
+        myProcess.StartInfo.UseShellExecute = True
 
-        myProcess.StartInfo.RedirectStandardOutput = True
-        myProcess.StartInfo.RedirectStandardError = True
+        myProcess.StartInfo.RedirectStandardOutput = False
+        myProcess.StartInfo.RedirectStandardError = False
+        myProcess.StartInfo.FileName = "setup.exe"
 
         If Environment.OSVersion.Version.Major >= 6 Then
             myProcess.StartInfo.Verb = "runas"
         End If
-        System.Diagnostics.Process.Start("setup.exe")
+        myProcess.Start()
         myProcess.Close()
 
     End Sub
