@@ -628,7 +628,7 @@ Public Class CTempMgRap
                     ' With no flag set, the mention field is hidden rather than left with an empty
                     ' RTF block.
                     If sExigences_Mention.Length > 0 Then
-                        .Fields("lblExigencesMention").Text = "{\rtf1\par " & sExigences_Mention & " /par}"
+                        .Fields("lblExigencesMention").Text = "{\rtf1\par " & sExigences_Mention & " \par}"
                         .Fields("lblExigencesMention").Visible = True
                     Else
                         .Fields("lblExigencesMention").Visible = False
@@ -901,7 +901,7 @@ Public Class CTempMgRap
                 sExigences_Mention = Get_Definition_ExigencesSel(bCoverageExig_ECG, bCoverageExig_DA, bCoverageExig_FQ, bCoverageExig_RX, bRMatTraitP)
 
                 If sExigences_Mention.Length > 0 Then
-                    .Fields("lblExigencesMention").Text = "{\rtf1\par " & sExigences_Mention & " /par}"
+                    .Fields("lblExigencesMention").Text = "{\rtf1\par " & sExigences_Mention & " \par}"
                     .Fields("lblExigencesMention").Visible = True
                 Else
                     .Fields("lblExigencesMention").Visible = False
