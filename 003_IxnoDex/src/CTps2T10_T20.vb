@@ -675,8 +675,9 @@ Public Class CT10T20Taux
                 GetPrimeVie = (Me.CapAss / 1000D) * Convert.ToDecimal(oRowTaux.Item("TAUX"))
                 GetPrimeVie = ArrondirMtDecimal_2decimalesT10T20(GetPrimeVie)
             End While
+            oRowTaux.Close()
 
-            ' Any other error in this method only shows a message box and returns 0. Only "no row"
+            ' Any other error in this method is passed on to CalcPrimes. Only "no row"
             ' reaches CalcPrimes as NonAssurableException.
             If bHasValue = False Then
                 Throw New NonAssurableException("Aucune prime trouvé pour ->Sexe: " & Sexe & " ->Age: " & AgeDA & " ->Fumeur: " & Fumeur)
@@ -685,7 +686,7 @@ Public Class CT10T20Taux
         Catch ex As NonAssurableException
             Throw ex
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
 
     End Function
@@ -786,9 +787,10 @@ Public Class CT10T20Taux
                 'Ensuite, on a une première arrondie (au nickel) d'ou la fonction ArrondirMtDecimal  
                 GetPrimeDMA = ArrondirMtDecimal_2decimalesT10T20(GetPrimeDMA)
             End While
+            oRowTaux.Close()
 
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
 
     End Function
@@ -851,9 +853,10 @@ Public Class CT10T20Taux
                 'Ensuite, on a une première arrondie (au nickel) d'ou la fonction ArrondirMtDecimal  
                 GetPrimeExo = ArrondirMtDecimal_2decimalesT10T20(GetPrimeExo)
             End While
+            oRowTaux.Close()
 
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
 
     End Function
@@ -912,9 +915,10 @@ Public Class CT10T20Taux
                 GetPrimeRDP = Me.cnAccumulatedPremiums * (Convert.ToDecimal(oRowTaux.Item("TAUX")) / 100D)
                 GetPrimeRDP = ArrondirMtDecimal_2decimalesT10T20(GetPrimeRDP)
             End While
+            oRowTaux.Close()
 
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
 
     End Function
