@@ -313,7 +313,7 @@ Public Class C_T10T20Connexe
             cmd.Parameters.Add(oParam)
 
             oParam = New OleDb.OleDbParameter("@T10T20_TitulaireNom", OleDb.OleDbType.VarChar, 100)
-            oParam.Value = T10T20_TitulaireNom
+            oParam.Value = If(CObj(T10T20_TitulaireNom), DBNull.Value)
             cmd.Parameters.Add(oParam)
 
             oParam = New OleDb.OleDbParameter("@T10T20_Age", OleDb.OleDbType.Integer)
@@ -321,11 +321,11 @@ Public Class C_T10T20Connexe
             cmd.Parameters.Add(oParam)
 
             oParam = New OleDb.OleDbParameter("@T10T20_Sexe", OleDb.OleDbType.VarChar, 1)
-            oParam.Value = T10T20_Sexe
+            oParam.Value = If(CObj(T10T20_Sexe), DBNull.Value)
             cmd.Parameters.Add(oParam)
 
             oParam = New OleDb.OleDbParameter("@T10T20_Fumeur", OleDb.OleDbType.VarChar, 3)
-            oParam.Value = T10T20_Fumeur
+            oParam.Value = If(CObj(T10T20_Fumeur), DBNull.Value)
             cmd.Parameters.Add(oParam)
 
             oParam = New OleDb.OleDbParameter("@T10T20_T10", OleDb.OleDbType.Boolean)
@@ -474,7 +474,7 @@ Public Class C_T10T20Connexe
             cmd.Parameters.Add(oParam)
 
             oParam = New OleDb.OleDbParameter("@T10T20_TitulaireNom", OleDb.OleDbType.VarChar, 100)
-            oParam.Value = T10T20_TitulaireNom
+            oParam.Value = If(CObj(T10T20_TitulaireNom), DBNull.Value)
             cmd.Parameters.Add(oParam)
 
             oParam = New OleDb.OleDbParameter("@T10T20_Age", OleDb.OleDbType.Integer)
@@ -482,11 +482,11 @@ Public Class C_T10T20Connexe
             cmd.Parameters.Add(oParam)
 
             oParam = New OleDb.OleDbParameter("@T10T20_Sexe", OleDb.OleDbType.VarChar, 1)
-            oParam.Value = T10T20_Sexe
+            oParam.Value = If(CObj(T10T20_Sexe), DBNull.Value)
             cmd.Parameters.Add(oParam)
 
             oParam = New OleDb.OleDbParameter("@T10T20_Fumeur", OleDb.OleDbType.VarChar, 3)
-            oParam.Value = T10T20_Fumeur
+            oParam.Value = If(CObj(T10T20_Fumeur), DBNull.Value)
             cmd.Parameters.Add(oParam)
 
             oParam = New OleDb.OleDbParameter("@T10T20_T10", OleDb.OleDbType.Boolean)
