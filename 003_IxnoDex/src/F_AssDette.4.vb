@@ -338,6 +338,10 @@ Partial Public Class F_AssDette
             MsgBox("Forme AssDette" & vbCrLf & " Sub initializeAssurDette()" & vbCrLf & " Etape = " & sEtape & vbCrLf & " - Message : " & ex.Message _
                                               & " - Source : " & ex.Source & vbCrLf & " - Stack Trace : " & ex.StackTrace, MsgBoxStyle.Exclamation)
 
+        Finally
+            If desktop_dc <> 0 Then
+                ReleaseDC(desktop_win, desktop_dc)
+            End If
         End Try
 
         Try
@@ -388,7 +392,7 @@ Partial Public Class F_AssDette
             SousAssVie.Visible = False
 
 
-            ' Joint debt coverage is always on and cannot be changed by the user.
+            ' Joint debt coverage is on whenever it is allowed and cannot be changed by the user.
             chk_GarCreanceConjointe.Checked = True
             chk_GarCreanceConjointe.Enabled = False
 

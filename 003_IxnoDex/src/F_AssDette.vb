@@ -95,6 +95,7 @@ Partial Public Class F_AssDette
     ''' GetDC has to be given back with ReleaseDC, or the system runs short of them.
     ''' </summary>
     Private Declare Function GetDC Lib "user32" (ByVal hWnd As Int32) As Int32
+    Private Declare Function ReleaseDC Lib "user32" (ByVal hWnd As Int32, ByVal hDC As Int32) As Int32
     Private Const cMOD_NAME As String = "Forme AssDette"
 
     Private Const sPROD_ID As String = "1"
