@@ -521,10 +521,11 @@ Partial Public Class F_AssDette
             '-----------------------------
             If Not (m_cClient_EC.Age_DA < 18 Or m_cClient_EC.Age_DA > 59 _
                 Or chk_ProtCommercial.Checked Or chk_ProtMultiLogement.Checked) Then
+                chk_GarCreanceConjointe.Checked = True
                 Exit Sub
             End If
             '----------------------------
-            chk_GarCreanceConjointe.Checked = True
+            chk_GarCreanceConjointe.Checked = False
             chk_GarCreanceConjointe.Enabled = False
             With m_cProg_A
                 .AD_GAR_CreanceConj_ON = False

@@ -327,6 +327,11 @@ Public Class AssDetteTests
         Assert.True(frm.chk_GarAssurabilite.Enabled)
         Assert.True(frm.chk_GarCreanceConjointe.Checked)
         Assert.True(frm.m_cProg_A.AD_GAR_CreanceConj_ON)
+        ' Commercial protection takes the joint debt guarantee off, box and quote alike; it comes back after.
+        Boites.Repondre(Sub() frm.chk_ProtCommercial.Checked = True)
+        Assert.False(frm.chk_GarCreanceConjointe.Checked Or frm.m_cProg_A.AD_GAR_CreanceConj_ON)
+        Boites.Repondre(Sub() frm.chk_ProtCommercial.Checked = False)
+        Assert.True(frm.chk_GarCreanceConjointe.Checked And frm.m_cProg_A.AD_GAR_CreanceConj_L1_Prime_An > 0)
         Assert.Equal({"R15", "R65"}, Codes(frm.cbo_A_AD_Rdp))
         Assert.False(frm.gBox_Inval_100ans.Enabled)
 
@@ -348,6 +353,7 @@ Public Class AssDetteTests
         Assert.Empty(Codes(frm.cbo_A_AD_Rdp))
         Assert.False(frm.chk_Gar_Remb15.Enabled)
         Assert.False(frm.m_cProg_A.AD_GAR_CreanceConj_ON)
+        Assert.False(frm.chk_GarCreanceConjointe.Checked)
         Assert.False(frm.gBox_Inval_100ans.Enabled)
         frm.Dispose()
     End Sub
