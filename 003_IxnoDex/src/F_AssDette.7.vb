@@ -185,8 +185,8 @@ Partial Public Class F_AssDette
                     sRet = sRet & coT10T20_Labels.Le_montant_de_capital_assure & " " & psControlDisplayName & " " & coT10T20_Labels.Est_obligatoire & vbNewLine
                 Case LS_dotNetControls.MoneyTextBox.eValidationFailureCause.MontantHorsLimite
                     sRet = sRet & coT10T20_Labels.Le_montant_de_capital_assure & " " & psControlDisplayName & " " & _
-                        coT10T20_Labels.Doit_etre_compris_entre & " " & FORMATER_Dollar_PasCenne(CDec(txt_CapAss3.MinRange)) & " " & _
-                        coT10T20_Labels.Et & " " & FORMATER_Dollar_PasCenne(CDec(txt_CapAss3.MaxRange)) & vbNewLine
+                        coT10T20_Labels.Doit_etre_compris_entre & " " & FORMATER_Dollar_PasCenne(CDec(poMoneyTextBox.MinRange)) & " " & _
+                        coT10T20_Labels.Et & " " & FORMATER_Dollar_PasCenne(CDec(poMoneyTextBox.MaxRange)) & vbNewLine
             End Select
         Catch ex As Exception
             WriteErrLog(sThisFunctionName, ex.Message)
