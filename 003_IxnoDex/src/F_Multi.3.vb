@@ -320,9 +320,9 @@ Partial Public Class F_Multi
             mgClient.NbMaladies = "25M"
         End If
 
-        mgClient.TypeRegular = (frmConfiguration.cbo_CoverageType.Value Is "MG")
-        mgClient.TypeVie = (frmConfiguration.cbo_CoverageType.Value Is "MGV")
-        mgClient.TypeRDP = (frmConfiguration.cbo_CoverageType.Value Is "MGRDP")
+        mgClient.TypeRegular = (Convert.ToString(frmConfiguration.cbo_CoverageType.Value) = "MG")
+        mgClient.TypeVie = (Convert.ToString(frmConfiguration.cbo_CoverageType.Value) = "MGV")
+        mgClient.TypeRDP = (Convert.ToString(frmConfiguration.cbo_CoverageType.Value) = "MGRDP")
 
         mgClient.Exoneration = frmConfiguration.chk_ExoPrimes_Mg.Checked
 
