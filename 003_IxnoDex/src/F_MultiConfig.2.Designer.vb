@@ -573,7 +573,7 @@ Partial Class F_MultiConfig
         Me.lbl_Rdp_Vie.Location = New System.Drawing.Point(222, 86)
         Me.lbl_Rdp_Vie.Name = "lbl_Rdp_Vie"
         Me.lbl_Rdp_Vie.Size = New System.Drawing.Size(111, 20)
-        Me.lbl_Rdp_Vie.TabIndex = mAssurDetteMaximumAge
+        Me.lbl_Rdp_Vie.TabIndex = 59
         Me.lbl_Rdp_Vie.Text = "Retour de primes :"
         Me.lbl_Rdp_Vie.Visible = False
         '
@@ -595,7 +595,7 @@ Partial Class F_MultiConfig
         Appearance67.TextHAlign = Infragistics.Win.HAlign.Right
         Me.chk_ExoPrimes_Vie.Appearance = Appearance67
         Me.chk_ExoPrimes_Vie.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.chk_ExoPrimes_Vie.Location = New System.Drawing.Point(247, mAssurDetteMaximumAge)
+        Me.chk_ExoPrimes_Vie.Location = New System.Drawing.Point(247, 59)
         Me.chk_ExoPrimes_Vie.Name = "chk_ExoPrimes_Vie"
         Me.chk_ExoPrimes_Vie.Size = New System.Drawing.Size(177, 21)
         Me.chk_ExoPrimes_Vie.TabIndex = 4
