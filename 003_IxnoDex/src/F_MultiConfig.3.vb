@@ -553,7 +553,7 @@ Partial Public Class F_MultiConfig
   ''' Builds the sex list with both French and English descriptions and a language-neutral code.
   ''' Desc_Fra is shown at first; InitializeLanguage then switches to the active language.
   ''' </summary>
-  Private Sub LoadCboSex(ByVal etape As String)
+  Private Sub LoadCboSex(ByRef etape As String)
 
     ' Create Table 
     Dim dtTable As DataTable = New DataTable()
@@ -592,7 +592,7 @@ Partial Public Class F_MultiConfig
     End With
 
   End Sub
-  Private Sub LoadCboSmokeType(ByVal etape As String)
+  Private Sub LoadCboSmokeType(ByRef etape As String)
 
     Dim dtTable As DataTable
     dtTable = New DataTable()

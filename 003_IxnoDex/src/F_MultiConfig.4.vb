@@ -52,7 +52,7 @@ Partial Public Class F_MultiConfig
 
 #Region "Load"
 
-    Private Sub LoadCboOccupationalClass(ByVal etape As String)
+    Private Sub LoadCboOccupationalClass(ByRef etape As String)
         'Occupational class
         Dim dt_cbo_Class As New DataTable
         etape = " Load DataTable for occupational class "
@@ -77,7 +77,7 @@ Partial Public Class F_MultiConfig
         End With
     End Sub
 
-    Private Sub LoadCboCoverageType(ByVal etape As String)
+    Private Sub LoadCboCoverageType(ByRef etape As String)
 
         Dim dt_cbo_CoverageType As New DataTable
         etape = " Load DataTable for coverage type "
@@ -105,7 +105,7 @@ Partial Public Class F_MultiConfig
             .Value = "MG" 'By default is the code listed in Value member
         End With
     End Sub
-    Private Sub LoadCboWaitingPeriod(ByVal etape As String)
+    Private Sub LoadCboWaitingPeriod(ByRef etape As String)
         Dim dt_cbo_Carence As New DataTable
         Dim d30 As String = "  30/30"
         Dim d60 As String = "  60/60"
@@ -146,7 +146,7 @@ Partial Public Class F_MultiConfig
             .DisplayLayout.Bands(0).Columns(2).Hidden = True
         End With
     End Sub
-    Private Sub LoadCboBenefitPeriod(ByVal etape As String)
+    Private Sub LoadCboBenefitPeriod(ByRef etape As String)
         Dim dt_cbo_AssuranceDette As New DataTable
         etape = " Load DataTable for benefit period "
         With dt_cbo_AssuranceDette
@@ -188,7 +188,7 @@ Partial Public Class F_MultiConfig
             .DisplayLayout.Bands(0).Columns("Desc_Ang").Hidden = True
         End With
     End Sub
-    Private Sub LoadCboReturnOfPremium(ByVal etape As String)
+    Private Sub LoadCboReturnOfPremium(ByRef etape As String)
         Dim AgeClient As Integer
         Dim dt_cboRdpMg As New DataTable
         Dim dt_cboRdpVie As New DataTable
