@@ -115,7 +115,8 @@ Partial Public Class F_MultiConfig
             ' A new number has been issued but nothing is saved yet.
             mClientSauverOk = False
         Catch ex As Exception
-
+            WriteErrLog("Multi configuration form Sub NewClient() ", ex.Message)
+            MsgBox("Multi configuration form" & vbCrLf & " Sub NewClient() " & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
@@ -251,7 +252,7 @@ Partial Public Class F_MultiConfig
 
         If chk_MaladieGrave.Checked Then
             If clientAge < 18 Or clientAge > 60 Then
-                warningDisplayed = chk_ExoPrimes_Mg.Checked
+                warningDisplayed = warningDisplayed Or chk_ExoPrimes_Mg.Checked
                 chk_ExoPrimes_Mg.Checked = False
                 chk_ExoPrimes_Mg.Enabled = False
             Else
