@@ -393,7 +393,7 @@ Partial Public Class F_MultiConfig
         If ValideEmptyTextBox(txtPrenomClient) Then
             ErrorProvider.SetError(txtPrenomClient, "")
         Else
-            ErrorProvider.SetError(txtPrenomClient, mErrorLastName)
+            ErrorProvider.SetError(txtPrenomClient, mFirstNameRequired)
         End If
     End Sub
 
