@@ -378,7 +378,7 @@ Partial Class F_MultiConfig
         Me.lbl_Avenants_AD.Appearance = Appearance22
         Me.lbl_Avenants_AD.Location = New System.Drawing.Point(128, 12)
         Me.lbl_Avenants_AD.Name = "lbl_Avenants_AD"
-        Me.lbl_Avenants_AD.Size = New System.Drawing.Size(mMaladieGraveMaximumAge, 18)
+        Me.lbl_Avenants_AD.Size = New System.Drawing.Size(65, 18)
         Me.lbl_Avenants_AD.TabIndex = 1
         Me.lbl_Avenants_AD.Text = "Avenants :"
         '
