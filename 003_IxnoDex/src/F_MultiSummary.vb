@@ -1876,15 +1876,21 @@ Public Class F_MultiSummary
     ''' instead of pricing it again.
     ''' </summary>
     Private Sub grdVie_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdVie.SelectionChanged
-        CalculateSummary(mThisVieButtonWasSelected, False, False)
+        Dim qForceClear As Boolean = mThisVieButtonWasSelected
+        mThisVieButtonWasSelected = False
+        CalculateSummary(qForceClear, False, False)
     End Sub
 
     Private Sub grdMaladieGrave_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdMaladieGrave.SelectionChanged
-        CalculateSummary(False, mThisMgButtonWasSelected, False)
+        Dim qForceClear As Boolean = mThisMgButtonWasSelected
+        mThisMgButtonWasSelected = False
+        CalculateSummary(False, qForceClear, False)
     End Sub
 
     Private Sub grdAssurDette_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdAssurDette.SelectionChanged
-        CalculateSummary(False, False, mThisAdButtonWasSelected)
+        Dim qForceClear As Boolean = mThisAdButtonWasSelected
+        mThisAdButtonWasSelected = False
+        CalculateSummary(False, False, qForceClear)
     End Sub
 #End Region
 

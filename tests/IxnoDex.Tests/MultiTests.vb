@@ -442,6 +442,24 @@ Public Class MultiTests
         cfg.RefreshConfiguration()
     End Sub
 
+    ''' <summary>A press on the life option already chosen, then two other choices in turn: the last one is counted.</summary>
+    <Fact>
+    Public Sub Sommaire_PressionSurLeChoix_PuisAutresChoix_DernierCompte()
+        Dim frm As F_Multi = MultiVie(NomUnique("Multreclic"), "Eve", #4/2/1985#)
+        Assert.Empty(AllerAuSommaire(frm))
+        With Sommaire(frm, 1)
+            Assert.Empty(Boites.Repondre(Sub() .grdVie.CurrentCell = .grdVie.Item(1, 0)))
+            GetType(DataGridView).GetMethod("OnCellMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(.grdVie,
+                {New DataGridViewCellMouseEventArgs(1, 0, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))})
+            Boites.Repondre(Sub() .grdVie.CurrentCell = .grdVie.Item(2, 0))
+            Assert.Empty(Boites.Repondre(Sub() .grdVie.CurrentCell = .grdVie.Item(3, 0)))
+            Assert.Equal(3, .ClientSelectedOptions.VieColumn)
+            Assert.Equal(.grdVie.Item(3, 0).Value, .lblMonthlyPrime.Text)
+        End With
+        RetourConfiguration(frm)
+        Panneau(frm, 1).RefreshConfiguration()
+    End Sub
+
 #End Region
 
 End Class
