@@ -197,15 +197,15 @@ Partial Public Class F_PAGE
         Const sProcName As String = "F_T10T20.GetMoneyTextboxErrMessage"
         Try
 
-            ' Any other cause gives an empty string, and the range shown always comes from
-            ' txt_CapAss3.
+            ' Any other cause gives an empty string, and the range shown comes from the box
+            ' passed in.
             Select Case poMoneyTextBox.ValidationFailureCause
                 Case MoneyTextBox.eValidationFailureCause.FormatIncorrect
                     sMess &= coT10T20_Labels.Le_montant_de_capital_assure & " " & psControlDisplayName & " " & coT10T20_Labels.Saisie_est_invalide & vbCrLf
                 Case MoneyTextBox.eValidationFailureCause.Vide
                     sMess &= coT10T20_Labels.Le_montant_de_capital_assure & " " & psControlDisplayName & " " & coT10T20_Labels.Est_obligatoire & vbCrLf
                 Case MoneyTextBox.eValidationFailureCause.MontantHorsLimites
-                    sMess &= coT10T20_Labels.Le_montant_de_capital_assure & " " & psControlDisplayName & " " & coT10T20_Labels.Doit_etre_compris_entre & " " & FORMATER_Dollar_PasCenne(txt_CapAss3.MinRange) & " " & coT10T20_Labels.Et & " " & FORMATER_Dollar_PasCenne(txt_CapAss3.MaxRange) & vbCrLf
+                    sMess &= coT10T20_Labels.Le_montant_de_capital_assure & " " & psControlDisplayName & " " & coT10T20_Labels.Doit_etre_compris_entre & " " & FORMATER_Dollar_PasCenne(poMoneyTextBox.MinRange) & " " & coT10T20_Labels.Et & " " & FORMATER_Dollar_PasCenne(poMoneyTextBox.MaxRange) & vbCrLf
             End Select
 
         Catch ex As Exception
