@@ -68,6 +68,8 @@ Partial Public Class F_PAGE
                 bRapOK = .Traiter_Rap(C1R_Page)
             End With
 
+            If Not bRapOK Then Exit Sub
+
 
             Dim s_Path_doc_tmp As String
             Dim sFichTemp1 As String
@@ -114,6 +116,7 @@ Partial Public Class F_PAGE
 
         Catch ex As Exception
             MsgBox("Forme P.A.G.E" & vbNewLine & " Sub  RAP_1_Main()" & vbNewLine & " Etape =  sEtape" & " " & vbNewLine & ex.Message, MsgBoxStyle.Exclamation, g_TitreMsgBox)
+            m_cPageRap.Rap_Terminee = True
             Exit Sub
         Finally
             Me.Cursor = Cursors.Default
@@ -139,7 +142,7 @@ Partial Public Class F_PAGE
 
         End Select
 
-        ' Errors are shown and not rethrown, so RAP_1_Main carries on to Traiter_Rap even when the
+        ' Errors are passed on, so RAP_1_Main shows them and stops before Traiter_Rap when the
         ' template did not load.
         Try
             sRapNamePath = GET_PATH_RAP()
@@ -154,8 +157,7 @@ Partial Public Class F_PAGE
             Application.DoEvents()
 
         Catch ex As Exception
-            MsgBox("Forme P.A.G.E" & vbNewLine & " Sub RAP_2_Main_Init" & vbNewLine & " Etape =  sEtape" & " " & vbNewLine & ex.Message, MsgBoxStyle.Exclamation, g_TitreMsgBox)
-            Exit Sub
+            Throw
         End Try
 
     End Sub
