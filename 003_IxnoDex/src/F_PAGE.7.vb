@@ -338,7 +338,7 @@ Partial Public Class F_PAGE
             End If
 
             'JUST VAL PARAM IF AGE EXACT OR BIRTHDAY BETWEEN PREV & NEW BASE DATE
-            If Me.m_cpi.INV_E__GAR_Mal_N_Integ_ON = True And _
+            If Me.m_cpi.INV_Inv_Part_GAR_ON = True And _
                 Me.m_cClient_EC.Age_PPA <> N_Integ_age_N_Integ Then
                 b_Age_Chang = True
             Else
@@ -495,6 +495,8 @@ Partial Public Class F_PAGE
 
             GoTo Verif_Contenu_Erreur
         Catch ex As Exception
+            s_Err_Mess = Err_Salaire_Min_Max
+            i_nCountError += 1
             MsgBox("Forme P.A.G.E" & vbCrLf & _
                    " Sub  VALIDER_INV_D_Mt_Acc_60Plus()" & vbCrLf & _
                     " Etape =  sEtape " & vbCrLf & ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
