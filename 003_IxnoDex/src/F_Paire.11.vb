@@ -458,6 +458,7 @@ Exit_Sub:
             oSOM_T10T20.INIT_SCREEN()
 
             oSOM_T10T20.ShowDialog()
+            oSOM_T10T20.Dispose()
 
         Catch ex As Exception
             WriteErrLog(cSubName, ex.Message)
@@ -656,7 +657,7 @@ Exit_Sub:
 
     ''' <summary>
     ''' Same message building as GetMoneyTextboxErrMessage_PairA, with the range bounds taken from
-    ''' txt_CapAss3_PairC.
+    ''' the box passed in.
     ''' </summary>
     Private Function GetMoneyTextboxErrMessage_PairC(ByVal poMoneyTextBox As LS_dotNetControls.MoneyTextBox, _
                                              ByVal psControlDisplayName As String) As String
@@ -693,11 +694,11 @@ Exit_Sub:
                                   " " & _
                                   coT10T20_Labels.Doit_etre_compris_entre & _
                                   " " & _
-                                  FORMATER_Dollar_PasCenne(txt_CapAss3_PairC.MinRange) & _
+                                  FORMATER_Dollar_PasCenne(poMoneyTextBox.MinRange) & _
                                   " " & _
                                   coT10T20_Labels.Et & _
                                   " " & _
-                                  FORMATER_Dollar_PasCenne(txt_CapAss3_PairC.MaxRange) & _
+                                  FORMATER_Dollar_PasCenne(poMoneyTextBox.MaxRange) & _
                                   vbCrLf
             End Select
         Catch ex As Exception
@@ -749,11 +750,11 @@ Exit_Sub:
                                   " " & _
                                   coT10T20_Labels.Doit_etre_compris_entre & _
                                   " " & _
-                                  FORMATER_Dollar_PasCenne(txt_CapAss3_PairA.MinRange) & _
+                                  FORMATER_Dollar_PasCenne(poMoneyTextBox.MinRange) & _
                                   " " & _
                                   coT10T20_Labels.Et & _
                                   " " & _
-                                  FORMATER_Dollar_PasCenne(txt_CapAss3_PairA.MaxRange) & _
+                                  FORMATER_Dollar_PasCenne(poMoneyTextBox.MaxRange) & _
                                   vbCrLf
             End Select
         Catch ex As Exception
