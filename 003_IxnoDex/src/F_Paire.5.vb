@@ -611,6 +611,7 @@ GO_SET_ERR_PROVIDER:
                     " Sub  cmd_Print_B_Click()" & vbNewLine + _
                      Ex.Message, MsgBoxStyle.Exclamation)
         Finally
+            cmd_Print_B.Enabled = True
             zCollectGarbage()
 
         End Try
@@ -695,6 +696,7 @@ GO_SET_ERR_PROVIDER:
                     " Sub  cmd_Print_C_Click()" & vbNewLine + _
                      Ex.Message, MsgBoxStyle.Exclamation)
         Finally
+            cmd_Print_C.Enabled = True
             zCollectGarbage()
         End Try
     End Sub
