@@ -661,6 +661,7 @@ Partial Public Class F_Paire
                     .C_GAR_GA_Prime_An = 0
                     .C_GAR_GA_Prime_Ms = 0
                 End With
+                m_cCALC.C_GAR_GA_Taux = 0
                 Me.lbl_C_GA_Tranche.Text = ""
             End If
 
