@@ -37,13 +37,16 @@ Partial Public Class F_Paire
 
         bOldPosting = m_b_Posting
         ' Stays True while the lists are reloaded and their values reassigned. The caller's value
-        ' is put back only after the Try block, so a caller that was already posting keeps that
-        ' state.
+        ' is put back on the early return below and after the Try block, so a caller that was
+        ' already posting keeps that state.
         m_b_Posting = True
 
-        ' Before loading has finished, the method exits here without any reload and without the
-        ' premium refresh at the end.
-        If Not m_b_Fin_Load Then Return
+        ' Before loading has finished, the method puts the caller's value back and exits here,
+        ' without any reload and without the premium refresh at the end.
+        If Not m_b_Fin_Load Then
+            m_b_Posting = bOldPosting
+            Return
+        End If
 
         Try
             'MAJ des Labels, TextBox et Tip
