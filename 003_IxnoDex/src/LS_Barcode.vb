@@ -189,7 +189,7 @@ Public Class LS_Barcode
             Dim subSeqID As Integer
 
             Dim myVersion As System.Version = My.Application.Info.Version
-            sVersion = myVersion.Major.ToString + "." + myVersion.Minor.ToString + "." + myVersion.MinorRevision.ToString
+            sVersion = myVersion.Major.ToString + "." + myVersion.Minor.ToString + "." + myVersion.Build.ToString
             myVersion = Nothing
 
             'On récupère la définition de produit selon la version en cours (application)
@@ -447,12 +447,12 @@ Public Class LS_Barcode
                         End If
                     Case "telephone"
                         Dim s As String = myClientField.GetValue(mcClient, Nothing).ToString
-                        ' Each call removes only the first occurrence: "(555) 123-4567" becomes
-                        ' "5551234567", while "555-123-4567" becomes "555123-4567".
-                        s = RemoveCharacter(s, "-")
+                        ' Every hyphen and space is removed, with the first "(" and ")": "(555) 123-4567"
+                        ' and "555-123-4567" both become "5551234567".
+                        s = s.Replace("-", "")
                         s = RemoveCharacter(s, "(")
                         s = RemoveCharacter(s, ")")
-                        s = RemoveCharacter(s, " ")
+                        s = s.Replace(" ", "")
 
                         If s.Trim.Length > 0 Then
                             sRetour = s.Trim + msSPLIT_CHARACTER
@@ -742,7 +742,10 @@ Public Class LS_Barcode
         ' 300 by 300 pixels at 300 dpi is one inch square when printed at that resolution.
         oBarcode.FitInto(300, 300, UnitOfMeasure.Pixels)
 
-        Return oBarcode.GetImage()
+        ' The caption font is released once the image is drawn.
+        Using oCaptionFont As Font = oBarcode.CaptionFont
+            Return oBarcode.GetImage()
+        End Using
 
     End Function
     '----------------------------------------------------------------------------------------------
