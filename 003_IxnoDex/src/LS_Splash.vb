@@ -13,7 +13,7 @@ Public NotInheritable Class LS_Splash
             Version = My.Application.Info.Version.Major.ToString
         End If
 
-        Me.lbl_Version.Text = "Version    " + Version + "                 Copyright © " + My.Application.Info.Version.Major.ToString
+        Me.lbl_Version.Text = "Version    " + Version + "                 Copyright © " + My.Application.Info.Copyright
         Me.Cursor = Cursors.WaitCursor
     End Sub
 
