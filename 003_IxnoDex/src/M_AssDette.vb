@@ -268,6 +268,7 @@ Module M_AssDette
                             Else
                                 bTarifTrouve = False
                                 ASSDETTE_CALC_PRIME_Base = 0
+                                dbl_Taux_Recup = 0
                             End If
                         Else
                             bTarifTrouve = False
@@ -281,6 +282,8 @@ Module M_AssDette
                     F_AssDette.WriteErrLog(" Function   ASSDETTE_CALC_PRIME_Base()", ex.Message)
                     MsgBox(cMOD_NAME & VB.vbNewLine & " Function   ASSDETTE_CALC_PRIME_Base()" & VB.vbNewLine & " Etape =  sEtape " & VB.vbNewLine & ex.Message, MsgBoxStyle.Exclamation)
                 Finally
+                    If reader IsNot Nothing Then reader.Close()
+                    cmdDBx.Dispose()
 
                 End Try
 
@@ -433,6 +436,7 @@ Module M_AssDette
                             Else
                                 bTarifTrouve = False
                                 AV_Tx = 0
+                                AV_dbl_Taux_Recup = 0
                             End If
                         Else
                             bTarifTrouve = False
@@ -445,6 +449,8 @@ Module M_AssDette
                     F_AssDette.WriteErrLog(" Function   ASSDETTE_CALC_PRIME_ASS_VIE()", ex.Message)
                     MsgBox(cMOD_NAME & VB.vbNewLine & " Function   ASSDETTE_CALC_PRIME_ASS_VIE()" & VB.vbNewLine & " Etape =  sEtape " & VB.vbNewLine & ex.Message, MsgBoxStyle.Exclamation)
                 Finally
+                    If reader IsNot Nothing Then reader.Close()
+                    cmdDBx.Dispose()
 
                 End Try
 
@@ -623,6 +629,7 @@ Module M_AssDette
                             Else
                                 bTarifTrouve = False
                                 GA_Tx = 0
+                                GA_dbl_Taux_Recup = 0
                             End If
                         Else
                             bTarifTrouve = False
@@ -633,6 +640,8 @@ Module M_AssDette
                     F_AssDette.WriteErrLog(" Function   ASSDETTE_CALC_PRIME_GAR_GA()", ex.Message)
                     MsgBox(cMOD_NAME & VB.vbNewLine & " Function   ASSDETTE_CALC_PRIME_GAR_GA()" & VB.vbNewLine & " Etape =  sEtape " & VB.vbNewLine & ex.Message, MsgBoxStyle.Exclamation)
                 Finally
+                    If reader IsNot Nothing Then reader.Close()
+                    cmdDBx.Dispose()
 
                 End Try
         End Select
@@ -811,6 +820,7 @@ Module M_AssDette
                             Else
                                 bTarifTrouve = False
                                 PH_Tx = 0
+                                PH_dbl_Taux_Recup = 0
                             End If
                         Else
                             bTarifTrouve = False
@@ -821,6 +831,8 @@ Module M_AssDette
                     F_AssDette.WriteErrLog(" Function   ASSDETTE_CALC_PRIME_GAR_Prof_Hab()", ex.Message)
                     MsgBox(cMOD_NAME & VB.vbNewLine & " Function   ASSDETTE_CALC_PRIME_GAR_Prof_Hab()" & VB.vbNewLine & " Etape =  sEtape " & VB.vbNewLine & ex.Message, MsgBoxStyle.Exclamation)
                 Finally
+                    If reader IsNot Nothing Then reader.Close()
+                    cmdDBx.Dispose()
 
                 End Try
         End Select
@@ -1007,6 +1019,7 @@ Module M_AssDette
                             Else
                                 bTarifTrouve = False
                                 INP_Tx = 0
+                                INP_dbl_Taux_Recup = 0
                             End If
                         Else
                             bTarifTrouve = False
@@ -1017,6 +1030,8 @@ Module M_AssDette
                     F_AssDette.WriteErrLog(" Function   ASSDETTE_CALC_PRIME_GAR_Inval_Partiel()", ex.Message)
                     MsgBox(cMOD_NAME & VB.vbNewLine & " Function   ASSDETTE_CALC_PRIME_GAR_Inval_Partiel()" & VB.vbNewLine & " Etape =  sEtape " & VB.vbNewLine & ex.Message, MsgBoxStyle.Exclamation)
                 Finally
+                    If reader IsNot Nothing Then reader.Close()
+                    cmdDBx.Dispose()
 
         End Try
         End Select
@@ -1191,6 +1206,7 @@ Module M_AssDette
                             Else
                                 bTarifTrouve = False
                                 RP_Tx = 0
+                                RP_dbl_Taux_Recup = 0
                             End If
                         Else
                             bTarifTrouve = False
@@ -1201,6 +1217,8 @@ Module M_AssDette
                     F_AssDette.WriteErrLog(" Function   ASSDETTE_CALC_PRIME_GAR_Remb_15()", ex.Message)
                     MsgBox(cMOD_NAME & VB.vbNewLine & " Function   ASSDETTE_CALC_PRIME_GAR_Remb_15()" & VB.vbNewLine & " Etape =  sEtape " & VB.vbNewLine & ex.Message, MsgBoxStyle.Exclamation)
                 Finally
+                    If reader IsNot Nothing Then reader.Close()
+                    cmdDBx.Dispose()
 
         End Try
         End Select
@@ -1372,6 +1390,7 @@ Module M_AssDette
                             Else
                                 bTarifTrouve = False
                                 IR_Tx = 0
+                                IR_dbl_Taux_Recup = 0
                             End If
                         Else
                             bTarifTrouve = False
@@ -1382,6 +1401,8 @@ Module M_AssDette
                     F_AssDette.WriteErrLog(" Function   ASSDETTE_CALC_PRIME_GAR_Indem_Retro()", ex.Message)
                     MsgBox(cMOD_NAME & VB.vbNewLine & " Function   ASSDETTE_CALC_PRIME_GAR_Indem_Retro()" & VB.vbNewLine & " Etape =  sEtape " & VB.vbNewLine & ex.Message, MsgBoxStyle.Exclamation)
                 Finally
+                    If reader IsNot Nothing Then reader.Close()
+                    cmdDBx.Dispose()
 
         End Try
         End Select
@@ -1554,6 +1575,7 @@ Module M_AssDette
                             Else
                                 bTarifTrouve = False
                                 VIH_Tx = 0
+                                VIH_dbl_Taux_Recup = 0
                             End If
                         Else
                             bTarifTrouve = False
@@ -1564,6 +1586,8 @@ Module M_AssDette
                     F_AssDette.WriteErrLog(" Function   ASSDETTE_CALC_PRIME_GAR_VIH_Prof()", ex.Message)
                     MsgBox(cMOD_NAME & VB.vbNewLine & " Function   ASSDETTE_CALC_PRIME_GAR_VIH_Prof()" & VB.vbNewLine & " Etape =  sEtape " & VB.vbNewLine & ex.Message, MsgBoxStyle.Exclamation)
                 Finally
+                    If reader IsNot Nothing Then reader.Close()
+                    cmdDBx.Dispose()
 
         End Try
         End Select
@@ -1738,6 +1762,7 @@ Module M_AssDette
                             Else
                                 bTarifTrouve = False
                                 Tx = 0
+                                dbl_Taux_Recup = 0
                             End If
                         Else
                             bTarifTrouve = False
@@ -1748,6 +1773,8 @@ Module M_AssDette
                     F_AssDette.WriteErrLog(" Function   ASSDETTE_CALC_PRIME_GAR_ProlongInv()", ex.Message)
                     MsgBox(cMOD_NAME & VB.vbNewLine & " Function   ASSDETTE_CALC_PRIME_GAR_ProlongInv()" & VB.vbNewLine & " Etape =  sEtape " & VB.vbNewLine & ex.Message, MsgBoxStyle.Exclamation)
                 Finally
+                    If reader IsNot Nothing Then reader.Close()
+                    cmdDBx.Dispose()
 
         End Try
         End Select
@@ -1948,6 +1975,7 @@ Module M_AssDette
                             Else
                                 bTarifTrouve = False
                                 Tx = 0
+                                dbl_Taux_Recup = 0
                             End If
                         Else
                             bTarifTrouve = False
@@ -1958,6 +1986,8 @@ Module M_AssDette
                     F_AssDette.WriteErrLog(" Function   ASSDETTE_CALC_PRIME_GAR_CreanceConjointe()", ex.Message)
                     MsgBox(cMOD_NAME & VB.vbNewLine & " Function   ASSDETTE_CALC_PRIME_GAR_CreanceConjointe()" & VB.vbNewLine & " Etape =  sEtape " & VB.vbNewLine & ex.Message, MsgBoxStyle.Exclamation)
                 Finally
+                    If reader IsNot Nothing Then reader.Close()
+                    cmdDBx.Dispose()
 
         End Try
         End Select
