@@ -1678,7 +1678,7 @@ Module M_Page
 
         ' DB
         Dim myCmd As OleDb.OleDbCommand
-        Dim reader As OleDb.OleDbDataReader
+        Dim reader As OleDb.OleDbDataReader = Nothing
 
         ' RESET VARIABLES LOCALES 
         cd_CPlan = ""
@@ -1812,6 +1812,9 @@ Module M_Page
             ' comes out True and the result is whatever mt_result held.
             bErr = Not bErrLuPrime
             PAGE_CALC_MAL_Grave = mt_result
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then
+                reader.Close()
+            End If
 
         End Try
 
