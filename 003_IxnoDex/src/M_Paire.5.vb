@@ -126,6 +126,7 @@ Partial Module M_Paire
                         Else
                             b_TauxTrouve = False
                             MtPrime = 0
+                            dlaPrime = 0
                         End If
                     Else  '   il ny a pas de ligne avec les coeff demandés
                         b_TauxTrouve = False
@@ -140,6 +141,8 @@ Partial Module M_Paire
                           & " Etape = " & sEtape & vbCrLf _
                           & ExcError.Message, MsgBoxStyle.Exclamation)
                 Finally
+                    If drPrime IsNot Nothing Then drPrime.Close()
+                    cs.Dispose()
                 End Try
 
         End Select
@@ -298,6 +301,7 @@ Partial Module M_Paire
                         Else
                             b_TauxTrouve = False
                             MtPrime = 0
+                            dlaPrime = 0
                         End If
                     Else  '   il ny a pas de ligne avec les coeff demandés
                         b_TauxTrouve = False
@@ -313,6 +317,8 @@ Partial Module M_Paire
                           & " Etape = " & sEtape & vbCrLf _
                           & ExcError.Message, MsgBoxStyle.Exclamation)
                 Finally
+                    If drPrime IsNot Nothing Then drPrime.Close()
+                    cs.Dispose()
                 End Try
 
         End Select
