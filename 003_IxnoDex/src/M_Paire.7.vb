@@ -129,6 +129,7 @@ Partial Module M_Paire
                         Else
                             Bool_OK_Prime = False
                             Taux_F = 0
+                            TauxTrouve_a = 0
                         End If
 
                     Else
@@ -144,11 +145,12 @@ Partial Module M_Paire
                     ' On any error a message box is shown and the function goes on with the rate
                     ' as it stood, which is 0 unless a row had already been read.
                     MsgBox("Module PAIRE" & vbCrLf & " Function   " & _
-                        "PAIRE_CALC_A_Prime_GAR_DMA()" & vbCrLf & " Etape =  sEtape " & _
+                        "PAIRE_CALC_A_Prime_GAR_DMA()" & vbCrLf & " Etape = " & sEtape & _
                         vbCrLf & Exp.Message, MsgBoxStyle.Exclamation)
 
                 Finally
-
+                    If dr IsNot Nothing AndAlso Not dr.IsClosed Then dr.Close()
+                    cmd.Dispose()
                 End Try
 
         End Select 'True , False
@@ -315,10 +317,12 @@ Partial Module M_Paire
                 Catch Exp As Exception
 
                     MsgBox("Module PAIRE" & vbCrLf & " Function   " & _
-                        "PAIRE_CALC_B_Prime_Base()" & vbCrLf & " Etape =  sEtape " & _
+                        "PAIRE_CALC_B_Prime_Base()" & vbCrLf & " Etape = " & sEtape & _
                         vbCrLf & Exp.Message, MsgBoxStyle.Exclamation)
 
                 Finally
+                    If dr IsNot Nothing AndAlso Not dr.IsClosed Then dr.Close()
+                    cmd.Dispose()
                 End Try
         End Select ' True , False
 
@@ -441,10 +445,12 @@ Partial Module M_Paire
                 Catch Exp As Exception
 
                     MsgBox("Module PAIRE" & vbCrLf & " Function   " & _
-                        "PAIRE_CALC_C_PrestMax_Classe()" & vbCrLf & " Etape =  sEtape " & _
+                        "PAIRE_CALC_C_PrestMax_Classe()" & vbCrLf & " Etape = " & sEtape & _
                         vbCrLf & Exp.Message, MsgBoxStyle.Exclamation)
 
                 Finally
+                    If dr IsNot Nothing AndAlso Not dr.IsClosed Then dr.Close()
+                    cmd.Dispose()
                 End Try
 
         End Select
@@ -533,6 +539,7 @@ Partial Module M_Paire
         Select Case bTauxDejaLa
             Case True
                 TauxBaseMensuel_C = TauxTrouve_C
+                cmd.Dispose()
             Case False
                 Try
                     If cnn.State <> ConnectionState.Open Then
@@ -584,6 +591,7 @@ Partial Module M_Paire
                         Loop
                         If nb_compte <> 1 Then
                             TauxBaseMensuel_C = 0
+                            TauxTrouve_C = 0
                         End If
                     Else
                         TauxBaseMensuel_C = 0
@@ -597,6 +605,8 @@ Partial Module M_Paire
                     MsgBox("Module PAIRE" & vbCrLf & " Function   " & _
                         "PAIRE_CALC_C_Prime_FGE()" & vbCrLf & " Etape = " & sEtape & vbCrLf & Exp.Message, MsgBoxStyle.Exclamation)
                 Finally
+                    If dr IsNot Nothing AndAlso Not dr.IsClosed Then dr.Close()
+                    cmd.Dispose()
                 End Try
         End Select ' True , False
         Taux_trace = TauxBaseMensuel_C / 100
