@@ -170,6 +170,7 @@ Partial Module M_Paire
             Case False
                 Dim CMD_Lecture_t_PAIRE As OleDbCommand
                 CMD_Lecture_t_PAIRE = cnn.CreateCommand
+                Dim READER_t_PAIRE As OleDbDataReader = Nothing
 
                 Try
                     ' The shared connection is opened if needed and is left open after the read.
@@ -210,7 +211,6 @@ Partial Module M_Paire
 
                     End With
 
-                    Dim READER_t_PAIRE As OleDbDataReader
                     READER_t_PAIRE = CMD_Lecture_t_PAIRE.ExecuteReader
 
                     Dim Nb_RecordTrouve As Integer = 0
@@ -237,6 +237,7 @@ Partial Module M_Paire
                         Else
                             bTrouve = False
                             PAIRE_CalcPrime_A_Prime_Base = 0
+                            s_Taux_Lu = 0
                         End If
                     Else
                         bTrouve = False
@@ -250,10 +251,11 @@ Partial Module M_Paire
                     ' rather than an exception.
                     MsgBox("Module PAIRE" & vbCrLf & _
                         " Function   PAIRE_CALC_A_Prime_Base()" & vbCrLf & _
-                        " Etape =  sEtape " & vbCrLf & _
+                        " Etape = " & sEtape & vbCrLf & _
                         ex.Message, MsgBoxStyle.Exclamation)
                 Finally
-
+                    If READER_t_PAIRE IsNot Nothing Then READER_t_PAIRE.Close()
+                    CMD_Lecture_t_PAIRE.Dispose()
                 End Try
 
         End Select
@@ -323,6 +325,7 @@ Partial Module M_Paire
             Case False
                 Dim CmdOLE_Lire_t_PAIRE As OleDbCommand
                 CmdOLE_Lire_t_PAIRE = cnn.CreateCommand
+                Dim READER_Lire_t_PAIRE As OleDbDataReader = Nothing
                 Try
 
                     If cnn.State <> ConnectionState.Open Then
@@ -350,7 +353,6 @@ Partial Module M_Paire
 
                     End With
 
-                    Dim READER_Lire_t_PAIRE As OleDbDataReader
                     READER_Lire_t_PAIRE = CmdOLE_Lire_t_PAIRE.ExecuteReader
 
                     Dim Nb_RecordTrouve As Integer = 0
@@ -379,10 +381,11 @@ Partial Module M_Paire
                 Catch ex As Exception
                     MsgBox("Module PAIRE" & vbCrLf & _
                         " Function   PAIRE_CALC_PrestMax_Classe()" & vbCrLf & _
-                        " Etape =  sEtape " & vbCrLf & _
+                        " Etape = " & sEtape & vbCrLf & _
                         ex.Message, MsgBoxStyle.Exclamation)
                 Finally
-
+                    If READER_Lire_t_PAIRE IsNot Nothing Then READER_Lire_t_PAIRE.Close()
+                    CmdOLE_Lire_t_PAIRE.Dispose()
                 End Try
 
         End Select
@@ -470,6 +473,7 @@ Partial Module M_Paire
             Case False
                 Dim CmdOLE_Lire_t_Pair As OleDbCommand
                 CmdOLE_Lire_t_Pair = cnn.CreateCommand
+                Dim READER_Lire_t_Pair As OleDbDataReader = Nothing
                 Try
 
                     If cnn.State <> ConnectionState.Open Then
@@ -497,7 +501,6 @@ Partial Module M_Paire
 
                     End With
 
-                    Dim READER_Lire_t_Pair As OleDbDataReader
                     READER_Lire_t_Pair = CmdOLE_Lire_t_Pair.ExecuteReader
 
                     Dim Nb_RecordTrouve As Integer = 0
@@ -529,6 +532,7 @@ Partial Module M_Paire
                             bTrouve = True
                         Else
                             bTrouve = False
+                            INx_Sal = 0
                         End If
 
                     Else
@@ -540,10 +544,11 @@ Partial Module M_Paire
                 Catch ex As Exception
                     MsgBox("Module PAIRE" & vbCrLf & _
                         " Function   PAIRE_CALC_PrestMax_Salaire()" & vbCrLf & _
-                        " Etape =  sEtape " & vbCrLf & _
+                        " Etape = " & sEtape & vbCrLf & _
                         ex.Message, MsgBoxStyle.Exclamation)
                 Finally
-
+                    If READER_Lire_t_Pair IsNot Nothing Then READER_Lire_t_Pair.Close()
+                    CmdOLE_Lire_t_Pair.Dispose()
                 End Try
 
         End Select
