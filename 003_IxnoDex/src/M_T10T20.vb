@@ -10,9 +10,9 @@ Module M_T10T20
         Try
 
             Dim MtDec As Decimal = 0.0
-            ' Int floors after adding 0.0051: 12.345 gives 1235.01, floored to 1235, so 12.35;
+            ' Int floors after adding 0.005 in Decimal: 12.345 gives 1235.0, floored to 1235, so 12.35;
             ' 12.344 gives 12.34.
-            Mt_Long = Int((Mt_Decimal + 0.0051) * 100)
+            Mt_Long = Int((CDec(Mt_Decimal) + 0.005D) * 100)
             MtDec_2dec = (Mt_Long / 100)
             MtDec = MtDec_2dec
 

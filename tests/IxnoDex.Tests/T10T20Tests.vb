@@ -173,6 +173,13 @@ Public Class T10T20Tests
     End Sub
 
     <Fact>
+    Public Sub Arrondi_AuCentLePlusProche()
+        Assert.Equal(12.35D, ArrondirMtDecimal_2decimalesT10T20(12.345D))
+        Assert.Equal(12.34D, ArrondirMtDecimal_2decimalesT10T20(12.3449D))
+        Assert.Equal(11.12D, ArrondirMtDecimal_2decimalesT10T20(123.61D * 0.09D))
+    End Sub
+
+    <Fact>
     Public Sub Avenants_LimitesDAge_DMAAvant71_ExonerationAvant65()
         ' Age at the end of the contract (issue age + years since issue) decides.
         For Each oCas As Object() In {New Object() {64, 0, True, True}, New Object() {65, 0, True, False}, New Object() {70, 0, True, False}, New Object() {61, 10, False, False}, New Object() {50, 10, True, True}}
