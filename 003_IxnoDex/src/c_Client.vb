@@ -1,5 +1,5 @@
 ''' <summary>
-''' Client record for the quote screens. Most setters raise ValueChanged on every assignment, even
+''' Client record for the quote screens. Every setter raises ValueChanged on every assignment, even
 ''' when the new value equals the old one, so listeners may fire on redundant writes.
 ''' </summary>
 Public Class c_Client
@@ -65,6 +65,7 @@ Public Class c_Client
     End Get
     Set(ByVal Value As String)
       csFumeur = Value
+      RaiseEvent ValueChanged()
     End Set
   End Property
   Public Property DtNais() As Date
