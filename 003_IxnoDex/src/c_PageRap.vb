@@ -532,7 +532,7 @@ Public Class c_PageRap
                     'verif exigences
                     Dim sDesc_Exigence As String = Get_Desc_ExigencesSel(bExigenceECG,
                                                 bExigenceRMT, bExigenceQF, bExigenceRX, bExigenceRMTp)
-                    .Fields("txtExigenceTexte").Text = "Exigences de sélection : " & sDesc_Exigence
+                    .Fields("txtExigenceTexte").Text = If(g_s_Lang = "A", "Underwriting requirements : ", "Exigences de sélection : ") & sDesc_Exigence
 
 
                     'ICI Ajout Info définition des acrynymes
@@ -563,7 +563,7 @@ Public Class c_PageRap
                         sDefinitions = sDefinitions & sRX
                     End If
 
-                    .Fields("lblDef").Text = sDefinitions & " /par}"
+                    .Fields("lblDef").Text = sDefinitions & " \par}"
 
 
                     'Code barre vendeur produit document 
@@ -1318,7 +1318,7 @@ Public Class c_PageRap
         Dim iTemp_Nb_MG2 As Integer = 0
         Dim dTemp_Total As Decimal = 0D
         Dim sTemp_Gar As String = ""
-        Dim rDr As OleDbDataReader
+        Dim rDr As OleDbDataReader = Nothing
         Dim sMessageExig As String = " "
 
         Try
@@ -1451,6 +1451,11 @@ Public Class c_PageRap
             MsgBox(cMOD_NAME & vbCrLf &
             "Fonction Get_Desc_ExigencesSel()" & vbCrLf &
              " Etape =  " & " " & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
+        Finally
+            If rDr IsNot Nothing Then rDr.Close()
+            CMD.Dispose()
+            CNN.Close()
+            CNN.Dispose()
         End Try
 
         ' A single space comes back when no unique row matched or the lookup failed. The caller
@@ -1966,6 +1971,10 @@ Public Class c_PageRap
                     End If
                     If Page_Info.INV_E__GAR_Mal_N_Integ_ON = True Or
                         Page_Info.INV_F__GAR_Mal_O_Integ_ON = True Then
+                        If bTrancheDesc = True Then
+                            .Fields("lbl_Res_Gar_InvTotMal").Top = 240
+                            bTrancheDesc = False
+                        End If
                         .Fields("lbl_Res_Gar_InvTotMal").Visible = True
                         bExiste_Montant = True
                     End If
