@@ -52,6 +52,8 @@ Public Class f_Aide
                 'Charger le fichier aide
                 .LoadFile(pathFichier & Nom_Fichier)
             End With
+            recherchePrecedente = ""
+            recherchePosition = 0
 
             ' Only the occupation lists get the search bar; under Option Compare Text these names
             ' match without regard to case.
@@ -88,8 +90,8 @@ Public Class f_Aide
 
     Public Sub f_Aide_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Closing only hides the form so the same instance can be reloaded and shown again; an
-        ' Application.Exit call still lets it close.
-        If e.CloseReason <> CloseReason.ApplicationExitCall Then
+        ' Application.Exit call or a Windows shutdown or logoff still lets it close.
+        If e.CloseReason <> CloseReason.ApplicationExitCall AndAlso e.CloseReason <> CloseReason.WindowsShutDown Then
             e.Cancel = True
             Me.Hide()
         End If
@@ -128,7 +130,7 @@ Public Class f_Aide
 
     Private Function Rechercher(ByVal texte As String, ByVal start As Integer) As Integer
         Dim pos As Integer = -1
-        Dim Rtn As Integer
+        Dim Rtn As Integer = -1
 
         If (texte.Length > 0 And start >= 0) Then
             Rtn = Me.RTB_Aide.Find(texte, start, RichTextBoxFinds.None)

@@ -235,6 +235,11 @@ Public Class AssDetteTests
         frmAide.TextBox1.Text = "plombier"
         Assert.Empty(Boites.Repondre(Sub() frmAide.Button1.PerformClick()))
         Assert.Equal("plombier", frmAide.RTB_Aide.SelectedText.ToLower)
+        ' Opened again, the list is searched from its top.
+        Assert.Empty(Boites.Repondre(Sub() frm.cmd_CategEmploi_Click(frm.cmd_CategEmploi, EventArgs.Empty)))
+        frmAide.TextBox1.Text = "plombier"
+        Assert.Empty(Boites.Repondre(Sub() frmAide.Button1.PerformClick()))
+        Assert.Equal("plombier", frmAide.RTB_Aide.SelectedText.ToLower)
 
         Assert.Empty(Boites.Repondre(Sub() frm.cmdHlp_GAR_Toutes_Click(frm.cmdHlp_Remb15, EventArgs.Empty)))
         Assert.Contains("Remboursement de primes aux 15 ans", frmAide.RTB_Aide.Text)
