@@ -18,6 +18,7 @@ Partial Public Class f_Client
             tbarCboClient.Items.Clear()
             m_tbl_Client.Clear()
             DsClient1.t_Client.Clear()
+            Using cn
             With cn
                 .Open()
                 cm.CommandType = CommandType.Text
@@ -38,6 +39,7 @@ Partial Public Class f_Client
                 End Using
                 cn.Close()
             End With
+            End Using
             iNbrRow = m_tbl_Client.Rows.Count
             ' Parallel to the combo: slot i holds Cl_NoClient of row i. Slots from iNbrRow to the
             ' end stay 0.
@@ -593,7 +595,12 @@ Partial Public Class f_Client
             Me.DsClient1.t_Client.Addt_ClientRow(drClient)
             ' If Update throws, the Catch shows the message and the form stays unlocked for
             ' correction.
-            Me.OleDbDAClient.Update(DsClient1.t_Client)
+            Try
+                Me.OleDbDAClient.Update(DsClient1.t_Client)
+            Catch
+                Me.DsClient1.t_Client.Rows.Remove(drClient)
+                Throw
+            End Try
             Application.DoEvents()
             ClearErrorProvider()
             LockClient()
