@@ -94,8 +94,8 @@ Public Class f_Representant
         ' reads the row selected in the combo whatever it passes, including the 0 that Cancel sets
         ' in new mode.
         intPositionRep = tbarCboRepresentant.SelectedIndex
-        ' This lookup sits outside the Try, so a SelectedIndex of -1 raises in the caller instead
-        ' of reaching the Catch below.
+        ' With nothing selected (-1) there is no row to read, and the ByRef strings stay as passed.
+        If intPositionRep < 0 Then Exit Sub
         Rep = CType(DsRepresentant1.t_Representant.Rows(intPositionRep), ds_LS_CLIENT.t_RepresentantRow)
 
         Try
@@ -142,8 +142,7 @@ Public Class f_Representant
         Me.Refresh()
     End Sub
     Private Sub EnregistrerModifRep(ByVal intPositionRep As Integer)
-        Dim Rep As ds_LS_CLIENT.t_RepresentantRow
-        Rep = CType(DsRepresentant1.t_Representant.Rows(intPositionRep), ds_LS_CLIENT.t_RepresentantRow)
+        Dim Rep As ds_LS_CLIENT.t_RepresentantRow = Nothing
 
         Dim strMessageErreur As String = ""
         Dim sErr As String
@@ -157,6 +156,7 @@ Public Class f_Representant
         End Select
 
         Try
+            Rep = CType(DsRepresentant1.t_Representant.Rows(intPositionRep), ds_LS_CLIENT.t_RepresentantRow)
             If ValiderRepresentant() Then
                 With Rep
                     .BeginEdit()
@@ -189,6 +189,7 @@ Public Class f_Representant
             End If
 
         Catch ex As Exception
+            If Rep IsNot Nothing Then Rep.RejectChanges()
             sErr = ex.Message
             DisplayErrMessage(sErr)
         Finally
@@ -246,6 +247,7 @@ Public Class f_Representant
             End If
 
         Catch ex As Exception
+            If Rep.RowState = System.Data.DataRowState.Added Then Rep.RejectChanges()
             sErr = ex.Message
             DisplayErrMessage(sErr)
         Finally
@@ -744,8 +746,13 @@ Public Class f_Representant
     Private Sub SupprimerRep(ByVal iPosRep As Integer)
         ' --- Le champ user delete n'est pas inséré dans le table (est une table d'impression)
         If DsRepresentant1.t_Representant.Rows.Count > 1 Then
-            DsRepresentant1.t_Representant(iPosRep).Delete()
-            T_RepresentantTableAdapter1.Update(DsRepresentant1.t_Representant)
+            Try
+                DsRepresentant1.t_Representant(iPosRep).Delete()
+                T_RepresentantTableAdapter1.Update(DsRepresentant1.t_Representant)
+            Catch ex As Exception
+                DsRepresentant1.t_Representant.RejectChanges()
+                DisplayErrMessage(ex.Message)
+            End Try
         Else
             MsgBox(m_s_DelForbidden, _
             MsgBoxStyle.Information, m_s_TitleDel)
