@@ -7,9 +7,9 @@ Public Class z_fTraceph
         Me.txtTrace.AppendText(vbCrLf & Ligne)
     End Sub
     Public Sub z_fTraceph_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Only an owner-form close goes through; every other close is cancelled, so the user can
-        ' only minimize.
-        If e.CloseReason <> CloseReason.FormOwnerClosing Then
+        ' Owner-form close, application exit and system shutdown go through; every other close is
+        ' cancelled, so the user can only minimize.
+        If e.CloseReason <> CloseReason.FormOwnerClosing AndAlso e.CloseReason <> CloseReason.ApplicationExitCall AndAlso e.CloseReason <> CloseReason.WindowsShutDown Then
             MsgBox(" Vous pouvez minimiser la forme  ")
             e.Cancel = True
         End If
