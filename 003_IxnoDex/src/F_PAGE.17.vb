@@ -192,6 +192,7 @@ Partial Public Class F_PAGE
                 sErrDescription = sMsgMultiple_10
             End If
         Catch ex As Exception
+            sErrDescription = sMsgMin_Max
             MsgBox("Forme P.A.G.E" & vbNewLine & " Function VALIDER_INV_B_Mt_Acc_N_Integ()" & vbNewLine & ex.Message, MsgBoxStyle.Exclamation, g_TitreMsgBox)
         End Try
 

@@ -304,6 +304,8 @@ Partial Public Class F_PAGE
             ' 
 
         Catch ex As Exception
+            sErrDescription = sMinimum
+            ErrNumber = ErrNumber + 1
             MsgBox("Forme P.A.G.E" & vbCrLf & " Sub  VALIDER_INV_E_Mt_Mal_N_Integ()" & vbCrLf & " Etape =  sEtape " & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, Nothing)
         End Try
 
@@ -731,6 +733,8 @@ Partial Public Class F_PAGE
             ' 
 
         Catch ex As Exception
+            sErrDescription = sMinimum
+            ErrNumber = ErrNumber + 1
             MsgBox("Forme P.A.G.E" & vbCrLf & " Sub  VALIDER_INV_F_Mt_Mal_O_Integ()" & vbCrLf & " Etape =  sEtape " & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, Nothing)
         End Try
 
