@@ -581,6 +581,7 @@ Public Class CTempMgTaux
                 lnPrimeMg = ArrondirMtDecimal_2decimalesT10T20(lnPrimeMg)
 
             End While
+            dbReader.Close()
 
             ' Only the base premium turns a missing rate row into NonAssurableException. The rider
             ' lookups return 0 when no row matches.
@@ -589,12 +590,11 @@ Public Class CTempMgTaux
             End If
         Catch exNoPremium As NonAssurableException
             ' Rethrown so CalcPrimes can tell a non-insurable profile from other failures. Any
-            ' other error shows a message box and returns 0, or the last value computed before the
-            ' error.
+            ' other error is passed on to CalcPrimes too.
             Throw exNoPremium
         Catch ex As Exception
 
-            MsgBox(ex.Message)
+            Throw
 
         End Try
 
@@ -851,10 +851,11 @@ Public Class CTempMgTaux
                 lnPrimeMg = ArrondirMtDecimal_2decimalesT10T20(lnPrimeMg)
 
             End While
+            dbReader.Close()
 
         Catch ex As Exception
 
-            MsgBox(ex.Message)
+            Throw
 
         End Try
 
@@ -920,10 +921,11 @@ Public Class CTempMgTaux
                 lnPrime = ArrondirMtDecimal_2decimalesT10T20(lnPrime)
 
             End While
+            dbReader.Close()
 
         Catch ex As Exception
 
-            MsgBox(ex.Message)
+            Throw
 
         End Try
 
@@ -983,10 +985,11 @@ Public Class CTempMgTaux
                 lnPrime = ArrondirMtDecimal_2decimalesT10T20(lnPrime)
 
             End While
+            dbReader.Close()
 
         Catch ex As Exception
 
-            MsgBox(ex.Message)
+            Throw
 
         End Try
 
