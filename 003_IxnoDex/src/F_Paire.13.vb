@@ -41,6 +41,8 @@ Partial Public Class F_Paire
         Catch ex As Exception
             SplitCont_Paire.SplitterDistance = 600
             MsgBox("Forme Paire" & vbCrLf & " Sub F_Paire_Load()" & vbCrLf & " Etape = " & sEtape & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
+        Finally
+            If desktop_dc <> 0 Then ReleaseDC(desktop_win, desktop_dc)
         End Try
 
         Try

@@ -86,6 +86,7 @@ Partial Public Class F_Paire
     ''' </summary>
     Private Declare Function GetDesktopWindow Lib "user32" () As Integer
     Private Declare Function GetDC Lib "user32" (ByVal hwnd As Integer) As Integer
+    Private Declare Function ReleaseDC Lib "user32" (ByVal hwnd As Integer, ByVal hdc As Integer) As Integer
 
     ''' <summary>
     ''' Boolean fields start False, so every state and error flag below begins cleared.
