@@ -50,6 +50,7 @@ Partial Public Class F_PAGE
                 End If
                 .INIT_SCREEN()
                 .ShowDialog()
+                .Dispose()
             End With
         Catch ex As Exception
             WriteErrLog(sProcName, ex.Message)

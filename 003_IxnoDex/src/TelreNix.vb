@@ -1056,6 +1056,7 @@ ExitHere:
                 End If
                 .INIT_SCREEN()
                 .ShowDialog()
+                .Dispose()
             End With
         Catch ex As Exception
             WriteErrLog(sProcName, ex.Message)
