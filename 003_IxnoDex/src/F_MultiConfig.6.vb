@@ -308,7 +308,12 @@ Partial Public Class F_MultiConfig
                 .EndEdit()
             End With
             DsClient1.t_Client.Addt_ClientRow(DRCli)
-            OleDbDAClient.Update(DsClient1.t_Client)
+            Try
+                OleDbDAClient.Update(DsClient1.t_Client)
+            Catch
+                DsClient1.t_Client.Rows.Remove(DRCli)
+                Throw
+            End Try
             DsClient1.AcceptChanges()
 
             OleDbDAClient.Fill(DsClient1.t_Client)
@@ -477,7 +482,7 @@ Partial Public Class F_MultiConfig
 
     Private Function SaveVie() As Boolean
         Try
-            Dim lDR_Vie As DataRow
+            Dim lDR_Vie As DataRow = Nothing
 
             ' When validation fails the function ends without a Return and gives False, which
             ' stops Save from saving the other products.
@@ -510,7 +515,13 @@ Partial Public Class F_MultiConfig
                     DSet_Cl_t_Multi_Vie1.t_Multi_Vie.Rows.Add(lDR_Vie)
                 End If
 
-                da_CL_t_Multi_Vie.Update(DSet_Cl_t_Multi_Vie1)
+                Try
+                    da_CL_t_Multi_Vie.Update(DSet_Cl_t_Multi_Vie1)
+                Catch
+                    ' Only a new row is taken out again, so the next save can add it.
+                    If lDR_Vie IsNot Nothing Then DSet_Cl_t_Multi_Vie1.t_Multi_Vie.Rows.Remove(lDR_Vie)
+                    Throw
+                End Try
                 DSet_Cl_t_Multi_Vie1.AcceptChanges()
                 da_CL_t_Multi_Vie.Fill(DSet_Cl_t_Multi_Vie1)
 

@@ -125,7 +125,7 @@ Partial Public Class F_MultiConfig
     ''' </summary>
     Private Function SaveMG() As Boolean
         'Sauvegarde de la maladie grave
-        Dim newRow As DataRow
+        Dim newRow As DataRow = Nothing
 
         Try
             'Valider si tout est correct
@@ -160,7 +160,13 @@ Partial Public Class F_MultiConfig
 
                     ' Nothing is sent to the database before this call. SaveMGRow only fills the
                     ' DataRow.
-                    da_CL_t_Multi_MG.Update(DSet_Cl_t_Multi_MG1)
+                    Try
+                        da_CL_t_Multi_MG.Update(DSet_Cl_t_Multi_MG1)
+                    Catch
+                        ' Only a new row is taken out again, so the next save can add it.
+                        If newRow IsNot Nothing Then DSet_Cl_t_Multi_MG1.t_Multi_MG.Rows.Remove(newRow)
+                        Throw
+                    End Try
                     DSet_Cl_t_Multi_MG1.AcceptChanges()
 
                     ' Refills the dataset after the update so that Rows(0) holds the stored row.
@@ -536,7 +542,7 @@ Partial Public Class F_MultiConfig
     ''' </summary>
     Private Function SaveAssurDette() As Boolean
         'Sauvegarde de l'assurance dette
-        Dim newRow As DataRow
+        Dim newRow As DataRow = Nothing
 
         Try
             'Valider si tout est correct
@@ -568,7 +574,13 @@ Partial Public Class F_MultiConfig
                         DSet_Cl_t_Multi_AssDet1.t_Multi_AssDet.Rows.Add(newRow)
                     End If
 
-                    da_CL_t_Multi_AssDet.Update(DSet_Cl_t_Multi_AssDet1)
+                    Try
+                        da_CL_t_Multi_AssDet.Update(DSet_Cl_t_Multi_AssDet1)
+                    Catch
+                        ' Only a new row is taken out again, so the next save can add it.
+                        If newRow IsNot Nothing Then DSet_Cl_t_Multi_AssDet1.t_Multi_AssDet.Rows.Remove(newRow)
+                        Throw
+                    End Try
                     DSet_Cl_t_Multi_AssDet1.AcceptChanges()
 
                     ' Refills after the update so that Rows(0) is the stored row for the next
