@@ -23,7 +23,7 @@ Partial Module M_Paire
         Dim sEtape As String
         Dim sEtape2 As String
         Dim cmd As OleDbCommand
-        Dim rdr As OleDbDataReader
+        Dim rdr As OleDbDataReader = Nothing
         Dim nbr As Integer
 
         ' These Static values persist between calls and are shared by every caller of this
@@ -152,6 +152,7 @@ Partial Module M_Paire
                         Else
                             bAns = False
                             nPrimeBase = 0
+                            nCache_PrimeBase = 0
                         End If
                     Else
                         ' With no matching row the cache keeps the previous key and rate, so the
@@ -166,6 +167,8 @@ Partial Module M_Paire
                     ' is normally 0, so the call returns 0 instead of stopping.
                     MsgBox("Module PAIRE" & vbCrLf & " Function   PAIRE_CALC_A_Prime_GAR_Indem_Retro()" & vbCrLf & " Etape =  sEtape " & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
                 Finally
+                    If rdr IsNot Nothing Then rdr.Close()
+                    cmd.Dispose()
                 End Try
         End Select
 
@@ -199,7 +202,7 @@ Partial Module M_Paire
         Dim sEtape As String
         Dim sEtape2 As String
         Dim cmd As OleDbCommand
-        Dim rdr As OleDbDataReader
+        Dim rdr As OleDbDataReader = Nothing
         Dim nbr As Integer
 
         ' The cache key has only age, sex and smoker, matching the three columns of the query.
@@ -280,6 +283,7 @@ Partial Module M_Paire
                         Else
                             bAns = False
                             nPrimeBase = 0
+                            nCache_PrimeBase = 0
                         End If
                     Else
                         bAns = False
@@ -290,6 +294,8 @@ Partial Module M_Paire
                 Catch ex As Exception
                     MsgBox("Module PAIRE" & vbCrLf & " Function   PAIRE_CALC_A_Prime_GAR_AssMal_Comp()" & vbCrLf & " Etape =  sEtape " & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
                 Finally
+                    If rdr IsNot Nothing Then rdr.Close()
+                    cmd.Dispose()
                 End Try
         End Select
 
@@ -328,7 +334,7 @@ Partial Module M_Paire
         Dim sEtape As String
         Dim sEtape2 As String
         Dim cmd As OleDbCommand
-        Dim rdr As OleDbDataReader
+        Dim rdr As OleDbDataReader = Nothing
         Dim nbr As Integer
 
         ' This cache is separate from the retirement-indemnity cache. Each function keeps only its
@@ -443,6 +449,7 @@ Partial Module M_Paire
                         Else
                             bAns = False
                             nPrimeBase = 0
+                            nCache_PrimeBase = 0
                         End If
                     Else
                         bAns = False
@@ -455,6 +462,8 @@ Partial Module M_Paire
                     ' nPrimeBase, normally 0.
                     MsgBox("Module PAIRE" & vbCrLf & " Function   PAIRE_CALC_A_Prime_GAR_VIH_Prof()" & vbCrLf & " Etape =  sEtape " & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
                 Finally
+                    If rdr IsNot Nothing Then rdr.Close()
+                    cmd.Dispose()
                 End Try
         End Select
 

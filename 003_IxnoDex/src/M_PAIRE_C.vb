@@ -36,7 +36,7 @@ Partial Module M_Paire
 
 
         Dim cmdPAIR_Lire_C_Prime_GAR_Inval_Partiel As OleDbCommand
-        Dim r_PAIR_Lire_C_Prime_GAR_Inval_Partiel As OleDbDataReader
+        Dim r_PAIR_Lire_C_Prime_GAR_Inval_Partiel As OleDbDataReader = Nothing
         Dim nbTrouve As Integer = 0
 
         Dim e As Exception
@@ -171,6 +171,7 @@ Partial Module M_Paire
                         Else
                             bTrouve = False
                             PrimeRet = 0
+                            PrimeLu_BAS = 0
                         End If
                     Else
                         ' With no matching row the cache is left as it was, so the same arguments
@@ -188,6 +189,8 @@ Partial Module M_Paire
                     MsgBox("Module PAIRE" & vbCrLf & " Function   PAIRE_CALC_C_Prime_GAR_Inval_Partiel()" & vbCrLf & " Etape =  sEtape " & vbCrLf & e.Message, MsgBoxStyle.Exclamation)
 
                 Finally
+                    If r_PAIR_Lire_C_Prime_GAR_Inval_Partiel IsNot Nothing Then r_PAIR_Lire_C_Prime_GAR_Inval_Partiel.Close()
+                    cmdPAIR_Lire_C_Prime_GAR_Inval_Partiel.Dispose()
                 End Try       ' -- Try Lire la Table 
         End Select
         '-- Fin Lecture de la ligne Tous les cas Avec pas avec
@@ -243,7 +246,7 @@ Partial Module M_Paire
         Static PrimeLu_BAS As Decimal = 0.0
 
         Dim cmdPAIR_Lire_C_Prime_GAR_VIH_Prof As OleDbCommand
-        Dim r_PAIR_Lire_C_Prime_GAR_VIH_Prof As OleDbDataReader
+        Dim r_PAIR_Lire_C_Prime_GAR_VIH_Prof As OleDbDataReader = Nothing
         Dim nbTrouve As Integer = 0
 
         Dim e As Exception
@@ -373,6 +376,7 @@ Partial Module M_Paire
                         Else
                             bTrouve = False
                             PrimeRet = 0
+                            PrimeLu_BAS = 0
                         End If
                     Else
                         bTrouve = False
@@ -387,6 +391,8 @@ Partial Module M_Paire
                     MsgBox("Module PAIRE" & vbCrLf & " Function   PAIRE_CALC_C_Prime_GAR_VIH_Prof()" & vbCrLf & " Etape =  sEtape " & vbCrLf & e.Message, MsgBoxStyle.Exclamation)
 
                 Finally
+                    If r_PAIR_Lire_C_Prime_GAR_VIH_Prof IsNot Nothing Then r_PAIR_Lire_C_Prime_GAR_VIH_Prof.Close()
+                    cmdPAIR_Lire_C_Prime_GAR_VIH_Prof.Dispose()
                 End Try       ' -- Try Lire la Table 
 
         End Select
@@ -442,7 +448,7 @@ Partial Module M_Paire
 
 
         Dim cmdPAIR_Lire_C_Prime_GAR_GA As OleDbCommand
-        Dim r_PAIR_Lire_C_Prime_GAR_GA As OleDbDataReader
+        Dim r_PAIR_Lire_C_Prime_GAR_GA As OleDbDataReader = Nothing
         Dim nbTrouve As Integer = 0
 
         Dim e As Exception
@@ -572,6 +578,7 @@ Partial Module M_Paire
                         Else
                             bTrouve = False
                             PrimeRet = 0
+                            PrimeLu_BAS = 0
                         End If
                     Else
                         bTrouve = False
@@ -587,6 +594,8 @@ Partial Module M_Paire
                     MsgBox("Module PAIRE" & vbCrLf & " Function   PAIRE_CALC_C_Prime_GAR_GA()" & vbCrLf & " Etape =  sEtape " & vbCrLf & e.Message, MsgBoxStyle.Exclamation)
 
                 Finally
+                    If r_PAIR_Lire_C_Prime_GAR_GA IsNot Nothing Then r_PAIR_Lire_C_Prime_GAR_GA.Close()
+                    cmdPAIR_Lire_C_Prime_GAR_GA.Dispose()
                 End Try       ' -- Try Lire la Table 
         End Select
         '-- Fin Lecture de la ligne Tous les cas Avec pas avec

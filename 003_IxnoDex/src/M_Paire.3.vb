@@ -33,7 +33,7 @@ Partial Module M_Paire
         '-----------------------------------------------
         Dim s_Fum As String = ""
         Dim s_Sexe As String = ""
-        Dim rdr As OleDbDataReader
+        Dim rdr As OleDbDataReader = Nothing
         Dim sEtape As String = ""
         Dim Cpt_Lect As Integer = 0
         Dim Taux_PrimeBase As Decimal
@@ -98,8 +98,8 @@ Partial Module M_Paire
                         .Parameters("parm_NbPeriode").Value = NbPeriode
                     End With
 
-                    ' The reader is closed only on the success path, before the command is
-                    ' disposed.
+                    ' The reader is closed and the command disposed in Finally, so an error
+                    ' does not leave them open.
                     rdr = ocmd.ExecuteReader()
                     Cpt_Lect = 0
                     If rdr.HasRows Then
@@ -123,6 +123,7 @@ Partial Module M_Paire
                         If Cpt_Lect <> 1 Then
                             bTauxTrouve_ok = False
                             Taux_PrimeBase = 0
+                            Primebase_Stat = 0
                         End If
                     Else
                         bTauxTrouve_ok = False
@@ -139,6 +140,8 @@ Partial Module M_Paire
                             " Etape = " & sEtape & vbNewLine &
                             ex.Message, MsgBoxStyle.Exclamation)
                 Finally
+                    If rdr IsNot Nothing Then rdr.Close()
+                    ocmd.Dispose()
                 End Try
         End Select
         If bTraceON = True Then
@@ -199,7 +202,7 @@ Partial Module M_Paire
         '-----------------------------------------------
         Dim s_Fum As String = ""
         Dim s_Sexe As String = ""
-        Dim rdr As OleDbDataReader
+        Dim rdr As OleDbDataReader = Nothing
         Dim sEtape As String = ""
         Dim Cpt_Lect As Integer = 0
         Dim Taux_PrimeBase As Decimal
@@ -306,6 +309,7 @@ Partial Module M_Paire
                         If Cpt_Lect <> 1 Then
                             bTauxTrouve_ok = False
                             Taux_PrimeBase = 0
+                            Primebase_Stat = 0
                         End If
                     Else
                         bTauxTrouve_ok = False
@@ -319,6 +323,8 @@ Partial Module M_Paire
                             " Etape = " & sEtape & vbNewLine &
                             ex.Message, MsgBoxStyle.Exclamation)
                 Finally
+                    If rdr IsNot Nothing Then rdr.Close()
+                    ocmd.Dispose()
                 End Try
         End Select
         If bTraceON = True Then
@@ -382,7 +388,7 @@ Partial Module M_Paire
         '-----------------------------------------------
         Dim s_Fum As String = ""
         Dim s_Sexe As String = ""
-        Dim rdr As OleDbDataReader
+        Dim rdr As OleDbDataReader = Nothing
         Dim sEtape As String = ""
         Dim Cpt_Lect As Integer = 0
         Dim Taux_PrimeBase As Decimal
@@ -491,6 +497,7 @@ Partial Module M_Paire
                         If Cpt_Lect <> 1 Then
                             bTauxTrouve_ok = False
                             Taux_PrimeBase = 0
+                            Primebase_Stat = 0
                         End If
                     Else
                         bTauxTrouve_ok = False
@@ -504,6 +511,8 @@ Partial Module M_Paire
                             " Etape = " & sEtape & vbNewLine &
                             ex.Message, MsgBoxStyle.Exclamation)
                 Finally
+                    If rdr IsNot Nothing Then rdr.Close()
+                    ocmd.Dispose()
                 End Try
         End Select
 

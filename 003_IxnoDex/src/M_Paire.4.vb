@@ -195,6 +195,7 @@ Partial Module M_Paire
                         Else
                             bTrouve = False
                             nPrimeBase = 0
+                            dSav_TauxBase06M = 0
                         End If
 
                     Else
@@ -420,6 +421,7 @@ Partial Module M_Paire
                         Else
                             bTrouve = False
                             nPrimeBase = 0
+                            dSav_TauxBaseR = 0
                         End If
 
                     Else
