@@ -423,7 +423,7 @@ Public Class AssDetteTests
                                End Sub)
     End Function
 
-    ' The issue's quote: class 2A, 60 000 $ (3 000 $ maximum), level structure, line 1 of 1 500 $ 30/30 to 65.
+    ' A quote in class 2A, 60 000 $ (3 000 $ maximum), level structure, line 1 of 1 500 $ 30/30 to 65.
     Private Shared Sub OuvrirSoumission(ByVal frm As F_AssDette, ByVal oClient As c_Client)
         Assert.Empty(Ouvrir(frm, oClient))
         SaisirClient(frm, "2A", "60000")
