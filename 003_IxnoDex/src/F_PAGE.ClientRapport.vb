@@ -144,21 +144,16 @@ Partial Public Class F_PAGE
 
         ' Errors are passed on, so RAP_1_Main shows them and stops before Traiter_Rap when the
         ' template did not load.
-        Try
-            sRapNamePath = GET_PATH_RAP()
+        sRapNamePath = GET_PATH_RAP()
 
-            C1R_Page.Clear()
+        C1R_Page.Clear()
 
 
-            ' GET_PATH_RAP is joined with no separator, so it must end with a backslash;
-            ' "rap_Page_MAIN" names the report inside the .c1d file.
-            C1R_Page.Load(sRapNamePath & sRapName, "rap_Page_MAIN")
+        ' GET_PATH_RAP is joined with no separator, so it must end with a backslash;
+        ' "rap_Page_MAIN" names the report inside the .c1d file.
+        C1R_Page.Load(sRapNamePath & sRapName, "rap_Page_MAIN")
 
-            Application.DoEvents()
-
-        Catch ex As Exception
-            Throw
-        End Try
+        Application.DoEvents()
 
     End Sub
 
