@@ -163,8 +163,8 @@ Module TelreNix
 
         Try
 
-            Age = CALC_AGE_DA(DateNais)
-            AGE_PPAPlusUn = CALC_AGE_DA(dateNaisDA)
+            Age = CALC_AGE_DA(DateNais, DateRef)
+            AGE_PPAPlusUn = CALC_AGE_DA(dateNaisDA, DateRef)
 
             CALC_AGE_PPA = AGE_PPAPlusUn
 

@@ -83,6 +83,7 @@ Public Class ClientTests
         Assert.Equal(39, CALC_AGE_DA(dIlYa40Ans.AddMonths(2)))
         Assert.Equal(40, CInt(CALC_AGE_PPA(dIlYa40Ans.AddMonths(2))))
         Assert.Equal(39, CInt(CALC_AGE_PPA(dIlYa40Ans.AddMonths(7))))
+        Assert.Equal(24, CInt(CALC_AGE_PPA(#9/1/1990#, #4/1/2014#)))
     End Sub
 
 End Class
