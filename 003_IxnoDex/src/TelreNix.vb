@@ -346,8 +346,8 @@ ExitHere:
                     ' OLE DB binds parameters by position to the ? marks and ignores the name
                     ' given, so the order must match the placeholders.
                     oleCmd.Parameters.AddWithValue("@DernierNo_Rep", ProchainNo_Client)
-                    ' If this update throws, the number already read is still returned while the
-                    ' stored counter stays unchanged.
+                    ' If this update throws, the Catch returns 0 instead of the number read,
+                    ' which the unchanged counter would hand out again.
                     iNbRowsUPDTed = oleCmd.ExecuteNonQuery()
 
                 End Using
@@ -363,6 +363,7 @@ ExitHere:
                             "Erreur  -  No Representant  ", _
                             MessageBoxButtons.OK, _
                             MessageBoxIcon.Exclamation)
+            GET_Prochain_NoRep = Nothing
 
         Finally
             ' Close runs on success and on failure; closing a connection that never opened does
@@ -664,7 +665,7 @@ ExitHere:
                     oleCmd.CommandText = "SELECT DernierNo_Client FROM t_PKClientRep;"
 
                     ' Same scheme as GET_Prochain_NoRep: returns the stored value and writes that
-                    ' value plus one to DernierNo_Client.
+                    ' value plus one to DernierNo_Client, or returns 0 when the update fails.
                     GET_Prochain_NoClient = CInt(oleCmd.ExecuteScalar())
 
                     ProchainNo_Client = GET_Prochain_NoClient + 1
@@ -687,6 +688,7 @@ ExitHere:
             MessageBox.Show(excError.Message & vbCrLf & _
                             " Étape =  GET_Prochain_NoClient() ", _
                             "Erreur  -  F. Recherche  ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            GET_Prochain_NoClient = Nothing
 
         Finally
             OleConnect.Close()

@@ -13,6 +13,23 @@ Public Class DataTests
         Assert.Equal(iNoClient + 1, GET_Prochain_NoClient())
         Dim iNoRep As Integer = GET_Prochain_NoRep()
         Assert.Equal(iNoRep + 1, GET_Prochain_NoRep())
+
+        ' Another connection holds the database for writing: the counters can't move, so no number is handed out.
+        Dim lstNumeros As New List(Of Integer)
+        Dim lstTextes As List(Of String)
+        Using cnx As Common.DbConnection = CType(Activator.CreateInstance(GetType(F_Multi).Assembly.GetType("System.Data.OleDb.OleDbConnection"), GET_ConnectString_MDB(MDB_Code.Client)), Common.DbConnection)
+            cnx.Open()
+            cnx.BeginTransaction()
+            Using cmd As Common.DbCommand = cnx.CreateCommand()
+                cmd.CommandText = "UPDATE t_PKClientRep SET DernierNo_Rep = DernierNo_Rep;"
+                cmd.ExecuteNonQuery()
+            End Using
+            lstTextes = Boites.Repondre(Sub() lstNumeros.AddRange({GET_Prochain_NoClient(), GET_Prochain_NoRep()}))
+        End Using
+        Assert.Equal(2, lstTextes.Count)
+        Assert.Equal({0, 0}, lstNumeros)
+        Assert.Equal(iNoClient + 2, GET_Prochain_NoClient())
+        Assert.Equal(iNoRep + 2, GET_Prochain_NoRep())
     End Sub
 
     ''' <summary>
